@@ -1,0 +1,50 @@
+Partial Friend NotInheritable Class CheckBoxValidationForm
+    Inherits System.Windows.Forms.Form
+
+#Region "Tabpage_quet_mang"
+    ''' <summary>
+    ''' Each branch pairs the stored flag with the checkbox's Checked value, so at most one message
+    ''' appears. VB's And evaluates both operands, so jtz() and the checkbox accessor run again in
+    ''' every condition tested.
+    ''' </summary>
+    Private Sub ValidateFirstCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim currentState As CheckState = __nf2462cbdeb32fed51e50da59().CheckState
+        If AppHost.FormHost.jtz().bwd = True And __nf2462cbdeb32fed51e50da59().Checked = False Then
+            MsgBox(StringTable.gxp(-1176795234), MsgBoxStyle.Information)
+        ElseIf AppHost.FormHost.jtz().bwd = True And __nf2462cbdeb32fed51e50da59().Checked = True Then
+            MsgBox(StringTable.gxp(-1176795313), MsgBoxStyle.Information)
+        ElseIf AppHost.FormHost.jtz().bwd = False And __nf2462cbdeb32fed51e50da59().Checked = True Then
+            MsgBox(StringTable.gxp(-1176795339), MsgBoxStyle.Information)
+        ElseIf AppHost.FormHost.jtz().bwd = False And __nf2462cbdeb32fed51e50da59().Checked = False Then
+            MsgBox(StringTable.gxp(-1176796988), MsgBoxStyle.Information)
+        End If
+    End Sub
+    Private Sub ApplyStoredSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+        If AppHost.FormHost.jtz().bwg = True Then
+            MessageBox.Show(StringTable.gxp(-1176797036))
+        ElseIf AppHost.FormHost.jtz().bwg = False Then
+            MsgBox(StringTable.gxp(-1176797058), MsgBoxStyle.Information)
+            AppHost.FormHost.jtz().bxt()
+        End If
+    End Sub
+    ''' <summary>
+    ''' This mirrors ValidateFirstCheckBoxes, using bwc and the second checkbox.
+    ''' </summary>
+    Private Sub ValidateSecondCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim currentState As CheckState = __n79ddb6ad8e022cbbbecc15f6().CheckState
+        If AppHost.FormHost.jtz().bwc = True And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
+            MsgBox(StringTable.gxp(-1176797146), MsgBoxStyle.Information)
+        ElseIf AppHost.FormHost.jtz().bwc = True And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
+            MsgBox(StringTable.gxp(-1176797174), MsgBoxStyle.Information)
+        ElseIf AppHost.FormHost.jtz().bwc = False And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
+            MsgBox(StringTable.gxp(-1176796685), MsgBoxStyle.Information)
+        ElseIf AppHost.FormHost.jtz().bwc = False And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
+            MsgBox(StringTable.gxp(-1176796739), MsgBoxStyle.Information)
+        End If
+    End Sub
+
+
+#End Region
+
+
+End Class

@@ -1,0 +1,378 @@
+Imports Microsoft.VisualBasic.Compatibility
+
+Partial Friend NotInheritable Class OptionsForm6
+    Inherits System.Windows.Forms.Form
+#Region "variable declaration"
+    Public openFileDialog As System.Windows.Forms.OpenFileDialog
+
+    Private _pendingValue As Object
+    Private _cachedValue As Object
+    Private _currentPath As String
+#End Region
+#Region "User Defined functions"
+    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal p0 As Integer, ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As Integer) As Integer
+    ''' <summary>
+    ''' The result is also kept in _cachedValue.
+    ''' </summary>
+    Public Function AppendSuffix(ByRef os As Object) As Object
+        _pendingValue = CreateObject(StringTable.gxp(-1176796472), String.Empty)
+        If CallByName(_pendingValue, StringTable.gxp(-1176790941), CallType.Get, os) Then
+            _cachedValue = os & StringTable.gxp(-1176789457)
+        Else
+            _cachedValue = os & StringTable.gxp(-1176789456)
+        End If
+        AppendSuffix = _cachedValue
+    End Function
+#End Region
+#Region "User Defined Events"
+    Private Sub RefreshOnLoad(ByVal f As Object, ByVal e As EventArgs)
+        jrv()
+    End Sub
+    Private Sub ResetAndClose(ByVal f As Object, ByVal e As EventArgs)
+        grt()
+        ' The connection is closed before the controls are reset and the form closes.
+        _dbConnection.Close()
+        gru()
+        GetButton4().Visible = False
+        __nc5c154bc03fb1c113f3c1978().Checked = False
+        If AppHost.FormHost.jtz().bwb = True Then
+            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.gxp(-1176795170)
+        Else
+            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.gxp(-1176795205)
+        End If
+        Me.Close()
+    End Sub
+    Private Sub HandleEmptyClick(ByVal f As Object, ByVal e As EventArgs)
+    End Sub
+    ''' <summary>
+    ''' Each of the four combinations of bwd and the box state shows its own message.
+    ''' </summary>
+    Private Sub ValidateFirstCheckBox(ByVal f As Object, ByVal e As EventArgs)
+        Dim j As CheckState
+        j = __nb88eb7ea652a00f64adcbb93().CheckState
+        If AppHost.FormHost.jtz().bwd = True And __nb88eb7ea652a00f64adcbb93().Checked = False Then
+            MsgBox(StringTable.gxp(-1176795234), vbInformation)
+        Else
+            If AppHost.FormHost.jtz().bwd = True And __nb88eb7ea652a00f64adcbb93().Checked = True Then
+                MsgBox(StringTable.gxp(-1176795313), vbInformation)
+            Else
+                If AppHost.FormHost.jtz().bwd = False And __nb88eb7ea652a00f64adcbb93().Checked = True Then
+                    MsgBox(StringTable.gxp(-1176795339), vbInformation)
+                Else
+                    If AppHost.FormHost.jtz().bwd = False And __nb88eb7ea652a00f64adcbb93().Checked = False Then
+                        MsgBox(StringTable.gxp(-1176796988), vbInformation)
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+    Private Sub ProcessPendingItems(ByVal f As Object, ByVal e As EventArgs)
+        If AppHost.FormHost.jtz().bwg = True Then
+            MessageBox.Show(StringTable.gxp(-1176797036))
+        Else
+            If AppHost.FormHost.jtz().bwg = False Then
+                MsgBox(StringTable.gxp(-1176797058), vbInformation)
+                AppHost.FormHost.jtz().bxt()
+            End If
+        End If
+    End Sub
+
+    Private Sub ValidateSecondCheckBox(ByVal f As Object, ByVal e As EventArgs)
+        Dim j As CheckState
+        j = __nc5c154bc03fb1c113f3c1978().CheckState
+        If AppHost.FormHost.jtz().bwc = True And __nc5c154bc03fb1c113f3c1978().Checked = False Then
+            MsgBox(StringTable.gxp(-1176797146), vbInformation)
+        Else
+            If AppHost.FormHost.jtz().bwc = True And __nc5c154bc03fb1c113f3c1978().Checked = True Then
+                MsgBox(StringTable.gxp(-1176797174), vbInformation)
+            Else
+                If AppHost.FormHost.jtz().bwc = False And __nc5c154bc03fb1c113f3c1978().Checked = True Then
+                    MsgBox(StringTable.gxp(-1176796685), vbInformation)
+                Else
+                    If AppHost.FormHost.jtz().bwc = False And __nc5c154bc03fb1c113f3c1978().Checked = False Then
+                        MsgBox(StringTable.gxp(-1176796739), vbInformation)
+                    End If
+                End If
+            End If
+        End If
+
+
+    End Sub
+    ''' <summary>
+    ''' Errors, including a chosen path shorter than the base folder, are swallowed and leave the
+    ''' text box unchanged.
+    ''' </summary>
+    Private Sub BrowseFile(ByVal f As Object, ByVal e As EventArgs)
+        Try
+
+            openFileDialog.InitialDirectory = AppHost.jot.Info.DirectoryPath & StringTable.gxp(-1176796428)
+            openFileDialog.FileName = StringTable.gxp(-1176796476)
+            With openFileDialog
+
+
+                .ShowDialog()
+
+                If Len(.FileName) > 0 Then
+                    _currentPath = .FileName
+                End If
+
+                Dim i As String
+                Dim j As Int16
+
+                i = AppHost.jot.Info.DirectoryPath & StringTable.gxp(-1176796428)
+                j = Len(i)
+
+
+                Dim jj As Int16
+                Dim v As Int16
+                Dim h As Int16
+                Dim tm As String
+
+                v = Len(_currentPath)
+                ' Trims by length only. With a 12-character base folder and a 17-character file
+                ' path, the last 5 characters are kept. h is never set, so it adds 0.
+                jj = v - j
+                tm = Microsoft.VisualBasic.Right(_currentPath, h + jj)
+
+                GetSecondaryTextBox().Text = tm.ToString()
+            End With
+
+        Catch ex As Exception
+
+        Finally
+
+        End Try
+    End Sub
+    Private Sub CancelClick(ByVal f As Object, ByVal e As EventArgs)
+        Me.Close()
+
+    End Sub
+#End Region
+End Class
+
+#Region "Procedures"
+Friend NotInheritable Class ListViewExporter
+    Private _columnWidths As Integer(,)
+    Private _rowIndex As Int16
+    Private _colIndex As Int16
+    Private _fieldIndex As Int16
+    Private _progressTarget As Object
+    Private _hasProgress As Boolean
+    Private _tracker As ProgressTracker
+    Private _quoteChar As String
+    Private _delimiterChar As String
+    Private _maxTextLength As Int16
+
+    Public RecordCount As Integer
+    Public OutputPath As String
+    Private Declare Sub InvalidateRect Lib "user32" Alias "InvalidateRect" (ByVal p0 As Integer, ByVal p1 As Integer, ByVal p2 As Integer)
+    Private Declare Sub ValidateRect Lib "user32" Alias "ValidateRect" (ByVal p0 As Integer, ByVal p1 As Integer)
+    Public Sub New()
+        _tracker = New ProgressTracker(1)
+    End Sub
+    Public Function FillListView(ByVal os As ListView, ByVal oc As ADODB.Recordset, ByRef oa As Object, ByRef aoa As Object) As Boolean
+        Dim rowCount As Integer
+        Dim fieldIndex As Int16
+        Dim item As ListViewItem
+        RecordCount = 0
+        ' Only this counting pass sets RecordCount, which the fill loop divides by for progress.
+        ' When aoa is not True it stays 0.
+        If aoa = True Then
+            ReDim _columnWidths(1, Val(CStr(oc.Fields.Count - 1)))
+            For fieldIndex = 0 To UBound(_columnWidths, 2)
+                _columnWidths(1, fieldIndex) = Len(oc.Fields(fieldIndex).Name)
+                ' The two field lists are filled only while auw is 0.
+                If AppHost.FormHost.jsf().auw = 0 Then
+
+                    AppHost.FormHost.jsf().__n45187827697e1da7e0eb3cfd().Items.Add(oc.Fields(fieldIndex).Name)
+                    AppHost.FormHost.jsf().__n04920f2a46343398d6c2e808().Items.Add(oc.Fields(fieldIndex).Name)
+
+                End If
+
+            Next
+            If oc.EOF = False Then
+                Do While oc.EOF = False
+                    For fieldIndex = 0 To UBound(_columnWidths, 2)
+                        IsDBNull(oc.Fields(fieldIndex).Value)
+                    Next
+                    oc.MoveNext()
+
+                    RecordCount = RecordCount + 1
+
+                    AppHost.FormHost.jsf().__n9ae55103d21d6de218a47622().Value = RecordCount
+
+                    AppHost.FormHost.jsf().__n9ae55103d21d6de218a47622().Refresh()
+                Loop
+                ' Rewinds after counting so the fill loop starts at the first record.
+                oc.MoveFirst()
+            End If
+        End If
+
+        With os
+            .Items.Clear()
+            .Columns.Clear()
+
+            .View = View.Details
+            .GridLines = True
+            .FullRowSelect = True
+
+            .Font = VB6.FontChangeName(.Font, StringTable.gxp(-1176769320))
+
+            For fieldIndex = 1 To oc.Fields.Count
+                .Columns.Add(oc.Fields(fieldIndex - 1).Name)
+            Next
+
+        End With
+
+        ' An empty recordset returns False, but the columns are already rebuilt.
+        If oc.EOF Then
+            Exit Function
+        Else
+
+            With os.Items
+                .Clear()
+                oc.MoveFirst()
+                Do While oc.EOF = False
+                    ' Field 0 becomes the item text. SubItems(0) is the item itself, so field n
+                    ' lands in SubItems(n) and lines up with column n.
+                    item = os.Items.Add(oc.Fields(0).Value)
+                    For fieldIndex = 1 To oc.Fields.Count - 1
+                        If IsDBNull(oc.Fields(fieldIndex).Value) Then
+                            If item.SubItems.Count > fieldIndex Then
+                                item.SubItems(fieldIndex).Text = StringTable.gxp(-1176773158)
+                            Else
+                                item.SubItems.Insert(fieldIndex, New ListViewItem.ListViewSubItem(Nothing, StringTable.gxp(-1176773158)))
+                            End If
+                        Else
+                            If item.SubItems.Count > fieldIndex Then
+                                ' Text is cut to _maxTextLength characters. At its default of 0,
+                                ' every non-null cell after the first column is empty until
+                                ' SetMaxTextLength is called.
+                                item.SubItems(fieldIndex).Text = Left(oc.Fields(fieldIndex).Value, _maxTextLength)
+                            Else
+                                item.SubItems.Insert(fieldIndex, New ListViewItem.ListViewSubItem(Nothing, Left(oc.Fields(fieldIndex).Value, _maxTextLength)))
+                            End If
+                        End If
+                    Next
+                    ' Marks the whole client area valid so adding rows queues no repaint. The
+                    ' Refresh after the loop draws the list once.
+                    ValidateRect(os.Handle.ToInt32, 0)
+                    oc.MoveNext()
+                    rowCount = rowCount + 1
+                    If _hasProgress = True Then _progressTarget.Value = (rowCount / RecordCount) * 100
+                Loop
+            End With
+            os.Refresh()
+            FillListView = True
+            ' oc is passed ByVal, so only the local reference is cleared.
+            oc = Nothing
+            If _hasProgress = True Then _progressTarget.Value = 0.001
+            AppHost.FormHost.jsf().__n477e8d93e6dc445e74492da7().Enabled = True
+        End If
+    End Function
+
+
+    ''' <summary>
+    ''' Returns False without creating the file when the list is empty. Any exception is swallowed
+    ''' and also gives False.
+    ''' </summary>
+    Public Function ExportToFile(ByRef os As ListView, ByRef we As String, ByRef oe As Object) As Boolean
+        Try
+            If os.Items.Count = 0 Then
+                Exit Function
+            End If
+            FileOpen(1, we, Microsoft.VisualBasic.OpenMode.Output)
+
+            If oe = True Then
+                ' With 3 columns this loop writes headers 0 and 1 and exits with _rowIndex at 3,
+                ' so the next line writes header 2, the last one.
+                For _rowIndex = 1 To os.Columns.Count - 1
+                    ' Every cell, including the last on a line, is followed by _delimiterChar and
+                    ' wrapped in _quoteChar.
+                    Print(1, _quoteChar & os.Columns(_rowIndex - 1).Text & _quoteChar & _delimiterChar)
+                Next _rowIndex
+                Print(1, _quoteChar & os.Columns(_rowIndex - 1).Text & _quoteChar & _delimiterChar)
+                PrintLine(1)
+            End If
+
+            ' The row and column counters are Int16, so more than 32767 items overflow and end in
+            ' the Catch.
+            For _rowIndex = 0 To os.Items.Count - 1
+                Print(1, _quoteChar & os.Items(_rowIndex).Text & _quoteChar & _delimiterChar)
+                For _colIndex = 1 To os.Columns.Count - 1
+                    Print(1, _quoteChar & os.Items(_rowIndex).SubItems(_colIndex).Text & _quoteChar & _delimiterChar)
+                Next _colIndex
+                PrintLine(1)
+                ' The percentage is taken before the row count, so 4 items give 0, 25, 50 and 75,
+                ' never 100.
+                If _hasProgress = True Then _progressTarget.Value = (_rowIndex / os.Items.Count) * 100
+            Next _rowIndex
+            ' This leaves an empty last line in the file.
+            PrintLine(1)
+            ExportToFile = True
+            FileClose(1)
+            If _hasProgress = True Then _progressTarget.Value = 0.001
+        Catch ex As Exception
+        End Try
+    End Function
+    Public Sub SetMaxTextLength(ByVal os As Int16)
+        _maxTextLength = os
+    End Sub
+    ''' <summary>
+    ''' Only the first character is kept, and it is stored as _quoteChar, which ExportToFile writes
+    ''' on both sides of every cell.
+    ''' </summary>
+    Public Sub SetFieldDelimiter(ByVal os As String)
+        If IsNothing(os) Then
+            _quoteChar = String.Empty
+        Else
+            _quoteChar = Left(os, 1)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Only the first character is kept, and it is stored as _delimiterChar, which ExportToFile
+    ''' writes after every cell.
+    ''' </summary>
+    Public Sub SetTextQualifier(ByVal os As String)
+        _delimiterChar = Left(os, 1)
+    End Sub
+    ''' <summary>
+    ''' When os is not a progress bar, the previous target is kept but no longer updated.
+    ''' </summary>
+    Public Sub SetProgressTarget(ByVal os As Object)
+
+        If IsProgressBar(os) Then
+            _hasProgress = True
+            _progressTarget = os
+        Else
+            _hasProgress = False
+        End If
+    End Sub
+    ''' <summary>
+    ''' Uses the shared _colIndex field as its counter. With os of 0 or less it returns Nothing.
+    ''' </summary>
+    Private Function BuildFiller(ByRef os As Int16) As String
+        For _colIndex = 1 To os
+            BuildFiller = BuildFiller & StringTable.gxp(-1176773231)
+        Next _colIndex
+    End Function
+    ''' <summary>
+    ''' Uses the shared _rowIndex field as its counter, so calling it inside ExportToFile would move
+    ''' the export loop. RepeatText("ab", 3) gives "ababab", and oe of 1 or less gives os once.
+    ''' </summary>
+    Private Function RepeatText(ByRef os As String, ByRef oe As Int16) As String
+        RepeatText = os
+        For _rowIndex = 1 To oe - 1
+            RepeatText = RepeatText & os
+        Next _rowIndex
+    End Function
+    Private Function IsProgressBar(ByVal os As Object) As Boolean
+        If TypeName(os) = StringTable.gxp(-1176773276) Then
+            IsProgressBar = True
+        End If
+    End Function
+End Class
+
+
+
+#End Region

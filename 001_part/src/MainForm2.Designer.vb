@@ -1,0 +1,63 @@
+Partial Friend NotInheritable Class MainForm2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Public WithEvents CancelButton As System.Windows.Forms.Button
+    Public WithEvents PrintButton As System.Windows.Forms.Button
+    Public WithEvents ActiveCheckBox As System.Windows.Forms.CheckBox
+    Public WithEvents AccessGroup As System.Windows.Forms.GroupBox
+    Public WithEvents ReadAccessBox As System.Windows.Forms.CheckBox
+    Public WithEvents WriteAccessBox As System.Windows.Forms.CheckBox
+    Public WithEvents DeleteAccessBox As System.Windows.Forms.CheckBox
+    Public WithEvents ExecuteAccessBox As System.Windows.Forms.CheckBox
+    Public WithEvents AdminAccessBox As System.Windows.Forms.CheckBox
+    Public WithEvents AuditAccessBox As System.Windows.Forms.CheckBox
+    Public WithEvents LockAccessBox As System.Windows.Forms.CheckBox
+    Public WithEvents ReportGroup As System.Windows.Forms.GroupBox
+    Public WithEvents ReportOption1 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption2 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption3 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption4 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption5 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption6 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption7 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption8 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption9 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption10 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption11 As System.Windows.Forms.CheckBox
+    Public WithEvents ReportOption12 As System.Windows.Forms.CheckBox
+    Public WithEvents ExportGroup As System.Windows.Forms.GroupBox
+    Public WithEvents ExportOption1 As System.Windows.Forms.CheckBox
+    Public WithEvents ExportOption2 As System.Windows.Forms.CheckBox
+    Public WithEvents ExportOption3 As System.Windows.Forms.CheckBox
+    Public WithEvents ExportOption4 As System.Windows.Forms.CheckBox
+    Public WithEvents BackupGroup As System.Windows.Forms.GroupBox
+    Public WithEvents BackupOption1 As System.Windows.Forms.CheckBox
+    Public WithEvents BackupOption2 As System.Windows.Forms.CheckBox
+    Public WithEvents BackupOption3 As System.Windows.Forms.CheckBox
+    Public WithEvents SecurityGroup As System.Windows.Forms.GroupBox
+    Public WithEvents SecurityOption1 As System.Windows.Forms.CheckBox
+    Public WithEvents SecurityOption2 As System.Windows.Forms.CheckBox
+    Public WithEvents SecurityOption3 As System.Windows.Forms.CheckBox
+    Public WithEvents ContactGroup As System.Windows.Forms.GroupBox
+    Public WithEvents ExtraTextBox1 As System.Windows.Forms.TextBox
+    Public WithEvents ExtraTextBox2 As System.Windows.Forms.TextBox
+    Public WithEvents ExtraTextBox3 As System.Windows.Forms.TextBox
+    Public WithEvents ExtraTextBox4 As System.Windows.Forms.TextBox
+    Public WithEvents ExtraTextBox5 As System.Windows.Forms.TextBox
+    Public WithEvents ExtraLabel1 As System.Windows.Forms.Label
+    Public WithEvents ExtraLabel2 As System.Windows.Forms.Label
+    Public WithEvents ExtraLabel3 As System.Windows.Forms.Label
+    Public WithEvents ExtraLabel4 As System.Windows.Forms.Label
+    Public WithEvents ExtraLabel5 As System.Windows.Forms.Label
+    Public WithEvents ListGroup As System.Windows.Forms.GroupBox
+    Public WithEvents ChoiceCombo1 As System.Windows.Forms.ComboBox
+    Public WithEvents ChoiceCombo2 As System.Windows.Forms.ComboBox
+    Public WithEvents ChoiceCombo3 As System.Windows.Forms.ComboBox
+    Public WithEvents ChoiceCombo4 As System.Windows.Forms.ComboBox
+    Public WithEvents ChoiceCombo5 As System.Windows.Forms.ComboBox
+    Public WithEvents AddButton As System.Windows.Forms.Button
+    Public WithEvents EditButton As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,88 @@
+Partial Friend NotInheritable Class MainForm4
+    Inherits System.Windows.Forms.Form
+
+    Public dns As OpenFileDialog
+
+    ' Rajoutez cette variable au niveau de la classe:
+
+    ''' <summary>
+    ''' The four branches cover every pairing of the SMTP setting and the box's state.
+    ''' </summary>
+    Private Sub OnOptionOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim ChkState As CheckState = chkNotifierEA.CheckState
+        If (My.Forms.SettingsForm.etatNotificationEA = True And chkNotifierEA.Checked = False) Then
+            MsgBox(My.Resources.NotifierEa & " E-mails", MsgBoxStyle.Information)
+        ElseIf (My.Forms.SettingsForm.etatNotificationEA = True And chkNotifierEA.Checked = True) Then
+            MsgBox("Nous allons vous notifier par e-mailsxqds", MsgBoxStyle.Information)
+        ElseIf (My.Forms.SettingsForm.etatNotificationEA = False And chkNotifierEA.Checked = True) Then
+            MsgBox("Vous devez configurer le serveur SMTP", MsgBoxStyle.Information)
+        ElseIf (My.Forms.SettingsForm.etatNotificationEA = False And chkNotifierEA.Checked = False) Then
+            MsgBox("Vous ne pouvez plus recevoir de notifcations par e-mails", MsgBoxStyle.Information)
+        End If
+
+    End Sub
+
+    Private Sub OnStatusButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If (My.Forms.SettingsForm.telDispo = True) Then
+            MessageBox.Show(My.Resources.NotifierEa & " par téléphone!")
+        ElseIf (My.Forms.SettingsForm.telDispo = False) Then
+            MsgBox("Vous devez inserer une carte téléphonique", MsgBoxStyle.Information)
+            My.Forms.SettingsForm.envoyerSms()
+        End If
+
+    End Sub
+
+    Private Sub OnOptionTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim ChkState As CheckState = chkEnablePop.CheckState
+        If (My.Forms.SettingsForm.etatNotificationPopUp = True And chkEnablePop.Checked = False) Then
+            MsgBox(My.Resources.PopupNotif, MsgBoxStyle.Information)
+        ElseIf (My.Forms.SettingsForm.etatNotificationPopUp = True And chkEnablePop.Checked = True) Then
+            MsgBox("Vous allez recevoir des notifications PopUp", MsgBoxStyle.Information)
+        ElseIf (My.Forms.SettingsForm.etatNotificationPopUp = False And chkEnablePop.Checked = True) Then
+            MsgBox("Vous ne pouvez pas recevoir de notification PopUp", MsgBoxStyle.Information)
+        ElseIf (My.Forms.SettingsForm.etatNotificationPopUp = False And chkEnablePop.Checked = False) Then
+            MsgBox("Vous ne pouvez plus recevoir de notifcations PopUp", MsgBoxStyle.Information)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the chosen file's path with the application's default\bad folder prefix cut off, by
+    ''' character count. Any exception, including a length too large for Short, ends the handler
+    ''' with no message.
+    ''' </summary>
+    Private Sub OnBrowseClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            MsgBox(My.Application.Info.DirectoryPath & "\default\bad")
+            dns.InitialDirectory = My.Application.Info.DirectoryPath & "\default\bad"
+            dns.FileName = "OID images"
+            With dns
+                .ShowDialog()
+                ' Len of an empty or Nothing name is 0, so the previous _connectionString is kept.
+                If Len(.FileName) > 0 Then
+                    _connectionString = .FileName
+                End If
+                Dim chnRep As String
+                Dim lngRep As Short
+                Dim lngFic As Short
+                Dim lngSlsh As Short
+                Dim strFile As String
+                chnRep = My.Application.Info.DirectoryPath & "\default\bad"
+                lngRep = Len(chnRep)
+                lngFic = Len(_connectionString)
+                ' Example: base "C:\App\default\bad" (18 chars) and file
+                ' "C:\App\default\bad\x.png" (24 chars) give 6, so "\x.png" keeps its leading
+                ' backslash. A file outside that folder just yields its last characters.
+                lngSlsh = lngFic - lngRep
+                strFile = Microsoft.VisualBasic.Right(_connectionString, lngSlsh)
+                GetDatabaseBox.Text = strFile.ToString
+
+            End With
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,161 @@
+Imports ADODB
+
+Partial Friend NotInheritable Class OptionsForm4
+
+    Inherits System.Windows.Forms.Form
+
+#Region "Declaration"
+    Private Declare Function ShellExecuteA Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    Public FileOpenDialog As Windows.Forms.OpenFileDialog
+    Private _cachedValue, _concatenatedValue As Object
+    Private _connectionString As String
+    Private _connection As ADODB.Connection
+#End Region
+
+    Private Sub my_errs()
+        MsgBox("salah #" & Err.Number & " " & Err.Description & " " & Err.Source, MsgBoxStyle.Critical)
+    End Sub
+    Private Sub OpenHelpDocument()
+        Dim ret As Integer
+        ' The 1 opens the document in a normal window. ShellExecute returns 32 or less on failure,
+        ' but ret is not inspected.
+        ret = ShellExecuteA(Me.Handle.ToInt32, "open", My.Application.Info.DirectoryPath & "\HelpApps\helpapps.doc", String.Empty, My.Application.Info.DirectoryPath, 1)
+    End Sub
+
+    Public Function GetPathTag(ByRef TStr As Object) As Object
+        _cachedValue = CreateObject("Scripting.FileSystemObject", String.Empty)
+        ' The result is the input with "|F" added when this test succeeds, otherwise "|D".
+        If _cachedValue.GetFile(TStr) Then
+            _concatenatedValue = TStr & "|F"
+        Else
+            _concatenatedValue = TStr & "|D"
+        End If
+        Return _concatenatedValue
+    End Function
+#Region "Change Text Button Menu"
+    Private Sub Text2_TextChanged(ByVal sen As Object, ByVal be As System.EventArgs)
+        GetHostNameTextBox().Text = GetLanguageComboBox().Text
+    End Sub
+
+    Private Sub Text12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetPortTextBox().Text = GetLogLevelComboBox().Text
+    End Sub
+    Private Sub Text14_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetFontNameTextBox().Text = GetFontComboBox().Text
+    End Sub
+    Private Sub Text16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetUserNameTextBox().Text = GetEncodingComboBox().Text
+    End Sub
+    Private Sub Text2_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetHostNameTextBox().Text = GetLanguageComboBox().Text
+    End Sub
+    Private Sub Text12_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetPortTextBox().Text = GetLogLevelComboBox().Text
+    End Sub
+    Private Sub Text14_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetFontNameTextBox().Text = GetFontComboBox().Text
+    End Sub
+    ''' <summary>
+    ''' Unlike Text16_TextChanged, this copies the theme combo into the timeout box.
+    ''' </summary>
+    Private Sub Text16_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetTimeoutTextBox().Text = GetThemeComboBox().Text
+    End Sub
+#End Region
+    Private Sub ApplyProfile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ApplyProfile()
+    End Sub
+    Private Sub PictureBox18_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadProfil()
+        ' ADO raises an error when closing a connection that is not open, so _connection must be
+        ' open at this point.
+        _connection.Close()
+        Mbacadata()
+        GetResetButton().Visible = False
+        GetGsmCheckBox().Checked = False
+        ' The main screen's direction label follows bDtRcv: True gives "Receive >", False gives
+        ' "<Send".
+        If My.Forms.MainForm.bDtRcv = True Then
+            My.Forms.MainForm.GetDirectionCheckBox().Text = "Receive >"
+        Else
+            My.Forms.MainForm.GetDirectionCheckBox().Text = "<Send"
+        End If
+        Me.Close()
+    End Sub
+    Private Sub PictureBox14_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+    Private Sub Check9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim ver39 As CheckState = CType(GetPanelDataCheckBox().CheckState, CheckState)
+        ' Every combination only shows a message and changes no state. With bTextData True, both
+        ' checked and unchecked give the same message.
+        If My.Forms.MainForm.bTextData = True And GetPanelDataCheckBox().Checked = False Then
+            MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
+        ElseIf My.Forms.MainForm.bTextData = True And GetPanelDataCheckBox().Checked = True Then
+            MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
+        ElseIf My.Forms.MainForm.bTextData = False And GetPanelDataCheckBox().Checked = True Then
+            MsgBox("Centang jika hitam = Panel.dat", MsgBoxStyle.Information)
+        ElseIf My.Forms.MainForm.bTextData = False And GetPanelDataCheckBox().Checked = False Then
+            MsgBox("Silahkan pilih jenis character data", MsgBoxStyle.Information)
+        End If
+    End Sub
+    Private Sub Check5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If My.Forms.MainForm.bReceiveSelected = True Then
+            MessageBox.Show("Item ini selalu selalu terpilih.")
+        ElseIf My.Forms.MainForm.bReceiveSelected = False Then
+            MsgBox("Harus terpilih. Jika ingin monitoring dengan arahtanda Send< pilih Menu Setting->Arah Data", MsgBoxStyle.Information)
+            ' The receive option is forced on after the message, so it ends up selected either
+            ' way.
+            My.Forms.MainForm.SelectReceive()
+        End If
+    End Sub
+    Private Sub Check8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim ver37 As CheckState = CType(GetGsmCheckBox().CheckState, CheckState)
+        ' Every combination only shows a message and changes no state. With bLanConnection True,
+        ' both checked and unchecked give the same message.
+        If My.Forms.MainForm.bLanConnection = True And GetGsmCheckBox().Checked = False Then
+            MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
+        ElseIf My.Forms.MainForm.bLanConnection = True And GetGsmCheckBox().Checked = True Then
+            MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
+        ElseIf My.Forms.MainForm.bLanConnection = False And GetGsmCheckBox().Checked = True Then
+            MsgBox("Tandai jika Koneksi GSM", MsgBoxStyle.Information)
+        ElseIf My.Forms.MainForm.bLanConnection = False And GetGsmCheckBox().Checked = False Then
+            MsgBox("Pilih Jenis koneksi", MsgBoxStyle.Information)
+        End If
+    End Sub
+    Private Sub PictureBox39_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim st18 As String
+        Dim ut18 As Short
+        Dim lt18 As Short
+        Dim rt18 As Short
+        Dim wts As String
+        Dim xt18 As Short
+        Try
+            FileOpenDialog.InitialDirectory = My.Application.Info.DirectoryPath & "\data\"
+            FileOpenDialog.FileName = "*.dat"
+            With FileOpenDialog
+                .ShowDialog() 'ShowOpen
+                ' An empty FileName leaves _connectionString at its previous value, so the text
+                ' box shows that earlier path.
+                If Len(.FileName) > 0 Then _connectionString = .FileName
+                st18 = My.Application.Info.DirectoryPath & "\data\"
+                ut18 = Len(st18)
+                ' Len returns Integer but these are Short. A longer path raises an overflow, and
+                ' the empty Catch then leaves the text box unchanged.
+                lt18 = Len(_connectionString)
+                rt18 = lt18 - ut18
+                ' Takes the last rt18 characters, which is the path relative to the data folder.
+                ' xt18 is never assigned, so it adds 0. For example, "C:\App\data\" (12) and
+                ' "C:\App\data\a.dat" (17) give rt18 = 5 and the result "a.dat".
+                wts = Microsoft.VisualBasic.Right(_connectionString, xt18 + rt18)
+                GetDataFileTextBox().Text = wts.ToString
+
+            End With
+        Catch
+        Finally
+        End Try
+    End Sub
+    Private Sub PictureBox17_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+End Class

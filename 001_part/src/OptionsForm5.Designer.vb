@@ -1,0 +1,68 @@
+Partial Friend NotInheritable Class OptionsForm5
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents _buttonPanel As Panel
+    Friend WithEvents _startButton As Button
+    Public WithEvents _stopButton As Button
+    Public WithEvents _queryButton As Button
+    Public WithEvents _autoStartCheck As CheckBox
+    Public WithEvents _pathGroup As GroupBox
+    Public WithEvents _binaryPathBox As TextBox
+    Public WithEvents _accountNameBox As TextBox
+    Public WithEvents _passwordBox As TextBox
+    Public WithEvents _dependenciesBox As TextBox
+    Public WithEvents _loadOrderGroupBox As TextBox
+    Public WithEvents _binaryPathLabel As Label
+    Public WithEvents _accountLabel As Label
+    Public WithEvents _passwordLabel As Label
+    Public WithEvents _dependenciesLabel As Label
+    Public WithEvents _loadOrderLabel As Label
+
+    Public WithEvents _flagsGroup As GroupBox
+    Public WithEvents KernelDriverCheck As CheckBox
+    Public WithEvents FileSystemDriverCheck As CheckBox
+    Public WithEvents Win32OwnProcessCheck As CheckBox
+    Public WithEvents Win32ShareProcessCheck As CheckBox
+    Public WithEvents InteractiveCheck As CheckBox
+    Public WithEvents RecognizerCheck As CheckBox
+    Public WithEvents ExtraTypeCheck As CheckBox
+    Public WithEvents _controlsGroup As GroupBox
+    Public WithEvents StopControlCheck As CheckBox
+    Public WithEvents PauseControlCheck As CheckBox
+    Public WithEvents ContinueControlCheck As CheckBox
+    Public WithEvents ShutdownControlCheck As CheckBox
+    Public WithEvents ParamChangeControlCheck As CheckBox
+    Public WithEvents NetBindChangeCheck As CheckBox
+    Public WithEvents NetBindDisableCheck As CheckBox
+    Public WithEvents NetBindEnableCheck As CheckBox
+    Public WithEvents HardwareProfileCheck As CheckBox
+    Public WithEvents PowerEventCheck As CheckBox
+    Public WithEvents SessionChangeCheck As CheckBox
+    Public WithEvents PreShutdownCheck As CheckBox
+    Public WithEvents _accessGroup As GroupBox
+    Public WithEvents QueryAccessCheck As CheckBox
+    Public WithEvents ChangeConfigAccessCheck As CheckBox
+    Public WithEvents StartAccessCheck As CheckBox
+    Public WithEvents StopAccessCheck As CheckBox
+    Public WithEvents _rightsGroup As GroupBox
+    Public WithEvents ReadRightsCheck As CheckBox
+    Public WithEvents WriteRightsCheck As CheckBox
+    Public WithEvents ExecuteRightsCheck As CheckBox
+    Public WithEvents _errorGroup As GroupBox
+    Public WithEvents ErrorIgnoreCheck As CheckBox
+    Public WithEvents ErrorNormalCheck As CheckBox
+    Public WithEvents ErrorSevereCheck As CheckBox
+    Public WithEvents _pathInputGroup As GroupBox
+    Public WithEvents ServicePathBox As TextBox
+    Public WithEvents ServiceArgsBox As TextBox
+    Public WithEvents ServiceHostBox As TextBox
+    Public WithEvents ServicePortBox As TextBox
+    Public WithEvents ServiceTimeoutBox As TextBox
+    Public WithEvents ServicePathLabel As Label
+    Public WithEvents ServiceArgsLabel As Label
+    Public WithEvents ServiceHostLabel As Label
+    Public WithEvents ServicePortLabel As Label
+    Public WithEvents ServiceTimeoutLabel As Label
+
+    Public WithEvents _dropdownGroup As GroupBox
+End Class

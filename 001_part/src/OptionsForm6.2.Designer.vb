@@ -1,0 +1,65 @@
+Partial Friend NotInheritable Class OptionsForm6
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonPanel As Panel
+    Friend WithEvents BrowseButton As Button
+    Public WithEvents ConnectButton As Button
+    Public Shadows WithEvents CancelButton As Button
+    Public WithEvents EnableCheckBox As CheckBox
+    Public WithEvents OptionsGroup As GroupBox
+    Public WithEvents OptionTextBoxOne As TextBox
+    Public WithEvents OptionTextBoxTwo As TextBox
+    Public WithEvents OptionTextBoxThree As TextBox
+    Public WithEvents OptionLabelOne As Label
+    Public WithEvents OptionLabelTwo As Label
+    Public WithEvents OptionLabelThree As Label
+    Public WithEvents FlagsGroup As GroupBox
+    Public WithEvents FlagCheckBoxOne As CheckBox
+    Public WithEvents FlagCheckBoxTwo As CheckBox
+    Public WithEvents FlagCheckBoxThree As CheckBox
+    Public WithEvents FlagCheckBoxFour As CheckBox
+    Public WithEvents FlagCheckBoxFive As CheckBox
+    Public WithEvents FlagCheckBoxSix As CheckBox
+    Public WithEvents FlagCheckBoxSeven As CheckBox
+    Public WithEvents ExtrasGroup As GroupBox
+    Public WithEvents ExtraCheckBoxOne As CheckBox
+    Public WithEvents ExtraCheckBoxTwo As CheckBox
+    Public WithEvents ExtraCheckBoxThree As CheckBox
+    Public WithEvents ExtraCheckBoxFour As CheckBox
+    Public WithEvents ExtraCheckBoxFive As CheckBox
+    Public WithEvents ExtraCheckBoxSix As CheckBox
+    Public WithEvents ExtraCheckBoxSeven As CheckBox
+    Public WithEvents ExtraCheckBoxEight As CheckBox
+    Public WithEvents ExtraCheckBoxNine As CheckBox
+    Public WithEvents ExtraCheckBoxTen As CheckBox
+    Public WithEvents ExtraCheckBoxEleven As CheckBox
+    Public WithEvents ExtraCheckBoxTwelve As CheckBox
+    Public WithEvents ModesGroup As GroupBox
+    Public WithEvents ModeCheckBoxOne As CheckBox
+    Public WithEvents ModeCheckBoxTwo As CheckBox
+    Public WithEvents ModeCheckBoxThree As CheckBox
+    Public WithEvents ModeCheckBoxFour As CheckBox
+    Public WithEvents FiltersGroup As GroupBox
+    Public WithEvents FilterCheckBoxOne As CheckBox
+    Public WithEvents FilterCheckBoxTwo As CheckBox
+    Public WithEvents FilterCheckBoxThree As CheckBox
+    Public WithEvents LayoutGroup As GroupBox
+    Public WithEvents LayoutCheckBoxOne As CheckBox
+    Public WithEvents LayoutCheckBoxTwo As CheckBox
+    Public WithEvents LayoutCheckBoxThree As CheckBox
+    Public WithEvents ValuesGroup As GroupBox
+    Public WithEvents ValueTextBoxOne As TextBox
+    Public WithEvents ValueTextBoxTwo As TextBox
+    Public WithEvents ValueTextBoxThree As TextBox
+    Public WithEvents ValueTextBoxFour As TextBox
+    Public WithEvents ValueTextBoxFive As TextBox
+    Public WithEvents ValueLabelOne As Label
+    Public WithEvents ValueLabelTwo As Label
+    Public WithEvents ValueLabelThree As Label
+    Public WithEvents ValueLabelFour As Label
+    Public WithEvents ValueLabelFive As Label
+    Public WithEvents ComboGroup As GroupBox
+    Public WithEvents ComboBoxOne As ComboBox
+    Public WithEvents ComboBoxTwo As ComboBox
+    Public WithEvents ComboBoxThree As ComboBox
+End Class

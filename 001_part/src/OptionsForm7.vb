@@ -1,0 +1,87 @@
+Partial Friend NotInheritable Class OptionsForm7
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The four checks cover every combination of the running flag and the checkbox, and each match
+    ''' returns. So one notice appears per call, and nothing is started or stopped here.
+    ''' </summary>
+    Private Sub GetOnt(sender As Object, e As EventArgs)
+        Dim checkState = OntCheckBox.CheckState
+
+        Dim jkp1 As Boolean = AppHost.FormHost.MainForm().IsOntRunning And (Not OntCheckBox.Checked)
+        If jkp1 Then
+            MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
+            Return
+        End If
+
+        Dim jkp2 As Boolean = AppHost.FormHost.MainForm().IsOntRunning And OntCheckBox.Checked
+        If jkp2 Then
+            MsgBox(StringTable.GetString(-1176795313), MsgBoxStyle.Information)
+            Return
+        End If
+
+        Dim jkp3 As Boolean = Not AppHost.FormHost.MainForm().IsOntRunning And OntCheckBox.Checked
+        If jkp3 Then
+            MsgBox(StringTable.GetString(-1176795339), MsgBoxStyle.Information)
+            Return
+        End If
+
+        Dim jkp4 As Boolean = Not AppHost.FormHost.MainForm().IsOntRunning And (Not OntCheckBox.Checked)
+        If jkp4 Then
+            MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
+            Return
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The two branches test opposite states of the alarm flag, so one of them always runs. Only
+    ''' the stopped branch changes anything.
+    ''' </summary>
+    Private Sub GetWarlaler(sender As Object, e As EventArgs)
+        Dim jkp1 As Boolean = AppHost.FormHost.MainForm().IsAlarmRunning
+        If jkp1 Then
+            MessageBox.Show(StringTable.GetString(-1176797036))
+            Return
+        End If
+
+        Dim jkp2 As Boolean = Not AppHost.FormHost.MainForm().IsAlarmRunning
+        If jkp2 Then
+            MsgBox(StringTable.GetString(-1176797058), MsgBoxStyle.Information)
+            ' MsgBox is modal, so alarm collection starts only after the operator dismisses the
+            ' notice.
+            AppHost.FormHost.MainForm().StartAlarms()
+            Return
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each matching check shows one notice and returns, so at most one notice appears per call.
+    ''' </summary>
+    Private Sub OLT(sender As Object, e As EventArgs)
+        Dim checkState = OltCheckBox.CheckState
+
+        Dim jkp1 As Boolean = AppHost.FormHost.MainForm().IsOltRunning And (Not OltCheckBox.Checked)
+        If jkp1 Then
+            MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
+            Return
+        End If
+
+        Dim jkp2 As Boolean = AppHost.FormHost.MainForm().IsOltRunning And OltCheckBox.Checked
+        If jkp2 Then
+            MsgBox(StringTable.GetString(-1176797174), MsgBoxStyle.Information)
+            Return
+        End If
+
+        Dim jkp3 As Boolean = Not AppHost.FormHost.MainForm().IsOltRunning And OltCheckBox.ThreeState
+        If jkp3 Then
+            MsgBox(StringTable.GetString(-1176796685), MsgBoxStyle.Information)
+            Return
+        End If
+
+        Dim jkp4 As Boolean = Not AppHost.FormHost.MainForm().IsOltRunning And (Not OltCheckBox.Checked)
+        If jkp4 Then
+            MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
+            Return
+        End If
+    End Sub
+End Class

@@ -1,0 +1,79 @@
+''' <summary>
+''' Country, city and street come in through the hidden MainValueBox, FirstValueBox and
+''' SecondValueBox; if callers leave them unset, their design-time names are passed on as text.
+''' </summary>
+Friend NotInheritable Class ServiceChooserForm
+    Inherits System.Windows.Forms.Form
+    Dim i As Short
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs)
+        Close()
+    End Sub
+
+    Private Sub ServiceChooserForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BottomPanel.Select()
+    End Sub
+
+    Private Sub cl()
+        Close()
+    End Sub
+
+    ''' <summary>
+    ''' Reached from OptionTwoButton. The fields are copied before Show so the service screen opens
+    ''' already filled; the dialog then closes.
+    ''' </summary>
+    Private Sub cmdOKPays()
+        AppHost.FormHost.FirstServiceForm.txtPays.Text = MainValueBox.Text
+        AppHost.FormHost.FirstServiceForm.txtVille.Text = FirstValueBox.Text
+        AppHost.FormHost.FirstServiceForm.txtRue.Text = SecondValueBox.Text
+        AppHost.FormHost.FirstServiceForm.Show()
+
+        Close()
+    End Sub
+
+    ''' <summary>
+    ''' Reached from OptionThreeButton.
+    ''' </summary>
+    Private Sub cmdOKRue()
+
+
+        AppHost.FormHost.ThirdServiceForm.txtPays.Text = MainValueBox.Text
+        AppHost.FormHost.ThirdServiceForm.txtVille.Text = FirstValueBox.Text
+        AppHost.FormHost.ThirdServiceForm.txtRue.Text = SecondValueBox.Text
+        AppHost.FormHost.ThirdServiceForm.Show()
+
+        Close()
+    End Sub
+    ''' <summary>
+    ''' Reached from OptionOneButton.
+    ''' </summary>
+    Private Sub cmdOKVille()
+
+        AppHost.FormHost.SecondServiceForm.txtPays.Text = MainValueBox.Text
+        AppHost.FormHost.SecondServiceForm.txtVille.Text = FirstValueBox.Text
+        AppHost.FormHost.SecondServiceForm.txtRue.Text = SecondValueBox.Text
+        AppHost.FormHost.SecondServiceForm.Show()
+
+        Close()
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs)
+        Close()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles OptionTwoButton.Click
+        cmdOKPays()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles OptionThreeButton.Click
+        cmdOKRue()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles OptionOneButton.Click
+        cmdOKVille()
+    End Sub
+
+    Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
+        Close()
+    End Sub
+End Class
