@@ -10,20 +10,20 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     Private Sub ValidateFirstCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim currentState As CheckState = __nf2462cbdeb32fed51e50da59().CheckState
         If AppHost.FormHost.jtz().bwd = True And __nf2462cbdeb32fed51e50da59().Checked = False Then
-            MsgBox(StringTable.gxp(-1176795234), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
         ElseIf AppHost.FormHost.jtz().bwd = True And __nf2462cbdeb32fed51e50da59().Checked = True Then
-            MsgBox(StringTable.gxp(-1176795313), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176795313), MsgBoxStyle.Information)
         ElseIf AppHost.FormHost.jtz().bwd = False And __nf2462cbdeb32fed51e50da59().Checked = True Then
-            MsgBox(StringTable.gxp(-1176795339), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176795339), MsgBoxStyle.Information)
         ElseIf AppHost.FormHost.jtz().bwd = False And __nf2462cbdeb32fed51e50da59().Checked = False Then
-            MsgBox(StringTable.gxp(-1176796988), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
         End If
     End Sub
     Private Sub ApplyStoredSettings(ByVal sender As Object, ByVal e As System.EventArgs)
         If AppHost.FormHost.jtz().bwg = True Then
-            MessageBox.Show(StringTable.gxp(-1176797036))
+            MessageBox.Show(StringTable.GetString(-1176797036))
         ElseIf AppHost.FormHost.jtz().bwg = False Then
-            MsgBox(StringTable.gxp(-1176797058), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176797058), MsgBoxStyle.Information)
             AppHost.FormHost.jtz().bxt()
         End If
     End Sub
@@ -33,13 +33,13 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     Private Sub ValidateSecondCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim currentState As CheckState = __n79ddb6ad8e022cbbbecc15f6().CheckState
         If AppHost.FormHost.jtz().bwc = True And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
-            MsgBox(StringTable.gxp(-1176797146), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
         ElseIf AppHost.FormHost.jtz().bwc = True And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
-            MsgBox(StringTable.gxp(-1176797174), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176797174), MsgBoxStyle.Information)
         ElseIf AppHost.FormHost.jtz().bwc = False And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
-            MsgBox(StringTable.gxp(-1176796685), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176796685), MsgBoxStyle.Information)
         ElseIf AppHost.FormHost.jtz().bwc = False And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
-            MsgBox(StringTable.gxp(-1176796739), MsgBoxStyle.Information)
+            MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
         End If
     End Sub
 

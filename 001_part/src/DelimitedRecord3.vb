@@ -36,8 +36,8 @@ Friend NotInheritable Class DelimitedRecord3
             Dim part As String
 
             Try
-                _connection = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.jot.Info.DirectoryPath & StringTable.gxp(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
-                _recordset = _connection.Open(StringTable.gxp(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+                _connection = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.jot.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+                _recordset = _connection.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 ' The assigned value is replaced by the form's aum text, so whatever the caller
                 ' passes is not what gets parsed.
                 Value = AppHost.FormHost.jsf().aum
@@ -66,7 +66,7 @@ Friend NotInheritable Class DelimitedRecord3
                             ' re-read from _text, and field1 keeps it empty. Segments 2 to 12
                             ' repeat this pattern.
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -85,7 +85,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field2 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -100,7 +100,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field3 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -115,7 +115,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field4 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -130,7 +130,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field5 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -145,7 +145,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field6 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -160,7 +160,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field7 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -175,7 +175,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field8 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -190,7 +190,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field9 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -205,7 +205,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field10 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -220,7 +220,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field11 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -235,7 +235,7 @@ Friend NotInheritable Class DelimitedRecord3
                             part = Mid(_text, startPos + 1, foundPos - 1 - startPos)
                             field12 = part
                             If part = String.Empty Then
-                                part = StringTable.gxp(-1176785754)
+                                part = StringTable.GetString(-1176785754)
                             End If
                             If part <> String.Empty Then
                                 _fieldCount = _fieldCount + 1
@@ -263,22 +263,22 @@ Friend NotInheritable Class DelimitedRecord3
                 _recordset.Activate()
                 ' Writes segments 1 to 12 in order into the columns named by the string table. A
                 ' segment that was never reached is written as Nothing.
-                _recordset.Parent(StringTable.gxp(-1176785752)).Value = field1
-                _recordset.Parent(StringTable.gxp(-1176785731)).Value = field2
-                _recordset.Parent(StringTable.gxp(-1176785790)).Value = field3
-                _recordset.Parent(StringTable.gxp(-1176785773)).Value = field4
-                _recordset.Parent(StringTable.gxp(-1176785819)).Value = field5
-                _recordset.Parent(StringTable.gxp(-1176785802)).Value = field6
-                _recordset.Parent(StringTable.gxp(-1176785850)).Value = field7
-                _recordset.Parent(StringTable.gxp(-1176785845)).Value = field8
-                _recordset.Parent(StringTable.gxp(-1176785826)).Value = field9
-                _recordset.Parent(StringTable.gxp(-1176789309)).Value = field10
-                _recordset.Parent(StringTable.gxp(-1176785869)).Value = field11
-                _recordset.Parent(StringTable.gxp(-1176785864)).Value = field12
+                _recordset.Parent(StringTable.GetString(-1176785752)).Value = field1
+                _recordset.Parent(StringTable.GetString(-1176785731)).Value = field2
+                _recordset.Parent(StringTable.GetString(-1176785790)).Value = field3
+                _recordset.Parent(StringTable.GetString(-1176785773)).Value = field4
+                _recordset.Parent(StringTable.GetString(-1176785819)).Value = field5
+                _recordset.Parent(StringTable.GetString(-1176785802)).Value = field6
+                _recordset.Parent(StringTable.GetString(-1176785850)).Value = field7
+                _recordset.Parent(StringTable.GetString(-1176785845)).Value = field8
+                _recordset.Parent(StringTable.GetString(-1176785826)).Value = field9
+                _recordset.Parent(StringTable.GetString(-1176789309)).Value = field10
+                _recordset.Parent(StringTable.GetString(-1176785869)).Value = field11
+                _recordset.Parent(StringTable.GetString(-1176785864)).Value = field12
                 _recordset.ActivateWithOptions(1, False)
 Done:
             Catch ex As System.Runtime.InteropServices.COMException
-                AppHost.FormHost.jsf().Disemp().Text = StringTable.gxp(-1176785908)
+                AppHost.FormHost.jsf().Disemp().Text = StringTable.GetString(-1176785908)
             Finally
                 AppHost.FormHost.jsf().Disemp().Text = String.Empty
                 ' The Nothing checks cover a failure in CreateObject or Open. The recordset is

@@ -46,10 +46,10 @@ Friend NotInheritable Class DelimitedTextRecord
 
             Try
                 'create an instance of CsvRead object
-                objStrmFile = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.Application.Info.DirectoryPath & StringTable.gxp(-1176785693), Missing.Value, Missing.Value, Missing.Value)
+                objStrmFile = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
 
                 'create an instance of CsvRead  object
-                objCsvRead = objStrmFile.Open(StringTable.gxp(-1176785727), Missing.Value, Missing.Value, Missing.Value)
+                objCsvRead = objStrmFile.Open(StringTable.GetString(-1176785727), Missing.Value, Missing.Value, Missing.Value)
                 ' Text is taken from the current form's selected line, which replaces whatever
                 ' value was assigned.
                 Value = AppHost.FormHost.frmCurr().SelectedLineText
@@ -82,7 +82,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             ' The StringTable value replaces an empty field only for the test
                             ' below; the stored entry and field001 keep the empty text.
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -106,7 +106,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field002 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -127,7 +127,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field003 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -148,7 +148,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field004 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -169,7 +169,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field005 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -190,7 +190,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field006 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -211,7 +211,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field007 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -232,7 +232,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field008 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -251,7 +251,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field009 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -271,7 +271,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field010 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -290,7 +290,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field011 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -313,7 +313,7 @@ Friend NotInheritable Class DelimitedTextRecord
                             strName = Mid(mvarText, lngStart + 1, lngFind - 1 - lngStart)
                             field012 = strName
                             If strName = vbNullString Then
-                                strName = StringTable.gxp(-1176785754)
+                                strName = StringTable.GetString(-1176785754)
                             End If
 
                             If strName <> vbNullString Then
@@ -345,25 +345,25 @@ Friend NotInheritable Class DelimitedTextRecord
                 ' Nothing.
                 objCsvRead.Activate()
 
-                objCsvRead.Parent(StringTable.gxp(-1176785752)).Value = field001
-                objCsvRead.Parent(StringTable.gxp(-1176785731)).Value = field002
-                objCsvRead.Parent(StringTable.gxp(-1176785790)).Value = field003
-                objCsvRead.Parent(StringTable.gxp(-1176785773)).Value = field005
-                objCsvRead.Parent(StringTable.gxp(-1176785819)).Value = field006
-                objCsvRead.Parent(StringTable.gxp(-1176785802)).Value = field007
-                objCsvRead.Parent(StringTable.gxp(-1176785850)).Value = field004
-                objCsvRead.Parent(StringTable.gxp(-1176785845)).Value = field008
-                objCsvRead.Parent(StringTable.gxp(-1176785826)).Value = field009
-                objCsvRead.Parent(StringTable.gxp(-1176785887)).Value = field010
-                objCsvRead.Parent(StringTable.gxp(-1176785869)).Value = field011
-                objCsvRead.Parent(StringTable.gxp(-1176785864)).Value = field012
+                objCsvRead.Parent(StringTable.GetString(-1176785752)).Value = field001
+                objCsvRead.Parent(StringTable.GetString(-1176785731)).Value = field002
+                objCsvRead.Parent(StringTable.GetString(-1176785790)).Value = field003
+                objCsvRead.Parent(StringTable.GetString(-1176785773)).Value = field005
+                objCsvRead.Parent(StringTable.GetString(-1176785819)).Value = field006
+                objCsvRead.Parent(StringTable.GetString(-1176785802)).Value = field007
+                objCsvRead.Parent(StringTable.GetString(-1176785850)).Value = field004
+                objCsvRead.Parent(StringTable.GetString(-1176785845)).Value = field008
+                objCsvRead.Parent(StringTable.GetString(-1176785826)).Value = field009
+                objCsvRead.Parent(StringTable.GetString(-1176785887)).Value = field010
+                objCsvRead.Parent(StringTable.GetString(-1176785869)).Value = field011
+                objCsvRead.Parent(StringTable.GetString(-1176785864)).Value = field012
                 objCsvRead.ActivateWithOptions(1, False)
 
 ' Jumping here leaves the Try normally, so the Finally cleanup still runs.
 Exit_Add_New:
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here; other exceptions pass out after Finally.
-                AppHost.FormHost.frmCurr().txtStatus().Text = StringTable.gxp(-1176785908)
+                AppHost.FormHost.frmCurr().txtStatus().Text = StringTable.GetString(-1176785908)
 
             Finally
                 AppHost.FormHost.frmCurr().txtStatus().Text = String.Empty

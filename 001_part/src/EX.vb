@@ -10,16 +10,15 @@ Partial Friend NotInheritable Class OptionsForm6
     Private _currentPath As String
 #End Region
 #Region "User Defined functions"
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal p0 As Integer, ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As Integer) As Integer
     ''' <summary>
     ''' The result is also kept in _cachedValue.
     ''' </summary>
     Public Function AppendSuffix(ByRef os As Object) As Object
-        _pendingValue = CreateObject(StringTable.gxp(-1176796472), String.Empty)
-        If CallByName(_pendingValue, StringTable.gxp(-1176790941), CallType.Get, os) Then
-            _cachedValue = os & StringTable.gxp(-1176789457)
+        _pendingValue = CreateObject(StringTable.GetString(-1176796472), String.Empty)
+        If CallByName(_pendingValue, StringTable.GetString(-1176790941), CallType.Get, os) Then
+            _cachedValue = os & StringTable.GetString(-1176789457)
         Else
-            _cachedValue = os & StringTable.gxp(-1176789456)
+            _cachedValue = os & StringTable.GetString(-1176789456)
         End If
         AppendSuffix = _cachedValue
     End Function
@@ -36,9 +35,9 @@ Partial Friend NotInheritable Class OptionsForm6
         GetButton4().Visible = False
         __nc5c154bc03fb1c113f3c1978().Checked = False
         If AppHost.FormHost.jtz().bwb = True Then
-            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.gxp(-1176795170)
+            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.GetString(-1176795170)
         Else
-            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.gxp(-1176795205)
+            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.GetString(-1176795205)
         End If
         Me.Close()
     End Sub
@@ -51,16 +50,16 @@ Partial Friend NotInheritable Class OptionsForm6
         Dim j As CheckState
         j = __nb88eb7ea652a00f64adcbb93().CheckState
         If AppHost.FormHost.jtz().bwd = True And __nb88eb7ea652a00f64adcbb93().Checked = False Then
-            MsgBox(StringTable.gxp(-1176795234), vbInformation)
+            MsgBox(StringTable.GetString(-1176795234), vbInformation)
         Else
             If AppHost.FormHost.jtz().bwd = True And __nb88eb7ea652a00f64adcbb93().Checked = True Then
-                MsgBox(StringTable.gxp(-1176795313), vbInformation)
+                MsgBox(StringTable.GetString(-1176795313), vbInformation)
             Else
                 If AppHost.FormHost.jtz().bwd = False And __nb88eb7ea652a00f64adcbb93().Checked = True Then
-                    MsgBox(StringTable.gxp(-1176795339), vbInformation)
+                    MsgBox(StringTable.GetString(-1176795339), vbInformation)
                 Else
                     If AppHost.FormHost.jtz().bwd = False And __nb88eb7ea652a00f64adcbb93().Checked = False Then
-                        MsgBox(StringTable.gxp(-1176796988), vbInformation)
+                        MsgBox(StringTable.GetString(-1176796988), vbInformation)
                     End If
                 End If
             End If
@@ -68,10 +67,10 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
     Private Sub ProcessPendingItems(ByVal f As Object, ByVal e As EventArgs)
         If AppHost.FormHost.jtz().bwg = True Then
-            MessageBox.Show(StringTable.gxp(-1176797036))
+            MessageBox.Show(StringTable.GetString(-1176797036))
         Else
             If AppHost.FormHost.jtz().bwg = False Then
-                MsgBox(StringTable.gxp(-1176797058), vbInformation)
+                MsgBox(StringTable.GetString(-1176797058), vbInformation)
                 AppHost.FormHost.jtz().bxt()
             End If
         End If
@@ -81,16 +80,16 @@ Partial Friend NotInheritable Class OptionsForm6
         Dim j As CheckState
         j = __nc5c154bc03fb1c113f3c1978().CheckState
         If AppHost.FormHost.jtz().bwc = True And __nc5c154bc03fb1c113f3c1978().Checked = False Then
-            MsgBox(StringTable.gxp(-1176797146), vbInformation)
+            MsgBox(StringTable.GetString(-1176797146), vbInformation)
         Else
             If AppHost.FormHost.jtz().bwc = True And __nc5c154bc03fb1c113f3c1978().Checked = True Then
-                MsgBox(StringTable.gxp(-1176797174), vbInformation)
+                MsgBox(StringTable.GetString(-1176797174), vbInformation)
             Else
                 If AppHost.FormHost.jtz().bwc = False And __nc5c154bc03fb1c113f3c1978().Checked = True Then
-                    MsgBox(StringTable.gxp(-1176796685), vbInformation)
+                    MsgBox(StringTable.GetString(-1176796685), vbInformation)
                 Else
                     If AppHost.FormHost.jtz().bwc = False And __nc5c154bc03fb1c113f3c1978().Checked = False Then
-                        MsgBox(StringTable.gxp(-1176796739), vbInformation)
+                        MsgBox(StringTable.GetString(-1176796739), vbInformation)
                     End If
                 End If
             End If
@@ -105,8 +104,8 @@ Partial Friend NotInheritable Class OptionsForm6
     Private Sub BrowseFile(ByVal f As Object, ByVal e As EventArgs)
         Try
 
-            openFileDialog.InitialDirectory = AppHost.jot.Info.DirectoryPath & StringTable.gxp(-1176796428)
-            openFileDialog.FileName = StringTable.gxp(-1176796476)
+            openFileDialog.InitialDirectory = AppHost.jot.Info.DirectoryPath & StringTable.GetString(-1176796428)
+            openFileDialog.FileName = StringTable.GetString(-1176796476)
             With openFileDialog
 
 
@@ -119,7 +118,7 @@ Partial Friend NotInheritable Class OptionsForm6
                 Dim i As String
                 Dim j As Int16
 
-                i = AppHost.jot.Info.DirectoryPath & StringTable.gxp(-1176796428)
+                i = AppHost.jot.Info.DirectoryPath & StringTable.GetString(-1176796428)
                 j = Len(i)
 
 
@@ -216,7 +215,7 @@ Friend NotInheritable Class ListViewExporter
             .GridLines = True
             .FullRowSelect = True
 
-            .Font = VB6.FontChangeName(.Font, StringTable.gxp(-1176769320))
+            .Font = VB6.FontChangeName(.Font, StringTable.GetString(-1176769320))
 
             For fieldIndex = 1 To oc.Fields.Count
                 .Columns.Add(oc.Fields(fieldIndex - 1).Name)
@@ -239,9 +238,9 @@ Friend NotInheritable Class ListViewExporter
                     For fieldIndex = 1 To oc.Fields.Count - 1
                         If IsDBNull(oc.Fields(fieldIndex).Value) Then
                             If item.SubItems.Count > fieldIndex Then
-                                item.SubItems(fieldIndex).Text = StringTable.gxp(-1176773158)
+                                item.SubItems(fieldIndex).Text = StringTable.GetString(-1176773158)
                             Else
-                                item.SubItems.Insert(fieldIndex, New ListViewItem.ListViewSubItem(Nothing, StringTable.gxp(-1176773158)))
+                                item.SubItems.Insert(fieldIndex, New ListViewItem.ListViewSubItem(Nothing, StringTable.GetString(-1176773158)))
                             End If
                         Else
                             If item.SubItems.Count > fieldIndex Then
@@ -353,7 +352,7 @@ Friend NotInheritable Class ListViewExporter
     ''' </summary>
     Private Function BuildFiller(ByRef os As Int16) As String
         For _colIndex = 1 To os
-            BuildFiller = BuildFiller & StringTable.gxp(-1176773231)
+            BuildFiller = BuildFiller & StringTable.GetString(-1176773231)
         Next _colIndex
     End Function
     ''' <summary>
@@ -367,7 +366,7 @@ Friend NotInheritable Class ListViewExporter
         Next _rowIndex
     End Function
     Private Function IsProgressBar(ByVal os As Object) As Boolean
-        If TypeName(os) = StringTable.gxp(-1176773276) Then
+        If TypeName(os) = StringTable.GetString(-1176773276) Then
             IsProgressBar = True
         End If
     End Function

@@ -34,8 +34,8 @@ Public Property Text() As String
         Dim str10 As String
         Dim str11 As String
         Try
-            gobjDic = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.goCurrentPrj.Info.DirectoryPath & StringTable.ResourceString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
-            gobjDic2 = gobjDic.Open(StringTable.ResourceString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+            gobjDic = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.goCurrentPrj.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+            gobjDic2 = gobjDic.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
             Value = AppHost.FormHost.GetMainForm().ProjectType 'whole record
             gstrParseText = Value
             glngParseNumber = 0
@@ -79,7 +79,7 @@ Public Property Text() As String
                         ' is non-empty. Even then, gvarParse stores the raw empty slice, not the
                         ' substitute.
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -98,7 +98,7 @@ Public Property Text() As String
 
                         str01 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -114,7 +114,7 @@ Public Property Text() As String
 
                         str02 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -130,7 +130,7 @@ Public Property Text() As String
 
                         str03 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -146,7 +146,7 @@ Public Property Text() As String
 
                         str04 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -162,7 +162,7 @@ Public Property Text() As String
 
                         str05 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -178,7 +178,7 @@ Public Property Text() As String
 
                         str06 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -194,7 +194,7 @@ Public Property Text() As String
 
                         str07 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -210,7 +210,7 @@ Public Property Text() As String
 
                         str08 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -226,7 +226,7 @@ Public Property Text() As String
 
                         str09 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -242,7 +242,7 @@ Public Property Text() As String
 
                         str10 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -258,7 +258,7 @@ Public Property Text() As String
 
                         str11 = strTemp
                         If strTemp = String.Empty Then
-                            strTemp = StringTable.ResourceString(-1176785754)
+                            strTemp = StringTable.GetString(-1176785754)
                         End If
                         If strTemp <> String.Empty Then
                             glngParseNumber = glngParseNumber + 1
@@ -281,24 +281,24 @@ Public Property Text() As String
             ' Columns are filled in field order, so field n goes to the nth named column.
             With gobjDic2
                 .Activate()
-                .Parent(StringTable.ResourceString(-1176785752)).Value = str00    '1
-                .Parent(StringTable.ResourceString(-1176785731)).Value = str01    '2
-                .Parent(StringTable.ResourceString(-1176785790)).Value = str02    '3
-                .Parent(StringTable.ResourceString(-1176785773)).Value = str03    '4
-                .Parent(StringTable.ResourceString(-1176785819)).Value = str04    '5
-                .Parent(StringTable.ResourceString(-1176785802)).Value = str05    '6
-                .Parent(StringTable.ResourceString(-1176785850)).Value = str06    '7
-                .Parent(StringTable.ResourceString(-1176785845)).Value = str07    '8
-                .Parent(StringTable.ResourceString(-1176785826)).Value = str08    '9
-                .Parent(StringTable.ResourceString(-1176789309)).Value = str09    '10
-                .Parent(StringTable.ResourceString(-1176785869)).Value = str10    '11
-                .Parent(StringTable.ResourceString(-1176785864)).Value = str11    '12
+                .Parent(StringTable.GetString(-1176785752)).Value = str00    '1
+                .Parent(StringTable.GetString(-1176785731)).Value = str01    '2
+                .Parent(StringTable.GetString(-1176785790)).Value = str02    '3
+                .Parent(StringTable.GetString(-1176785773)).Value = str03    '4
+                .Parent(StringTable.GetString(-1176785819)).Value = str04    '5
+                .Parent(StringTable.GetString(-1176785802)).Value = str05    '6
+                .Parent(StringTable.GetString(-1176785850)).Value = str06    '7
+                .Parent(StringTable.GetString(-1176785845)).Value = str07    '8
+                .Parent(StringTable.GetString(-1176785826)).Value = str08    '9
+                .Parent(StringTable.GetString(-1176789309)).Value = str09    '10
+                .Parent(StringTable.GetString(-1176785869)).Value = str10    '11
+                .Parent(StringTable.GetString(-1176785864)).Value = str11    '12
 
                 .ActivateWithOptions(1, False)
             End With
 ENDPARSE:
         Catch ex As Runtime.InteropServices.COMException
-            AppHost.FormHost.GetMainForm().GetLog().Text = StringTable.ResourceString(-1176785908)
+            AppHost.FormHost.GetMainForm().GetLog().Text = StringTable.GetString(-1176785908)
         Finally
             ' Finally runs on every path, including the GoTo ENDPARSE exit, so the store objects
             ' are minimized and released even when the record is not saved.

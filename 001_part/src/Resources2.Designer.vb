@@ -19,7 +19,7 @@ Friend Module Resources2
     '''</summary>
     Friend Function GetResourceManager() As Global.System.Resources.ResourceManager
         If Object.ReferenceEquals(resourceMan, Nothing) Then
-            Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(StringTable.gxp(-1176818856), GetType(Resources2).Assembly)
+            Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(StringTable.GetString(-1176818856), GetType(Resources2).Assembly)
             resourceMan = temp
         End If
         Return resourceMan
@@ -44,7 +44,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap01() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176818899), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176818899), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -52,7 +52,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap02() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176818896), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176818896), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -60,7 +60,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap03() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176818940), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176818940), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -68,7 +68,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap04() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176818936), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176818936), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -76,7 +76,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap05() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820506), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820506), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -84,7 +84,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap06() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820502), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820502), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -92,7 +92,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap07() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820482), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820482), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -100,7 +100,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap08() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820543), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820543), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -108,7 +108,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap09() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820523), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820523), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -116,7 +116,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap10() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820519), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820519), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -124,7 +124,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap11() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820563), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820563), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -132,7 +132,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap12() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820559), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820559), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -140,7 +140,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap13() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820592), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820592), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -148,7 +148,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap14() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820611), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820611), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -156,7 +156,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap15() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820671), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820671), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -164,7 +164,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap16() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820651), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820651), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -172,7 +172,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap17() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820647), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820647), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -180,7 +180,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap18() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820691), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820691), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -188,7 +188,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap19() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820687), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820687), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -196,7 +196,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap20() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820731), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820731), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -204,7 +204,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap21() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820727), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820727), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -212,7 +212,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap22() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820707), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820707), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -220,7 +220,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap23() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820255), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820255), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -228,7 +228,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap24() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820225), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820225), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -236,7 +236,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap25() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820279), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820279), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -244,7 +244,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap26() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820258), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820258), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -252,7 +252,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap27() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820320), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820320), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -260,7 +260,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap28() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820300), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820300), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -268,7 +268,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap29() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820345), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820345), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -276,7 +276,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap30() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820324), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820324), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -284,7 +284,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap31() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820368), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820368), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -292,7 +292,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap32() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820396), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820396), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -300,7 +300,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap33() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820437), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820437), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -308,7 +308,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap34() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820474), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820474), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -316,7 +316,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap35() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820464), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820464), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -324,7 +324,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap36() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819988), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819988), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -332,7 +332,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap37() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820025), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820025), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -340,7 +340,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap38() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820002), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820002), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -348,7 +348,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap39() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820053), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820053), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -356,7 +356,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap40() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820091), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820091), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -364,7 +364,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap41() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820066), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820066), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -372,7 +372,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap42() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820105), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820105), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -380,7 +380,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap43() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820145), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820145), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -388,7 +388,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap44() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820189), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820189), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -396,7 +396,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap45() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820218), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820218), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -404,7 +404,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap46() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820199), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820199), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -412,7 +412,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap47() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819734), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819734), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -420,7 +420,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap48() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819720), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819720), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -428,7 +428,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap49() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819765), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819765), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -436,7 +436,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap50() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819804), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819804), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -444,7 +444,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap51() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819788), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819788), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -452,7 +452,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap52() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819839), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819839), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -460,7 +460,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap53() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819823), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819823), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -468,7 +468,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap54() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819858), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819858), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -476,7 +476,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap55() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819842), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819842), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -484,7 +484,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap56() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819902), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819902), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -492,7 +492,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap57() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819885), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819885), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -500,7 +500,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap58() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819933), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819933), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -508,7 +508,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap59() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819920), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819920), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -516,7 +516,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap60() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819967), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819967), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -524,7 +524,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap61() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176819937), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176819937), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -532,7 +532,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap62() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821526), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821526), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -540,7 +540,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap63() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821567), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821567), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -548,7 +548,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap64() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821549), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821549), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -556,7 +556,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap65() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821596), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821596), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -564,7 +564,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap66() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821580), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821580), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -572,7 +572,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap67() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821575), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821575), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -580,7 +580,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap68() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821621), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821621), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -588,7 +588,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap69() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821601), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821601), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -596,7 +596,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap70() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821664), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821664), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -604,7 +604,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap71() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821646), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821646), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -612,7 +612,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap72() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821675), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821675), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -620,7 +620,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap73() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821718), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821718), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -628,7 +628,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap74() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821755), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821755), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -636,7 +636,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap75() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821744), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821744), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -644,7 +644,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap76() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821270), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821270), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -652,7 +652,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap77() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821252), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821252), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -660,7 +660,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap78() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821302), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821302), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -668,7 +668,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap79() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821284), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821284), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -676,7 +676,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap80() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821333), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821333), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -684,7 +684,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap81() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821314), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821314), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -692,7 +692,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap82() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821362), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821362), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -700,7 +700,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap83() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821346), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821346), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -708,7 +708,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap84() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821395), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821395), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -716,7 +716,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap85() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821392), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821392), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -724,7 +724,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap86() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821426), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821426), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -732,7 +732,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap87() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821413), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821413), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -740,7 +740,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap88() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821451), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821451), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -748,7 +748,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap89() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821444), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821444), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -756,7 +756,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap90() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821495), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821495), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -764,7 +764,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap91() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821475), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821475), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -772,7 +772,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap92() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176821010), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176821010), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
@@ -780,7 +780,7 @@ Friend Module Resources2
     '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
     '''</summary>
     Friend Function GetBitmap93() As System.Drawing.Bitmap
-        Dim obj As Object = GetResourceManager().GetObject(StringTable.gxp(-1176820998), resourceCulture)
+        Dim obj As Object = GetResourceManager().GetObject(StringTable.GetString(-1176820998), resourceCulture)
         Return CType(obj,System.Drawing.Bitmap)
     End Function
 
