@@ -9,22 +9,22 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     ''' </summary>
     Private Sub ValidateFirstCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim currentState As CheckState = __nf2462cbdeb32fed51e50da59().CheckState
-        If AppHost.FormHost.jtz().bwd = True And __nf2462cbdeb32fed51e50da59().Checked = False Then
+        If My.Forms.MainForm.IsOntRunning = True And __nf2462cbdeb32fed51e50da59().Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.jtz().bwd = True And __nf2462cbdeb32fed51e50da59().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = True And __nf2462cbdeb32fed51e50da59().Checked = True Then
             MsgBox(StringTable.GetString(-1176795313), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.jtz().bwd = False And __nf2462cbdeb32fed51e50da59().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And __nf2462cbdeb32fed51e50da59().Checked = True Then
             MsgBox(StringTable.GetString(-1176795339), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.jtz().bwd = False And __nf2462cbdeb32fed51e50da59().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And __nf2462cbdeb32fed51e50da59().Checked = False Then
             MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
         End If
     End Sub
     Private Sub ApplyStoredSettings(ByVal sender As Object, ByVal e As System.EventArgs)
-        If AppHost.FormHost.jtz().bwg = True Then
+        If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
-        ElseIf AppHost.FormHost.jtz().bwg = False Then
+        ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
             MsgBox(StringTable.GetString(-1176797058), MsgBoxStyle.Information)
-            AppHost.FormHost.jtz().bxt()
+            My.Forms.MainForm.StartAlarms()
         End If
     End Sub
     ''' <summary>
@@ -32,13 +32,13 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     ''' </summary>
     Private Sub ValidateSecondCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim currentState As CheckState = __n79ddb6ad8e022cbbbecc15f6().CheckState
-        If AppHost.FormHost.jtz().bwc = True And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
+        If My.Forms.MainForm.IsOltRunning = True And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.jtz().bwc = True And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = True And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
             MsgBox(StringTable.GetString(-1176797174), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.jtz().bwc = False And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
             MsgBox(StringTable.GetString(-1176796685), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.jtz().bwc = False And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
             MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
         End If
     End Sub

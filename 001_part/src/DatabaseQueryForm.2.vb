@@ -55,10 +55,10 @@ Partial Friend NotInheritable Class DatabaseQueryForm
         GetButton3().Visible = False
         GetCheckBox2().Checked = False
         ' The main window's button text follows transaksiTerbuka as read at logout time.
-        If AppHost.FormHost.GetMainForm().transaksiTerbuka = True Then
-            AppHost.FormHost.GetMainForm().GetTransactionButton().Text = StringTable.GetString(-1176795170)
+        If My.Forms.MainForm.transaksiTerbuka = True Then
+            My.Forms.MainForm.GetTransactionButton().Text = StringTable.GetString(-1176795170)
         Else
-            AppHost.FormHost.GetMainForm().GetTransactionButton().Text = StringTable.GetString(-1176795205)
+            My.Forms.MainForm.GetTransactionButton().Text = StringTable.GetString(-1176795205)
         End If
         Me.Close()
     End Sub
@@ -74,13 +74,13 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     Private Sub ValidateFirstCheckState(sender As Object, e As EventArgs)
         Dim selected As CheckState = GetCheckBox1().CheckState
         ' Each pairing of layanan with the box's Checked state has its own message.
-        If AppHost.FormHost.GetMainForm().layanan = True And GetCheckBox1().Checked = False Then
+        If My.Forms.MainForm.IsOntRunning = True And GetCheckBox1().Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.GetMainForm().layanan = True And GetCheckBox1().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = True And GetCheckBox1().Checked = True Then
             MsgBox(StringTable.GetString(-1176795313), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.GetMainForm().layanan = False And GetCheckBox1().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And GetCheckBox1().Checked = True Then
             MsgBox(StringTable.GetString(-1176795339), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.GetMainForm().layanan = False And GetCheckBox1().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And GetCheckBox1().Checked = False Then
             MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
         End If
     End Sub
@@ -88,23 +88,23 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     Private Sub CheckPendingUpdates(sender As Object, e As EventArgs)
         ' MsgBox is modal, so tambahalur runs only after the message is dismissed, and only when
         ' alur is False.
-        If AppHost.FormHost.GetMainForm().alur = True Then
+        If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
-        ElseIf AppHost.FormHost.GetMainForm().alur = False Then
+        ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
             MsgBox(StringTable.GetString(-1176797058), MsgBoxStyle.Information)
-            AppHost.FormHost.GetMainForm().tambahalur()
+            My.Forms.MainForm.StartAlarms()
         End If
     End Sub
 
     Private Sub ValidateSecondCheckState(sender As Object, e As EventArgs)
         Dim selected As CheckState = GetCheckBox2().CheckState
-        If AppHost.FormHost.GetMainForm().fokus = True And GetCheckBox2().Checked = False Then
+        If My.Forms.MainForm.IsOltRunning = True And GetCheckBox2().Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.GetMainForm().fokus = True And GetCheckBox2().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = True And GetCheckBox2().Checked = True Then
             MsgBox(StringTable.GetString(-1176797174), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.GetMainForm().fokus = False And GetCheckBox2().ThreeState = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And GetCheckBox2().ThreeState = True Then
             MsgBox(StringTable.GetString(-1176796685), MsgBoxStyle.Information)
-        ElseIf AppHost.FormHost.GetMainForm().fokus = False And GetCheckBox2().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And GetCheckBox2().Checked = False Then
             MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
         End If
     End Sub

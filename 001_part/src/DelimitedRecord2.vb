@@ -39,7 +39,7 @@ Friend NotInheritable Class DelimitedRecord2
                 ' The database path comes from the application folder, so DevLog.mdb must sit
                 ' beside the executable.
                 queryProvider = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(
-                    AppHost.Application.Info.DirectoryPath + "\DevLog.mdb", System.Reflection.Missing.Value,
+                    My.Application.Info.DirectoryPath + "\DevLog.mdb", System.Reflection.Missing.Value,
                     System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
                 displayControl = queryProvider.Open("StringToFields",
@@ -47,7 +47,7 @@ Friend NotInheritable Class DelimitedRecord2
 
                 ' The text always comes from the main form's input box, and the assigned value is
                 ' replaced here.
-                Value = AppHost.FormHost.MainForm().InputText
+                Value = My.Forms.MainForm.InputText
                 sourceText = Value
                 ' Shrinking to index 0 drops the fields of any earlier line, so a shorter line
                 ' leaves no stale entries behind.
@@ -334,11 +334,11 @@ Fin:
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here. Any other exception goes to the caller after
                 ' the Finally block runs.
-                AppHost.FormHost.MainForm().StatusLabel().Text = ("COM+")
+                My.Forms.MainForm.StatusLabel.Text = ("COM+")
             Finally
                 ' This line runs on every path, including after the Catch block, so the status
                 ' label ends up empty.
-                AppHost.FormHost.MainForm().StatusLabel().Text = ""
+                My.Forms.MainForm.StatusLabel.Text = ""
                 ' Minimize and Release come before ReleaseComObject, because those calls still
                 ' need the live references.
                 If displayControl IsNot Nothing Then

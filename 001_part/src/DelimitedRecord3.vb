@@ -36,11 +36,11 @@ Friend NotInheritable Class DelimitedRecord3
             Dim part As String
 
             Try
-                _connection = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.jot.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+                _connection = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 _recordset = _connection.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 ' The assigned value is replaced by the form's aum text, so whatever the caller
                 ' passes is not what gets parsed.
-                Value = AppHost.FormHost.jsf().aum
+                Value = My.Forms.MainForm.InputText
                 _text = Value
                 ' Index 0 always holds the whole text and parsed segments start at index 1, so
                 ' _fields has _fieldCount + 1 entries.
@@ -278,9 +278,9 @@ Friend NotInheritable Class DelimitedRecord3
                 _recordset.ActivateWithOptions(1, False)
 Done:
             Catch ex As System.Runtime.InteropServices.COMException
-                AppHost.FormHost.jsf().Disemp().Text = StringTable.GetString(-1176785908)
+                My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
             Finally
-                AppHost.FormHost.jsf().Disemp().Text = String.Empty
+                My.Forms.MainForm.StatusLabel.Text = String.Empty
                 ' The Nothing checks cover a failure in CreateObject or Open. The recordset is
                 ' handled before the connection that opened it, and both are released from their
                 ' COM wrappers last.

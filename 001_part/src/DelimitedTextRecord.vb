@@ -46,13 +46,13 @@ Friend NotInheritable Class DelimitedTextRecord
 
             Try
                 'create an instance of CsvRead object
-                objStrmFile = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
+                objStrmFile = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
 
                 'create an instance of CsvRead  object
                 objCsvRead = objStrmFile.Open(StringTable.GetString(-1176785727), Missing.Value, Missing.Value, Missing.Value)
                 ' Text is taken from the current form's selected line, which replaces whatever
                 ' value was assigned.
-                Value = AppHost.FormHost.frmCurr().SelectedLineText
+                Value = My.Forms.MainForm.InputText
                 mvarText = Value
 
                 ' ReDim Preserve down to one element drops every field of the previous line.
@@ -363,10 +363,10 @@ Friend NotInheritable Class DelimitedTextRecord
 Exit_Add_New:
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here; other exceptions pass out after Finally.
-                AppHost.FormHost.frmCurr().txtStatus().Text = StringTable.GetString(-1176785908)
+                My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
 
             Finally
-                AppHost.FormHost.frmCurr().txtStatus().Text = String.Empty
+                My.Forms.MainForm.StatusLabel.Text = String.Empty
 
                 ' Finally runs on every exit, including a failure before either object was
                 ' created, so each object is checked for Nothing first.

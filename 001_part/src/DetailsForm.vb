@@ -9,33 +9,33 @@ Partial Class DetailsForm
     Private Sub OpenMainForm()
         ' Values are copied before Show so the main form already holds them when its Load runs on
         ' first display. Both hidden values travel along with the visible contact fields.
-        AppHost.FormHost.frmMain.TextBox59.Text = Me.FirstNameBox.Text
-        AppHost.FormHost.frmMain.TextBox60.Text = Me.LastNameBox.Text
-        AppHost.FormHost.frmMain.TextBox61.Text = Me.HiddenRefBox.Text
-        AppHost.FormHost.frmMain.TextBox9.Text = Me.HiddenAmountBox.Text
-        AppHost.FormHost.frmMain.TextBox11.Text = Me.PostcodeBox.Text
-        AppHost.FormHost.frmMain.TextBox14.Text = Me.PhoneBox.Text
-        AppHost.FormHost.frmMain.TextBox16.Text = Me.EmailBox.Text
-        AppHost.FormHost.frmMain.TextBox18.Text = Me.CompanyBox.Text
-        AppHost.FormHost.frmMain.TextBox20.Text = Me.AddressBox.Text
+        My.Forms.MainForm.TextBox59.Text = Me.FirstNameBox.Text
+        My.Forms.MainForm.TextBox60.Text = Me.LastNameBox.Text
+        My.Forms.MainForm.TextBox61.Text = Me.HiddenRefBox.Text
+        My.Forms.MainForm.TextBox9.Text = Me.HiddenAmountBox.Text
+        My.Forms.MainForm.TextBox11.Text = Me.PostcodeBox.Text
+        My.Forms.MainForm.TextBox14.Text = Me.PhoneBox.Text
+        My.Forms.MainForm.TextBox16.Text = Me.EmailBox.Text
+        My.Forms.MainForm.TextBox18.Text = Me.CompanyBox.Text
+        My.Forms.MainForm.TextBox20.Text = Me.AddressBox.Text
 
 
-        AppHost.FormHost.frmMain.Show()
+        My.Forms.MainForm.Show()
         Me.Close()
     End Sub
 
     Private Sub OpenConnectionForm()
         ' Only the two hidden values and the postcode go to the connection form; no name or
         ' contact field is passed.
-        AppHost.FormHost.frmKoneksi.RefBox.Text = Me.HiddenRefBox.Text
-        AppHost.FormHost.frmKoneksi.AmountBox.Text = Me.HiddenAmountBox.Text
-        AppHost.FormHost.frmKoneksi.PostcodeBox.Text = Me.PostcodeBox.Text
-        AppHost.FormHost.frmKoneksi.Show()
+        My.Forms.ConnectionForm.RefBox.Text = Me.HiddenRefBox.Text
+        My.Forms.ConnectionForm.AmountBox.Text = Me.HiddenAmountBox.Text
+        My.Forms.ConnectionForm.PostcodeBox.Text = Me.PostcodeBox.Text
+        My.Forms.ConnectionForm.Show()
         Me.Close()
     End Sub
 
     Private Sub OpenListForm()
-        AppHost.FormHost.frmListKol.Show()
+        My.Forms.DesktopToolForm.Show()
         Me.Close()
     End Sub
 

@@ -34,10 +34,10 @@ Partial Friend NotInheritable Class OptionsForm6
         gru()
         GetButton4().Visible = False
         __nc5c154bc03fb1c113f3c1978().Checked = False
-        If AppHost.FormHost.jtz().bwb = True Then
-            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.GetString(-1176795170)
+        If My.Forms.MainForm.transaksiTerbuka = True Then
+            My.Forms.MainForm.GetTransactionButton().Text = StringTable.GetString(-1176795170)
         Else
-            AppHost.FormHost.jtz().__n1eb4ad50a2050085aa027db0().Text = StringTable.GetString(-1176795205)
+            My.Forms.MainForm.GetTransactionButton().Text = StringTable.GetString(-1176795205)
         End If
         Me.Close()
     End Sub
@@ -49,16 +49,16 @@ Partial Friend NotInheritable Class OptionsForm6
     Private Sub ValidateFirstCheckBox(ByVal f As Object, ByVal e As EventArgs)
         Dim j As CheckState
         j = __nb88eb7ea652a00f64adcbb93().CheckState
-        If AppHost.FormHost.jtz().bwd = True And __nb88eb7ea652a00f64adcbb93().Checked = False Then
+        If My.Forms.MainForm.IsOntRunning = True And __nb88eb7ea652a00f64adcbb93().Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), vbInformation)
         Else
-            If AppHost.FormHost.jtz().bwd = True And __nb88eb7ea652a00f64adcbb93().Checked = True Then
+            If My.Forms.MainForm.IsOntRunning = True And __nb88eb7ea652a00f64adcbb93().Checked = True Then
                 MsgBox(StringTable.GetString(-1176795313), vbInformation)
             Else
-                If AppHost.FormHost.jtz().bwd = False And __nb88eb7ea652a00f64adcbb93().Checked = True Then
+                If My.Forms.MainForm.IsOntRunning = False And __nb88eb7ea652a00f64adcbb93().Checked = True Then
                     MsgBox(StringTable.GetString(-1176795339), vbInformation)
                 Else
-                    If AppHost.FormHost.jtz().bwd = False And __nb88eb7ea652a00f64adcbb93().Checked = False Then
+                    If My.Forms.MainForm.IsOntRunning = False And __nb88eb7ea652a00f64adcbb93().Checked = False Then
                         MsgBox(StringTable.GetString(-1176796988), vbInformation)
                     End If
                 End If
@@ -66,12 +66,12 @@ Partial Friend NotInheritable Class OptionsForm6
         End If
     End Sub
     Private Sub ProcessPendingItems(ByVal f As Object, ByVal e As EventArgs)
-        If AppHost.FormHost.jtz().bwg = True Then
+        If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         Else
-            If AppHost.FormHost.jtz().bwg = False Then
+            If My.Forms.MainForm.IsAlarmRunning = False Then
                 MsgBox(StringTable.GetString(-1176797058), vbInformation)
-                AppHost.FormHost.jtz().bxt()
+                My.Forms.MainForm.StartAlarms()
             End If
         End If
     End Sub
@@ -79,16 +79,16 @@ Partial Friend NotInheritable Class OptionsForm6
     Private Sub ValidateSecondCheckBox(ByVal f As Object, ByVal e As EventArgs)
         Dim j As CheckState
         j = __nc5c154bc03fb1c113f3c1978().CheckState
-        If AppHost.FormHost.jtz().bwc = True And __nc5c154bc03fb1c113f3c1978().Checked = False Then
+        If My.Forms.MainForm.IsOltRunning = True And __nc5c154bc03fb1c113f3c1978().Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), vbInformation)
         Else
-            If AppHost.FormHost.jtz().bwc = True And __nc5c154bc03fb1c113f3c1978().Checked = True Then
+            If My.Forms.MainForm.IsOltRunning = True And __nc5c154bc03fb1c113f3c1978().Checked = True Then
                 MsgBox(StringTable.GetString(-1176797174), vbInformation)
             Else
-                If AppHost.FormHost.jtz().bwc = False And __nc5c154bc03fb1c113f3c1978().Checked = True Then
+                If My.Forms.MainForm.IsOltRunning = False And __nc5c154bc03fb1c113f3c1978().Checked = True Then
                     MsgBox(StringTable.GetString(-1176796685), vbInformation)
                 Else
-                    If AppHost.FormHost.jtz().bwc = False And __nc5c154bc03fb1c113f3c1978().Checked = False Then
+                    If My.Forms.MainForm.IsOltRunning = False And __nc5c154bc03fb1c113f3c1978().Checked = False Then
                         MsgBox(StringTable.GetString(-1176796739), vbInformation)
                     End If
                 End If
@@ -104,7 +104,7 @@ Partial Friend NotInheritable Class OptionsForm6
     Private Sub BrowseFile(ByVal f As Object, ByVal e As EventArgs)
         Try
 
-            openFileDialog.InitialDirectory = AppHost.jot.Info.DirectoryPath & StringTable.GetString(-1176796428)
+            openFileDialog.InitialDirectory = My.Application.Info.DirectoryPath & StringTable.GetString(-1176796428)
             openFileDialog.FileName = StringTable.GetString(-1176796476)
             With openFileDialog
 
@@ -118,7 +118,7 @@ Partial Friend NotInheritable Class OptionsForm6
                 Dim i As String
                 Dim j As Int16
 
-                i = AppHost.jot.Info.DirectoryPath & StringTable.GetString(-1176796428)
+                i = My.Application.Info.DirectoryPath & StringTable.GetString(-1176796428)
                 j = Len(i)
 
 
@@ -181,10 +181,10 @@ Friend NotInheritable Class ListViewExporter
             For fieldIndex = 0 To UBound(_columnWidths, 2)
                 _columnWidths(1, fieldIndex) = Len(oc.Fields(fieldIndex).Name)
                 ' The two field lists are filled only while auw is 0.
-                If AppHost.FormHost.jsf().auw = 0 Then
+                If My.Forms.MainForm.auw = 0 Then
 
-                    AppHost.FormHost.jsf().__n45187827697e1da7e0eb3cfd().Items.Add(oc.Fields(fieldIndex).Name)
-                    AppHost.FormHost.jsf().__n04920f2a46343398d6c2e808().Items.Add(oc.Fields(fieldIndex).Name)
+                    My.Forms.MainForm.ComboSelector1.Items.Add(oc.Fields(fieldIndex).Name)
+                    My.Forms.MainForm.ComboSelector2.Items.Add(oc.Fields(fieldIndex).Name)
 
                 End If
 
@@ -198,9 +198,9 @@ Friend NotInheritable Class ListViewExporter
 
                     RecordCount = RecordCount + 1
 
-                    AppHost.FormHost.jsf().__n9ae55103d21d6de218a47622().Value = RecordCount
+                    My.Forms.MainForm.RecordProgressBar.Value = RecordCount
 
-                    AppHost.FormHost.jsf().__n9ae55103d21d6de218a47622().Refresh()
+                    My.Forms.MainForm.RecordProgressBar.Refresh()
                 Loop
                 ' Rewinds after counting so the fill loop starts at the first record.
                 oc.MoveFirst()
@@ -266,7 +266,7 @@ Friend NotInheritable Class ListViewExporter
             ' oc is passed ByVal, so only the local reference is cleared.
             oc = Nothing
             If _hasProgress = True Then _progressTarget.Value = 0.001
-            AppHost.FormHost.jsf().__n477e8d93e6dc445e74492da7().Enabled = True
+            My.Forms.MainForm.ActionButton1.Enabled = True
         End If
     End Function
 

@@ -34,9 +34,9 @@ Public Property Text() As String
         Dim str10 As String
         Dim str11 As String
         Try
-            gobjDic = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.goCurrentPrj.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+            gobjDic = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
             gobjDic2 = gobjDic.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
-            Value = AppHost.FormHost.GetMainForm().ProjectType 'whole record
+            Value = My.Forms.MainForm.InputText 'whole record
             gstrParseText = Value
             glngParseNumber = 0
 
@@ -298,11 +298,11 @@ Public Property Text() As String
             End With
 ENDPARSE:
         Catch ex As Runtime.InteropServices.COMException
-            AppHost.FormHost.GetMainForm().GetLog().Text = StringTable.GetString(-1176785908)
+            My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
         Finally
             ' Finally runs on every path, including the GoTo ENDPARSE exit, so the store objects
             ' are minimized and released even when the record is not saved.
-            AppHost.FormHost.GetMainForm().GetLog().Text = String.Empty
+            My.Forms.MainForm.StatusLabel.Text = String.Empty
             If gobjDic2 IsNot Nothing Then
                 gobjDic2.Minimize()
             End If

@@ -10,37 +10,37 @@ Partial Friend NotInheritable Class MainForm4
     ''' </summary>
     Private Sub OnOptionOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim ChkState As CheckState = chkNotifierEA.CheckState
-        If (My.Forms.SettingsForm.etatNotificationEA = True And chkNotifierEA.Checked = False) Then
+        If (My.Forms.MainForm.IsOntRunning = True And chkNotifierEA.Checked = False) Then
             MsgBox(My.Resources.NotifierEa & " E-mails", MsgBoxStyle.Information)
-        ElseIf (My.Forms.SettingsForm.etatNotificationEA = True And chkNotifierEA.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOntRunning = True And chkNotifierEA.Checked = True) Then
             MsgBox("Nous allons vous notifier par e-mailsxqds", MsgBoxStyle.Information)
-        ElseIf (My.Forms.SettingsForm.etatNotificationEA = False And chkNotifierEA.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOntRunning = False And chkNotifierEA.Checked = True) Then
             MsgBox("Vous devez configurer le serveur SMTP", MsgBoxStyle.Information)
-        ElseIf (My.Forms.SettingsForm.etatNotificationEA = False And chkNotifierEA.Checked = False) Then
+        ElseIf (My.Forms.MainForm.IsOntRunning = False And chkNotifierEA.Checked = False) Then
             MsgBox("Vous ne pouvez plus recevoir de notifcations par e-mails", MsgBoxStyle.Information)
         End If
 
     End Sub
 
     Private Sub OnStatusButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If (My.Forms.SettingsForm.telDispo = True) Then
+        If (My.Forms.MainForm.IsAlarmRunning = True) Then
             MessageBox.Show(My.Resources.NotifierEa & " par téléphone!")
-        ElseIf (My.Forms.SettingsForm.telDispo = False) Then
+        ElseIf (My.Forms.MainForm.IsAlarmRunning = False) Then
             MsgBox("Vous devez inserer une carte téléphonique", MsgBoxStyle.Information)
-            My.Forms.SettingsForm.envoyerSms()
+            My.Forms.MainForm.StartAlarms()
         End If
 
     End Sub
 
     Private Sub OnOptionTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim ChkState As CheckState = chkEnablePop.CheckState
-        If (My.Forms.SettingsForm.etatNotificationPopUp = True And chkEnablePop.Checked = False) Then
+        If (My.Forms.MainForm.IsOltRunning = True And chkEnablePop.Checked = False) Then
             MsgBox(My.Resources.PopupNotif, MsgBoxStyle.Information)
-        ElseIf (My.Forms.SettingsForm.etatNotificationPopUp = True And chkEnablePop.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOltRunning = True And chkEnablePop.Checked = True) Then
             MsgBox("Vous allez recevoir des notifications PopUp", MsgBoxStyle.Information)
-        ElseIf (My.Forms.SettingsForm.etatNotificationPopUp = False And chkEnablePop.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOltRunning = False And chkEnablePop.Checked = True) Then
             MsgBox("Vous ne pouvez pas recevoir de notification PopUp", MsgBoxStyle.Information)
-        ElseIf (My.Forms.SettingsForm.etatNotificationPopUp = False And chkEnablePop.Checked = False) Then
+        ElseIf (My.Forms.MainForm.IsOltRunning = False And chkEnablePop.Checked = False) Then
             MsgBox("Vous ne pouvez plus recevoir de notifcations PopUp", MsgBoxStyle.Information)
         End If
     End Sub

@@ -75,10 +75,10 @@ Partial Friend NotInheritable Class OptionsForm4
         GetGsmCheckBox().Checked = False
         ' The main screen's direction label follows bDtRcv: True gives "Receive >", False gives
         ' "<Send".
-        If My.Forms.MainForm.bDtRcv = True Then
-            My.Forms.MainForm.GetDirectionCheckBox().Text = "Receive >"
+        If My.Forms.MainForm.transaksiTerbuka = True Then
+            My.Forms.MainForm.GetTransactionButton().Text = "Receive >"
         Else
-            My.Forms.MainForm.GetDirectionCheckBox().Text = "<Send"
+            My.Forms.MainForm.GetTransactionButton().Text = "<Send"
         End If
         Me.Close()
     End Sub
@@ -89,37 +89,37 @@ Partial Friend NotInheritable Class OptionsForm4
         Dim ver39 As CheckState = CType(GetPanelDataCheckBox().CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bTextData True, both
         ' checked and unchecked give the same message.
-        If My.Forms.MainForm.bTextData = True And GetPanelDataCheckBox().Checked = False Then
+        If My.Forms.MainForm.IsOntRunning = True And GetPanelDataCheckBox().Checked = False Then
             MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.bTextData = True And GetPanelDataCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = True And GetPanelDataCheckBox().Checked = True Then
             MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.bTextData = False And GetPanelDataCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And GetPanelDataCheckBox().Checked = True Then
             MsgBox("Centang jika hitam = Panel.dat", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.bTextData = False And GetPanelDataCheckBox().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And GetPanelDataCheckBox().Checked = False Then
             MsgBox("Silahkan pilih jenis character data", MsgBoxStyle.Information)
         End If
     End Sub
     Private Sub Check5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        If My.Forms.MainForm.bReceiveSelected = True Then
+        If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show("Item ini selalu selalu terpilih.")
-        ElseIf My.Forms.MainForm.bReceiveSelected = False Then
+        ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
             MsgBox("Harus terpilih. Jika ingin monitoring dengan arahtanda Send< pilih Menu Setting->Arah Data", MsgBoxStyle.Information)
             ' The receive option is forced on after the message, so it ends up selected either
             ' way.
-            My.Forms.MainForm.SelectReceive()
+            My.Forms.MainForm.StartAlarms()
         End If
     End Sub
     Private Sub Check8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim ver37 As CheckState = CType(GetGsmCheckBox().CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bLanConnection True,
         ' both checked and unchecked give the same message.
-        If My.Forms.MainForm.bLanConnection = True And GetGsmCheckBox().Checked = False Then
+        If My.Forms.MainForm.IsOltRunning = True And GetGsmCheckBox().Checked = False Then
             MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.bLanConnection = True And GetGsmCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = True And GetGsmCheckBox().Checked = True Then
             MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.bLanConnection = False And GetGsmCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And GetGsmCheckBox().Checked = True Then
             MsgBox("Tandai jika Koneksi GSM", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.bLanConnection = False And GetGsmCheckBox().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And GetGsmCheckBox().Checked = False Then
             MsgBox("Pilih Jenis koneksi", MsgBoxStyle.Information)
         End If
     End Sub

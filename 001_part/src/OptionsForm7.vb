@@ -8,25 +8,25 @@ Partial Friend NotInheritable Class OptionsForm7
     Private Sub GetOnt(sender As Object, e As EventArgs)
         Dim checkState = OntCheckBox.CheckState
 
-        Dim jkp1 As Boolean = AppHost.FormHost.MainForm().IsOntRunning And (Not OntCheckBox.Checked)
+        Dim jkp1 As Boolean = My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
         If jkp1 Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp2 As Boolean = AppHost.FormHost.MainForm().IsOntRunning And OntCheckBox.Checked
+        Dim jkp2 As Boolean = My.Forms.MainForm.IsOntRunning And OntCheckBox.Checked
         If jkp2 Then
             MsgBox(StringTable.GetString(-1176795313), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp3 As Boolean = Not AppHost.FormHost.MainForm().IsOntRunning And OntCheckBox.Checked
+        Dim jkp3 As Boolean = Not My.Forms.MainForm.IsOntRunning And OntCheckBox.Checked
         If jkp3 Then
             MsgBox(StringTable.GetString(-1176795339), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp4 As Boolean = Not AppHost.FormHost.MainForm().IsOntRunning And (Not OntCheckBox.Checked)
+        Dim jkp4 As Boolean = Not My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
         If jkp4 Then
             MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
             Return
@@ -38,18 +38,18 @@ Partial Friend NotInheritable Class OptionsForm7
     ''' the stopped branch changes anything.
     ''' </summary>
     Private Sub GetWarlaler(sender As Object, e As EventArgs)
-        Dim jkp1 As Boolean = AppHost.FormHost.MainForm().IsAlarmRunning
+        Dim jkp1 As Boolean = My.Forms.MainForm.IsAlarmRunning
         If jkp1 Then
             MessageBox.Show(StringTable.GetString(-1176797036))
             Return
         End If
 
-        Dim jkp2 As Boolean = Not AppHost.FormHost.MainForm().IsAlarmRunning
+        Dim jkp2 As Boolean = Not My.Forms.MainForm.IsAlarmRunning
         If jkp2 Then
             MsgBox(StringTable.GetString(-1176797058), MsgBoxStyle.Information)
             ' MsgBox is modal, so alarm collection starts only after the operator dismisses the
             ' notice.
-            AppHost.FormHost.MainForm().StartAlarms()
+            My.Forms.MainForm.StartAlarms()
             Return
         End If
     End Sub
@@ -60,25 +60,25 @@ Partial Friend NotInheritable Class OptionsForm7
     Private Sub OLT(sender As Object, e As EventArgs)
         Dim checkState = OltCheckBox.CheckState
 
-        Dim jkp1 As Boolean = AppHost.FormHost.MainForm().IsOltRunning And (Not OltCheckBox.Checked)
+        Dim jkp1 As Boolean = My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
         If jkp1 Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp2 As Boolean = AppHost.FormHost.MainForm().IsOltRunning And OltCheckBox.Checked
+        Dim jkp2 As Boolean = My.Forms.MainForm.IsOltRunning And OltCheckBox.Checked
         If jkp2 Then
             MsgBox(StringTable.GetString(-1176797174), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp3 As Boolean = Not AppHost.FormHost.MainForm().IsOltRunning And OltCheckBox.ThreeState
+        Dim jkp3 As Boolean = Not My.Forms.MainForm.IsOltRunning And OltCheckBox.ThreeState
         If jkp3 Then
             MsgBox(StringTable.GetString(-1176796685), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp4 As Boolean = Not AppHost.FormHost.MainForm().IsOltRunning And (Not OltCheckBox.Checked)
+        Dim jkp4 As Boolean = Not My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
         If jkp4 Then
             MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
             Return

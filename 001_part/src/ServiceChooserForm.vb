@@ -23,10 +23,10 @@ Friend NotInheritable Class ServiceChooserForm
     ''' already filled; the dialog then closes.
     ''' </summary>
     Private Sub cmdOKPays()
-        AppHost.FormHost.FirstServiceForm.txtPays.Text = MainValueBox.Text
-        AppHost.FormHost.FirstServiceForm.txtVille.Text = FirstValueBox.Text
-        AppHost.FormHost.FirstServiceForm.txtRue.Text = SecondValueBox.Text
-        AppHost.FormHost.FirstServiceForm.Show()
+        My.Forms.ServiceForm.txtPays.Text = MainValueBox.Text
+        My.Forms.ServiceForm.txtVille.Text = FirstValueBox.Text
+        My.Forms.ServiceForm.txtRue.Text = SecondValueBox.Text
+        My.Forms.ServiceForm.Show()
 
         Close()
     End Sub
@@ -37,10 +37,10 @@ Friend NotInheritable Class ServiceChooserForm
     Private Sub cmdOKRue()
 
 
-        AppHost.FormHost.ThirdServiceForm.txtPays.Text = MainValueBox.Text
-        AppHost.FormHost.ThirdServiceForm.txtVille.Text = FirstValueBox.Text
-        AppHost.FormHost.ThirdServiceForm.txtRue.Text = SecondValueBox.Text
-        AppHost.FormHost.ThirdServiceForm.Show()
+        My.Forms.ServiceForm.txtPays.Text = MainValueBox.Text
+        My.Forms.ServiceForm.txtVille.Text = FirstValueBox.Text
+        My.Forms.ServiceForm.txtRue.Text = SecondValueBox.Text
+        My.Forms.ServiceForm.Show()
 
         Close()
     End Sub
@@ -49,10 +49,10 @@ Friend NotInheritable Class ServiceChooserForm
     ''' </summary>
     Private Sub cmdOKVille()
 
-        AppHost.FormHost.SecondServiceForm.txtPays.Text = MainValueBox.Text
-        AppHost.FormHost.SecondServiceForm.txtVille.Text = FirstValueBox.Text
-        AppHost.FormHost.SecondServiceForm.txtRue.Text = SecondValueBox.Text
-        AppHost.FormHost.SecondServiceForm.Show()
+        My.Forms.ServiceForm.txtPays.Text = MainValueBox.Text
+        My.Forms.ServiceForm.txtVille.Text = FirstValueBox.Text
+        My.Forms.ServiceForm.txtRue.Text = SecondValueBox.Text
+        My.Forms.ServiceForm.Show()
 
         Close()
     End Sub

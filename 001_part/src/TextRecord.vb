@@ -55,10 +55,10 @@ Friend NotInheritable Class TextRecord
 
                 ' The database file is looked up next to the executable, so the path follows
                 ' wherever the application is installed.
-                queryProvider = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(AppHost.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
+                queryProvider = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
                 display = queryProvider.Open(StringTable.GetString(-1176785727), Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
                 ' The stored text always comes from the main form's mPackData.
-                Value = AppHost.FormHost.MainForm().mPackData
+                Value = My.Forms.MainForm.InputText
                 textValue = Value
                 fieldCount = 0
                 ' Element 0 is set before splitting so that GetField(0) returns the full text even
@@ -307,10 +307,10 @@ Friend NotInheritable Class TextRecord
             Catch Excep As COMException
                 ' Only COM failures are handled here. Any other exception propagates after Finally
                 ' has run.
-                AppHost.FormHost.MainForm().lblMessenger.Text = "The oid table doesn't exist. Please simulate the configuration."
+                My.Forms.MainForm.StatusLabel.Text = "The oid table doesn't exist. Please simulate the configuration."
             Finally
                 ' Finally runs on every exit, including the Exit Property calls inside the split.
-                AppHost.FormHost.MainForm().lblMessenger.Text = ""
+                My.Forms.MainForm.StatusLabel.Text = ""
                 ' Minimize and Release must be called before ReleaseComObject, because the runtime
                 ' wrapper cannot be used once it has been released.
                 If Not display Is Nothing Then display.Minimize()
