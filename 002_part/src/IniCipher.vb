@@ -31,8 +31,8 @@ Public NotInheritable Class IniCipher
     ''' With Ansi, strings go to kernel32 in the system code page, so characters outside it may not
     ''' survive a write and a later read.
     ''' </summary>
-    Public Declare Ansi Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Public Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+    Public Declare Ansi Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+    Public Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpKeyName As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     ''' <summary>
     ''' Init the class, creating a new 3DES Object and creating a new key based on the passphrase information
@@ -305,6 +305,7 @@ Public NotInheritable Class IniCipher
 
         'Create log path based on day
         Me.ExecDate = VB.Format(Now, "yyyyMMdd")
+        Directory.CreateDirectory(Application.StartupPath & "\" & Me.ExecDate)
 
         ' ExecDate is set above because GetIniFilePath builds the dated path from it.
         Dim kbsPath, execPath As String
