@@ -35,4 +35,13 @@ Public Class Step6bScreenTests
         Assert.Same(s._panel1, s._button1.Parent)
         s.Close()
     End Sub
+
+    <Fact>
+    Public Sub OptionsForm2_OpensInsideMainForm()
+        Dim f = OpenWithAllControls(Of OptionsForm2)()
+        Assert.Same(My.Forms.MainForm, f.MdiParent)
+        Assert.True(f.MdiParent.IsMdiContainer AndAlso f.MdiParent.Visible)
+        Assert.Same(f.OptionGroup07, f.ActionButton04.Parent)
+        My.Forms.MainForm.Close()
+    End Sub
 End Class

@@ -543,7 +543,7 @@ Partial Friend NotInheritable Class OptionsForm3
         '
         Me.SecondLabel6.Location = New System.Drawing.Point(17, 210)
         Me.SecondLabel6.Name = "SecondLabel6"
-        Me.SecondLabel6.Size = New System.Drawing.Size(41, 23)
+        Me.SecondLabel6.Size = New System.Drawing.Size(72, 23)
         Me.SecondLabel6.TabIndex = 15
         Me.SecondLabel6.Text = "SecondLabel6"
         '
@@ -1142,7 +1142,7 @@ Partial Friend NotInheritable Class OptionsForm3
         '
         'TenthTextBox1
         '
-        Me.TenthTextBox1.Location = New System.Drawing.Point(80, 50)
+        Me.TenthTextBox1.Location = New System.Drawing.Point(130, 50)
         Me.TenthTextBox1.Name = "TenthTextBox1"
         Me.TenthTextBox1.Size = New System.Drawing.Size(233, 16)
         Me.TenthTextBox1.TabIndex = 78
@@ -1151,13 +1151,13 @@ Partial Friend NotInheritable Class OptionsForm3
         '
         Me.TenthLabel1.Location = New System.Drawing.Point(16, 53)
         Me.TenthLabel1.Name = "TenthLabel1"
-        Me.TenthLabel1.Size = New System.Drawing.Size(57, 21)
+        Me.TenthLabel1.Size = New System.Drawing.Size(110, 21)
         Me.TenthLabel1.TabIndex = 80
         Me.TenthLabel1.Text = "TenthLabel1"
         '
         'TenthTextBox2
         '
-        Me.TenthTextBox2.Location = New System.Drawing.Point(80, 83)
+        Me.TenthTextBox2.Location = New System.Drawing.Point(130, 83)
         Me.TenthTextBox2.Name = "TenthTextBox2"
         Me.TenthTextBox2.Size = New System.Drawing.Size(233, 16)
         Me.TenthTextBox2.TabIndex = 78
@@ -1166,13 +1166,13 @@ Partial Friend NotInheritable Class OptionsForm3
         '
         Me.TenthLabel2.Location = New System.Drawing.Point(16, 86)
         Me.TenthLabel2.Name = "TenthLabel2"
-        Me.TenthLabel2.Size = New System.Drawing.Size(57, 21)
+        Me.TenthLabel2.Size = New System.Drawing.Size(110, 21)
         Me.TenthLabel2.TabIndex = 80
         Me.TenthLabel2.Text = "TenthLabel2"
         '
         'TenthTextBox3
         '
-        Me.TenthTextBox3.Location = New System.Drawing.Point(80, 116)
+        Me.TenthTextBox3.Location = New System.Drawing.Point(130, 116)
         Me.TenthTextBox3.Name = "TenthTextBox3"
         Me.TenthTextBox3.Size = New System.Drawing.Size(233, 16)
         Me.TenthTextBox3.TabIndex = 78
@@ -1181,7 +1181,7 @@ Partial Friend NotInheritable Class OptionsForm3
         '
         Me.TenthLabel3.Location = New System.Drawing.Point(16, 119)
         Me.TenthLabel3.Name = "TenthLabel3"
-        Me.TenthLabel3.Size = New System.Drawing.Size(57, 21)
+        Me.TenthLabel3.Size = New System.Drawing.Size(110, 21)
         Me.TenthLabel3.TabIndex = 80
         Me.TenthLabel3.Text = "TenthLabel3"
         '
