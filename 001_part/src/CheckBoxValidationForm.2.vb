@@ -7,19 +7,19 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     ''' appears. VB's And evaluates both operands, so jtz() and the checkbox accessor run again in
     ''' every condition tested.
     ''' </summary>
-    Private Sub ValidateFirstCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim currentState As CheckState = __nf2462cbdeb32fed51e50da59().CheckState
-        If My.Forms.MainForm.IsOntRunning = True And __nf2462cbdeb32fed51e50da59().Checked = False Then
+    Private Sub ValidateFirstCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox28.Click
+        Dim currentState As CheckState = _checkBox28.CheckState
+        If My.Forms.MainForm.IsOntRunning = True And _checkBox28.Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOntRunning = True And __nf2462cbdeb32fed51e50da59().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = True And _checkBox28.Checked = True Then
             MsgBox(StringTable.GetString(-1176795313), MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOntRunning = False And __nf2462cbdeb32fed51e50da59().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And _checkBox28.Checked = True Then
             MsgBox(StringTable.GetString(-1176795339), MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOntRunning = False And __nf2462cbdeb32fed51e50da59().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And _checkBox28.Checked = False Then
             MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub ApplyStoredSettings(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyStoredSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox29.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
@@ -30,15 +30,15 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     ''' <summary>
     ''' This mirrors ValidateFirstCheckBoxes, using bwc and the second checkbox.
     ''' </summary>
-    Private Sub ValidateSecondCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim currentState As CheckState = __n79ddb6ad8e022cbbbecc15f6().CheckState
-        If My.Forms.MainForm.IsOltRunning = True And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
+    Private Sub ValidateSecondCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox30.Click
+        Dim currentState As CheckState = _checkBox30.CheckState
+        If My.Forms.MainForm.IsOltRunning = True And _checkBox30.Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOltRunning = True And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = True And _checkBox30.Checked = True Then
             MsgBox(StringTable.GetString(-1176797174), MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOltRunning = False And __n79ddb6ad8e022cbbbecc15f6().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And _checkBox30.Checked = True Then
             MsgBox(StringTable.GetString(-1176796685), MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOltRunning = False And __n79ddb6ad8e022cbbbecc15f6().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And _checkBox30.Checked = False Then
             MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
         End If
     End Sub

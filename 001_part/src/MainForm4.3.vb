@@ -8,21 +8,21 @@ Partial Friend NotInheritable Class MainForm4
     ''' <summary>
     ''' The four branches cover every pairing of the SMTP setting and the box's state.
     ''' </summary>
-    Private Sub OnOptionOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim ChkState As CheckState = chkNotifierEA.CheckState
-        If (My.Forms.MainForm.IsOntRunning = True And chkNotifierEA.Checked = False) Then
+    Private Sub OnOptionOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailCheck.Click
+        Dim ChkState As CheckState = _mailCheck.CheckState
+        If (My.Forms.MainForm.IsOntRunning = True And _mailCheck.Checked = False) Then
             MsgBox(My.Resources.NotifierEa & " E-mails", MsgBoxStyle.Information)
-        ElseIf (My.Forms.MainForm.IsOntRunning = True And chkNotifierEA.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOntRunning = True And _mailCheck.Checked = True) Then
             MsgBox("Nous allons vous notifier par e-mailsxqds", MsgBoxStyle.Information)
-        ElseIf (My.Forms.MainForm.IsOntRunning = False And chkNotifierEA.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOntRunning = False And _mailCheck.Checked = True) Then
             MsgBox("Vous devez configurer le serveur SMTP", MsgBoxStyle.Information)
-        ElseIf (My.Forms.MainForm.IsOntRunning = False And chkNotifierEA.Checked = False) Then
+        ElseIf (My.Forms.MainForm.IsOntRunning = False And _mailCheck.Checked = False) Then
             MsgBox("Vous ne pouvez plus recevoir de notifcations par e-mails", MsgBoxStyle.Information)
         End If
 
     End Sub
 
-    Private Sub OnStatusButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnStatusButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _smsCheck.Click
         If (My.Forms.MainForm.IsAlarmRunning = True) Then
             MessageBox.Show(My.Resources.NotifierEa & " par téléphone!")
         ElseIf (My.Forms.MainForm.IsAlarmRunning = False) Then
@@ -32,15 +32,15 @@ Partial Friend NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnOptionTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim ChkState As CheckState = chkEnablePop.CheckState
-        If (My.Forms.MainForm.IsOltRunning = True And chkEnablePop.Checked = False) Then
+    Private Sub OnOptionTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _popupCheck.Click
+        Dim ChkState As CheckState = _popupCheck.CheckState
+        If (My.Forms.MainForm.IsOltRunning = True And _popupCheck.Checked = False) Then
             MsgBox(My.Resources.PopupNotif, MsgBoxStyle.Information)
-        ElseIf (My.Forms.MainForm.IsOltRunning = True And chkEnablePop.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOltRunning = True And _popupCheck.Checked = True) Then
             MsgBox("Vous allez recevoir des notifications PopUp", MsgBoxStyle.Information)
-        ElseIf (My.Forms.MainForm.IsOltRunning = False And chkEnablePop.Checked = True) Then
+        ElseIf (My.Forms.MainForm.IsOltRunning = False And _popupCheck.Checked = True) Then
             MsgBox("Vous ne pouvez pas recevoir de notification PopUp", MsgBoxStyle.Information)
-        ElseIf (My.Forms.MainForm.IsOltRunning = False And chkEnablePop.Checked = False) Then
+        ElseIf (My.Forms.MainForm.IsOltRunning = False And _popupCheck.Checked = False) Then
             MsgBox("Vous ne pouvez plus recevoir de notifcations PopUp", MsgBoxStyle.Information)
         End If
     End Sub
@@ -50,7 +50,7 @@ Partial Friend NotInheritable Class MainForm4
     ''' character count. Any exception, including a length too large for Short, ends the handler
     ''' with no message.
     ''' </summary>
-    Private Sub OnBrowseClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnBrowseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _browseButton.Click
         Try
             MsgBox(My.Application.Info.DirectoryPath & "\default\bad")
             dns.InitialDirectory = My.Application.Info.DirectoryPath & "\default\bad"
@@ -74,7 +74,7 @@ Partial Friend NotInheritable Class MainForm4
                 ' backslash. A file outside that folder just yields its last characters.
                 lngSlsh = lngFic - lngRep
                 strFile = Microsoft.VisualBasic.Right(_connectionString, lngSlsh)
-                GetDatabaseBox.Text = strFile.ToString
+                _databaseBox.Text = strFile.ToString
 
             End With
         Catch ex As Exception
@@ -82,7 +82,7 @@ Partial Friend NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _okButton.Click
         Me.Close()
     End Sub
 End Class

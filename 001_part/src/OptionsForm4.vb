@@ -33,46 +33,46 @@ Partial Friend NotInheritable Class OptionsForm4
         Return _concatenatedValue
     End Function
 #Region "Change Text Button Menu"
-    Private Sub Text2_TextChanged(ByVal sen As Object, ByVal be As System.EventArgs)
-        GetHostNameTextBox().Text = GetLanguageComboBox().Text
+    Private Sub Text2_TextChanged(ByVal sen As Object, ByVal be As System.EventArgs) Handles OrderComboBox.TextChanged
+        ParameterTextBox3.Text = OrderComboBox.Text
     End Sub
 
-    Private Sub Text12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetPortTextBox().Text = GetLogLevelComboBox().Text
+    Private Sub Text12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.TextChanged
+        ParameterTextBox4.Text = TableComboBox.Text
     End Sub
-    Private Sub Text14_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFontNameTextBox().Text = GetFontComboBox().Text
+    Private Sub Text14_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.TextChanged
+        ParameterTextBox1.Text = ColumnComboBox.Text
     End Sub
-    Private Sub Text16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetUserNameTextBox().Text = GetEncodingComboBox().Text
+    Private Sub Text16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DatabaseComboBox.TextChanged
+        ParameterTextBox2.Text = DatabaseComboBox.Text
     End Sub
-    Private Sub Text2_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetHostNameTextBox().Text = GetLanguageComboBox().Text
+    Private Sub Text2_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderComboBox.SelectedIndexChanged
+        ParameterTextBox3.Text = OrderComboBox.Text
     End Sub
-    Private Sub Text12_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetPortTextBox().Text = GetLogLevelComboBox().Text
+    Private Sub Text12_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.SelectedIndexChanged
+        ParameterTextBox4.Text = TableComboBox.Text
     End Sub
-    Private Sub Text14_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFontNameTextBox().Text = GetFontComboBox().Text
+    Private Sub Text14_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.SelectedIndexChanged
+        ParameterTextBox1.Text = ColumnComboBox.Text
     End Sub
     ''' <summary>
     ''' Unlike Text16_TextChanged, this copies the theme combo into the timeout box.
     ''' </summary>
-    Private Sub Text16_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetTimeoutTextBox().Text = GetThemeComboBox().Text
+    Private Sub Text16_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThemeComboBox.SelectedIndexChanged
+        ParameterTextBox5.Text = ThemeComboBox.Text
     End Sub
 #End Region
-    Private Sub ApplyProfile_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyProfile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectButton.Click
         ApplyProfile()
     End Sub
-    Private Sub PictureBox18_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         LoadProfil()
         ' ADO raises an error when closing a connection that is not open, so _connection must be
         ' open at this point.
         _connection.Close()
         Mbacadata()
-        GetResetButton().Visible = False
-        GetGsmCheckBox().Checked = False
+        CloseButton.Visible = False
+        FormatOption3.Checked = False
         ' The main screen's direction label follows bDtRcv: True gives "Receive >", False gives
         ' "<Send".
         If My.Forms.MainForm.transaksiTerbuka = True Then
@@ -82,24 +82,24 @@ Partial Friend NotInheritable Class OptionsForm4
         End If
         Me.Close()
     End Sub
-    Private Sub PictureBox14_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SchemaOption1.Click
 
     End Sub
-    Private Sub Check9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim ver39 As CheckState = CType(GetPanelDataCheckBox().CheckState, CheckState)
+    Private Sub Check9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption1.Click
+        Dim ver39 As CheckState = CType(FormatOption1.CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bTextData True, both
         ' checked and unchecked give the same message.
-        If My.Forms.MainForm.IsOntRunning = True And GetPanelDataCheckBox().Checked = False Then
+        If My.Forms.MainForm.IsOntRunning = True And FormatOption1.Checked = False Then
             MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOntRunning = True And GetPanelDataCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = True And FormatOption1.Checked = True Then
             MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOntRunning = False And GetPanelDataCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And FormatOption1.Checked = True Then
             MsgBox("Centang jika hitam = Panel.dat", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOntRunning = False And GetPanelDataCheckBox().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOntRunning = False And FormatOption1.Checked = False Then
             MsgBox("Silahkan pilih jenis character data", MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub Check5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Check5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption2.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show("Item ini selalu selalu terpilih.")
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
@@ -109,21 +109,21 @@ Partial Friend NotInheritable Class OptionsForm4
             My.Forms.MainForm.StartAlarms()
         End If
     End Sub
-    Private Sub Check8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim ver37 As CheckState = CType(GetGsmCheckBox().CheckState, CheckState)
+    Private Sub Check8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption3.Click
+        Dim ver37 As CheckState = CType(FormatOption3.CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bLanConnection True,
         ' both checked and unchecked give the same message.
-        If My.Forms.MainForm.IsOltRunning = True And GetGsmCheckBox().Checked = False Then
+        If My.Forms.MainForm.IsOltRunning = True And FormatOption3.Checked = False Then
             MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOltRunning = True And GetGsmCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = True And FormatOption3.Checked = True Then
             MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOltRunning = False And GetGsmCheckBox().Checked = True Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And FormatOption3.Checked = True Then
             MsgBox("Tandai jika Koneksi GSM", MsgBoxStyle.Information)
-        ElseIf My.Forms.MainForm.IsOltRunning = False And GetGsmCheckBox().Checked = False Then
+        ElseIf My.Forms.MainForm.IsOltRunning = False And FormatOption3.Checked = False Then
             MsgBox("Pilih Jenis koneksi", MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub PictureBox39_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunButton.Click
         Dim st18 As String
         Dim ut18 As Short
         Dim lt18 As Short
@@ -148,14 +148,25 @@ Partial Friend NotInheritable Class OptionsForm4
                 ' xt18 is never assigned, so it adds 0. For example, "C:\App\data\" (12) and
                 ' "C:\App\data\a.dat" (17) give rt18 = 5 and the result "a.dat".
                 wts = Microsoft.VisualBasic.Right(_connectionString, xt18 + rt18)
-                GetDataFileTextBox().Text = wts.ToString
+                DataFileTextBox.Text = wts.ToString
 
             End With
         Catch
         Finally
         End Try
     End Sub
-    Private Sub PictureBox17_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         Me.Close()
+    End Sub
+    ''' <summary>Opens the connection with _connectionString when it is set and the connection is closed.</summary>
+    Private Sub ApplyProfile()
+        If _connection Is Nothing Then _connection = New ADODB.Connection
+        If _connectionString <> "" And _connection.State = 0 Then _connection.Open(_connectionString)
+    End Sub
+    ''' <summary>The form has no recordset and no busy flag to clear.</summary>
+    Private Sub LoadProfil()
+    End Sub
+    ''' <summary>The form has no loaded flag and no status text to clear.</summary>
+    Private Sub Mbacadata()
     End Sub
 End Class
