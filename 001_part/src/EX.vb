@@ -24,16 +24,16 @@ Partial Friend NotInheritable Class OptionsForm6
     End Function
 #End Region
 #Region "User Defined Events"
-    Private Sub RefreshOnLoad(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub RefreshOnLoad(ByVal f As Object, ByVal e As EventArgs) Handles MyBase.Load
         jrv()
     End Sub
-    Private Sub ResetAndClose(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub ResetAndClose(ByVal f As Object, ByVal e As EventArgs) Handles CancelButton.Click
         grt()
         ' The connection is closed before the controls are reset and the form closes.
         _dbConnection.Close()
         gru()
         GetButton4().Visible = False
-        __nc5c154bc03fb1c113f3c1978().Checked = False
+        GetCheckBox46().Checked = False
         If My.Forms.MainForm.transaksiTerbuka = True Then
             My.Forms.MainForm.GetTransactionButton().Text = StringTable.GetString(-1176795170)
         Else
@@ -41,31 +41,31 @@ Partial Friend NotInheritable Class OptionsForm6
         End If
         Me.Close()
     End Sub
-    Private Sub HandleEmptyClick(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub HandleEmptyClick(ByVal f As Object, ByVal e As EventArgs) Handles ConnectButton.Click
     End Sub
     ''' <summary>
     ''' Each of the four combinations of bwd and the box state shows its own message.
     ''' </summary>
-    Private Sub ValidateFirstCheckBox(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub ValidateFirstCheckBox(ByVal f As Object, ByVal e As EventArgs) Handles LayoutCheckBoxOne.Click
         Dim j As CheckState
-        j = __nb88eb7ea652a00f64adcbb93().CheckState
-        If My.Forms.MainForm.IsOntRunning = True And __nb88eb7ea652a00f64adcbb93().Checked = False Then
+        j = GetCheckBox44().CheckState
+        If My.Forms.MainForm.IsOntRunning = True And GetCheckBox44().Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), vbInformation)
         Else
-            If My.Forms.MainForm.IsOntRunning = True And __nb88eb7ea652a00f64adcbb93().Checked = True Then
+            If My.Forms.MainForm.IsOntRunning = True And GetCheckBox44().Checked = True Then
                 MsgBox(StringTable.GetString(-1176795313), vbInformation)
             Else
-                If My.Forms.MainForm.IsOntRunning = False And __nb88eb7ea652a00f64adcbb93().Checked = True Then
+                If My.Forms.MainForm.IsOntRunning = False And GetCheckBox44().Checked = True Then
                     MsgBox(StringTable.GetString(-1176795339), vbInformation)
                 Else
-                    If My.Forms.MainForm.IsOntRunning = False And __nb88eb7ea652a00f64adcbb93().Checked = False Then
+                    If My.Forms.MainForm.IsOntRunning = False And GetCheckBox44().Checked = False Then
                         MsgBox(StringTable.GetString(-1176796988), vbInformation)
                     End If
                 End If
             End If
         End If
     End Sub
-    Private Sub ProcessPendingItems(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub ProcessPendingItems(ByVal f As Object, ByVal e As EventArgs) Handles LayoutCheckBoxTwo.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         Else
@@ -76,19 +76,19 @@ Partial Friend NotInheritable Class OptionsForm6
         End If
     End Sub
 
-    Private Sub ValidateSecondCheckBox(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub ValidateSecondCheckBox(ByVal f As Object, ByVal e As EventArgs) Handles LayoutCheckBoxThree.Click
         Dim j As CheckState
-        j = __nc5c154bc03fb1c113f3c1978().CheckState
-        If My.Forms.MainForm.IsOltRunning = True And __nc5c154bc03fb1c113f3c1978().Checked = False Then
+        j = GetCheckBox46().CheckState
+        If My.Forms.MainForm.IsOltRunning = True And GetCheckBox46().Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), vbInformation)
         Else
-            If My.Forms.MainForm.IsOltRunning = True And __nc5c154bc03fb1c113f3c1978().Checked = True Then
+            If My.Forms.MainForm.IsOltRunning = True And GetCheckBox46().Checked = True Then
                 MsgBox(StringTable.GetString(-1176797174), vbInformation)
             Else
-                If My.Forms.MainForm.IsOltRunning = False And __nc5c154bc03fb1c113f3c1978().Checked = True Then
+                If My.Forms.MainForm.IsOltRunning = False And GetCheckBox46().Checked = True Then
                     MsgBox(StringTable.GetString(-1176796685), vbInformation)
                 Else
-                    If My.Forms.MainForm.IsOltRunning = False And __nc5c154bc03fb1c113f3c1978().Checked = False Then
+                    If My.Forms.MainForm.IsOltRunning = False And GetCheckBox46().Checked = False Then
                         MsgBox(StringTable.GetString(-1176796739), vbInformation)
                     End If
                 End If
@@ -101,7 +101,7 @@ Partial Friend NotInheritable Class OptionsForm6
     ''' Errors, including a chosen path shorter than the base folder, are swallowed and leave the
     ''' text box unchanged.
     ''' </summary>
-    Private Sub BrowseFile(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub BrowseFile(ByVal f As Object, ByVal e As EventArgs) Handles ResetButton.Click
         Try
 
             openFileDialog.InitialDirectory = My.Application.Info.DirectoryPath & StringTable.GetString(-1176796428)
@@ -142,7 +142,7 @@ Partial Friend NotInheritable Class OptionsForm6
 
         End Try
     End Sub
-    Private Sub CancelClick(ByVal f As Object, ByVal e As EventArgs)
+    Private Sub CancelClick(ByVal f As Object, ByVal e As EventArgs) Handles BrowseButton.Click
         Me.Close()
 
     End Sub

@@ -89,6 +89,7 @@ Partial Friend NotInheritable Class OptionsForm6
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        openFileDialog = FileDialog
     End Sub
 
     'Form overrides dispose to clean up the component list.
