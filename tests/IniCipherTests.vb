@@ -8,17 +8,17 @@ Public Class IniCipherTests
     Private ReadOnly Section As String = GetType(IniCipher).Assembly.GetName().Name.ToLower()
     Private ReadOnly Today As String = Now.ToString("yyyyMMdd")
     Private ReadOnly Dated As String = Path.Combine(Application.StartupPath, Today)
-    Private ReadOnly HadDated As Boolean = Directory.Exists(Dated)
 
+    ' InitializeSettings writes under StartupPath (the test host's folder): each test starts
+    ' without the dated folder, and it goes with the temp folder.
     Public Sub New()
         Directory.CreateDirectory(Temp)
+        If Directory.Exists(Dated) Then Directory.Delete(Dated, True)
     End Sub
 
-    ' InitializeSettings writes under StartupPath (the test host's folder): the dated folder it
-    ' made goes with the temp folder.
     Public Sub Dispose() Implements IDisposable.Dispose
         Directory.Delete(Temp, True)
-        If Not HadDated AndAlso Directory.Exists(Dated) Then Directory.Delete(Dated, True)
+        If Directory.Exists(Dated) Then Directory.Delete(Dated, True)
     End Sub
 
     <Fact>

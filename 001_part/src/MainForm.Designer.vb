@@ -999,6 +999,7 @@ Partial Friend NotInheritable Class MainForm
         Me.RecordProgressBar.Location = New System.Drawing.Point(12, 576)
         Me.RecordProgressBar.Name = "RecordProgressBar"
         Me.RecordProgressBar.Size = New System.Drawing.Size(300, 20)
+        Me.RecordProgressBar.Maximum = Integer.MaxValue
         Me.RecordProgressBar.TabIndex = 86
         '
         'TransactionButton
