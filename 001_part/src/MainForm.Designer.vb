@@ -141,6 +141,7 @@ Partial Friend NotInheritable Class MainForm
         Me._components = New System.ComponentModel.Container()
         Me.HelpToolTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.FileDialog = New System.Windows.Forms.OpenFileDialog()
+        Me.SidePanel = New System.Windows.Forms.Panel()
         Me.ConnectionGroup = New System.Windows.Forms.GroupBox()
         Me.CredentialsGroup = New System.Windows.Forms.GroupBox()
         Me.StartupGroup = New System.Windows.Forms.GroupBox()
@@ -242,6 +243,7 @@ Partial Friend NotInheritable Class MainForm
         Me.SaveButton = New System.Windows.Forms.Button()
         Me.TestButton = New System.Windows.Forms.Button()
         Me.CloseButton = New System.Windows.Forms.Button()
+        Me.SidePanel.SuspendLayout()
         Me.ConnectionGroup.SuspendLayout()
         Me.CredentialsGroup.SuspendLayout()
         Me.StartupGroup.SuspendLayout()
@@ -258,7 +260,7 @@ Partial Friend NotInheritable Class MainForm
         '
         'ConnectionGroup
         '
-        Me.ConnectionGroup.Location = New System.Drawing.Point(12, 12)
+        Me.ConnectionGroup.Location = New System.Drawing.Point(8, 8)
         Me.ConnectionGroup.Name = "ConnectionGroup"
         Me.ConnectionGroup.Size = New System.Drawing.Size(300, 130)
         Me.ConnectionGroup.TabIndex = 0
@@ -317,7 +319,7 @@ Partial Friend NotInheritable Class MainForm
         '
         'CredentialsGroup
         '
-        Me.CredentialsGroup.Location = New System.Drawing.Point(12, 148)
+        Me.CredentialsGroup.Location = New System.Drawing.Point(8, 144)
         Me.CredentialsGroup.Name = "CredentialsGroup"
         Me.CredentialsGroup.Size = New System.Drawing.Size(300, 100)
         Me.CredentialsGroup.TabIndex = 7
@@ -350,9 +352,9 @@ Partial Friend NotInheritable Class MainForm
         '
         'StartupGroup
         '
-        Me.StartupGroup.Location = New System.Drawing.Point(318, 12)
+        Me.StartupGroup.Location = New System.Drawing.Point(8, 250)
         Me.StartupGroup.Name = "StartupGroup"
-        Me.StartupGroup.Size = New System.Drawing.Size(200, 236)
+        Me.StartupGroup.Size = New System.Drawing.Size(300, 236)
         Me.StartupGroup.TabIndex = 11
         Me.StartupGroup.Text = "Startup"
         Me.StartupGroup.Controls.Add(Me.StartupOption1)
@@ -367,7 +369,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.StartupOption1.Location = New System.Drawing.Point(8, 20)
         Me.StartupOption1.Name = "StartupOption1"
-        Me.StartupOption1.Size = New System.Drawing.Size(184, 24)
+        Me.StartupOption1.Size = New System.Drawing.Size(284, 24)
         Me.StartupOption1.TabIndex = 12
         Me.StartupOption1.Text = "StartupOption1"
         '
@@ -375,7 +377,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.StartupOption2.Location = New System.Drawing.Point(8, 48)
         Me.StartupOption2.Name = "StartupOption2"
-        Me.StartupOption2.Size = New System.Drawing.Size(184, 24)
+        Me.StartupOption2.Size = New System.Drawing.Size(284, 24)
         Me.StartupOption2.TabIndex = 13
         Me.StartupOption2.Text = "StartupOption2"
         '
@@ -383,7 +385,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.StartupOption3.Location = New System.Drawing.Point(8, 76)
         Me.StartupOption3.Name = "StartupOption3"
-        Me.StartupOption3.Size = New System.Drawing.Size(184, 24)
+        Me.StartupOption3.Size = New System.Drawing.Size(284, 24)
         Me.StartupOption3.TabIndex = 14
         Me.StartupOption3.Text = "StartupOption3"
         '
@@ -391,7 +393,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.StartupOption4.Location = New System.Drawing.Point(8, 104)
         Me.StartupOption4.Name = "StartupOption4"
-        Me.StartupOption4.Size = New System.Drawing.Size(184, 24)
+        Me.StartupOption4.Size = New System.Drawing.Size(284, 24)
         Me.StartupOption4.TabIndex = 15
         Me.StartupOption4.Text = "StartupOption4"
         '
@@ -399,7 +401,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.StartupOption5.Location = New System.Drawing.Point(8, 132)
         Me.StartupOption5.Name = "StartupOption5"
-        Me.StartupOption5.Size = New System.Drawing.Size(184, 24)
+        Me.StartupOption5.Size = New System.Drawing.Size(284, 24)
         Me.StartupOption5.TabIndex = 16
         Me.StartupOption5.Text = "StartupOption5"
         '
@@ -407,7 +409,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.StartupOption6.Location = New System.Drawing.Point(8, 160)
         Me.StartupOption6.Name = "StartupOption6"
-        Me.StartupOption6.Size = New System.Drawing.Size(184, 24)
+        Me.StartupOption6.Size = New System.Drawing.Size(284, 24)
         Me.StartupOption6.TabIndex = 17
         Me.StartupOption6.Text = "StartupOption6"
         '
@@ -415,15 +417,15 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.StartupOption7.Location = New System.Drawing.Point(8, 188)
         Me.StartupOption7.Name = "StartupOption7"
-        Me.StartupOption7.Size = New System.Drawing.Size(184, 24)
+        Me.StartupOption7.Size = New System.Drawing.Size(284, 24)
         Me.StartupOption7.TabIndex = 18
         Me.StartupOption7.Text = "StartupOption7"
         '
         'ManualGroup
         '
-        Me.ManualGroup.Location = New System.Drawing.Point(524, 12)
+        Me.ManualGroup.Location = New System.Drawing.Point(8, 492)
         Me.ManualGroup.Name = "ManualGroup"
-        Me.ManualGroup.Size = New System.Drawing.Size(200, 360)
+        Me.ManualGroup.Size = New System.Drawing.Size(300, 360)
         Me.ManualGroup.TabIndex = 19
         Me.ManualGroup.Text = "Manual"
         Me.ManualGroup.Controls.Add(Me.ManualOption1)
@@ -443,7 +445,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption1.Location = New System.Drawing.Point(8, 20)
         Me.ManualOption1.Name = "ManualOption1"
-        Me.ManualOption1.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption1.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption1.TabIndex = 20
         Me.ManualOption1.Text = "ManualOption1"
         '
@@ -451,7 +453,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption2.Location = New System.Drawing.Point(8, 48)
         Me.ManualOption2.Name = "ManualOption2"
-        Me.ManualOption2.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption2.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption2.TabIndex = 21
         Me.ManualOption2.Text = "ManualOption2"
         '
@@ -459,7 +461,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption3.Location = New System.Drawing.Point(8, 76)
         Me.ManualOption3.Name = "ManualOption3"
-        Me.ManualOption3.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption3.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption3.TabIndex = 22
         Me.ManualOption3.Text = "ManualOption3"
         '
@@ -467,7 +469,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption4.Location = New System.Drawing.Point(8, 104)
         Me.ManualOption4.Name = "ManualOption4"
-        Me.ManualOption4.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption4.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption4.TabIndex = 23
         Me.ManualOption4.Text = "ManualOption4"
         '
@@ -475,7 +477,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption5.Location = New System.Drawing.Point(8, 132)
         Me.ManualOption5.Name = "ManualOption5"
-        Me.ManualOption5.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption5.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption5.TabIndex = 24
         Me.ManualOption5.Text = "ManualOption5"
         '
@@ -483,7 +485,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption6.Location = New System.Drawing.Point(8, 160)
         Me.ManualOption6.Name = "ManualOption6"
-        Me.ManualOption6.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption6.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption6.TabIndex = 25
         Me.ManualOption6.Text = "ManualOption6"
         '
@@ -491,7 +493,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption7.Location = New System.Drawing.Point(8, 188)
         Me.ManualOption7.Name = "ManualOption7"
-        Me.ManualOption7.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption7.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption7.TabIndex = 26
         Me.ManualOption7.Text = "ManualOption7"
         '
@@ -499,7 +501,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption8.Location = New System.Drawing.Point(8, 216)
         Me.ManualOption8.Name = "ManualOption8"
-        Me.ManualOption8.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption8.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption8.TabIndex = 27
         Me.ManualOption8.Text = "ManualOption8"
         '
@@ -507,7 +509,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption9.Location = New System.Drawing.Point(8, 244)
         Me.ManualOption9.Name = "ManualOption9"
-        Me.ManualOption9.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption9.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption9.TabIndex = 28
         Me.ManualOption9.Text = "ManualOption9"
         '
@@ -515,7 +517,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption10.Location = New System.Drawing.Point(8, 272)
         Me.ManualOption10.Name = "ManualOption10"
-        Me.ManualOption10.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption10.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption10.TabIndex = 29
         Me.ManualOption10.Text = "ManualOption10"
         '
@@ -523,7 +525,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption11.Location = New System.Drawing.Point(8, 300)
         Me.ManualOption11.Name = "ManualOption11"
-        Me.ManualOption11.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption11.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption11.TabIndex = 30
         Me.ManualOption11.Text = "ManualOption11"
         '
@@ -531,15 +533,15 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ManualOption12.Location = New System.Drawing.Point(8, 328)
         Me.ManualOption12.Name = "ManualOption12"
-        Me.ManualOption12.Size = New System.Drawing.Size(184, 24)
+        Me.ManualOption12.Size = New System.Drawing.Size(284, 24)
         Me.ManualOption12.TabIndex = 31
         Me.ManualOption12.Text = "ManualOption12"
         '
         'DelayGroup
         '
-        Me.DelayGroup.Location = New System.Drawing.Point(730, 12)
+        Me.DelayGroup.Location = New System.Drawing.Point(8, 858)
         Me.DelayGroup.Name = "DelayGroup"
-        Me.DelayGroup.Size = New System.Drawing.Size(200, 140)
+        Me.DelayGroup.Size = New System.Drawing.Size(300, 140)
         Me.DelayGroup.TabIndex = 32
         Me.DelayGroup.Text = "Delay"
         Me.DelayGroup.Controls.Add(Me.DelayOption1)
@@ -551,7 +553,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.DelayOption1.Location = New System.Drawing.Point(8, 20)
         Me.DelayOption1.Name = "DelayOption1"
-        Me.DelayOption1.Size = New System.Drawing.Size(184, 24)
+        Me.DelayOption1.Size = New System.Drawing.Size(284, 24)
         Me.DelayOption1.TabIndex = 33
         Me.DelayOption1.Text = "DelayOption1"
         '
@@ -559,7 +561,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.DelayOption2.Location = New System.Drawing.Point(8, 48)
         Me.DelayOption2.Name = "DelayOption2"
-        Me.DelayOption2.Size = New System.Drawing.Size(184, 24)
+        Me.DelayOption2.Size = New System.Drawing.Size(284, 24)
         Me.DelayOption2.TabIndex = 34
         Me.DelayOption2.Text = "DelayOption2"
         '
@@ -567,7 +569,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.DelayOption3.Location = New System.Drawing.Point(8, 76)
         Me.DelayOption3.Name = "DelayOption3"
-        Me.DelayOption3.Size = New System.Drawing.Size(184, 24)
+        Me.DelayOption3.Size = New System.Drawing.Size(284, 24)
         Me.DelayOption3.TabIndex = 35
         Me.DelayOption3.Text = "DelayOption3"
         '
@@ -575,15 +577,15 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.DelayOption4.Location = New System.Drawing.Point(8, 104)
         Me.DelayOption4.Name = "DelayOption4"
-        Me.DelayOption4.Size = New System.Drawing.Size(184, 24)
+        Me.DelayOption4.Size = New System.Drawing.Size(284, 24)
         Me.DelayOption4.TabIndex = 36
         Me.DelayOption4.Text = "DelayOption4"
         '
         'RecoveryGroup
         '
-        Me.RecoveryGroup.Location = New System.Drawing.Point(730, 158)
+        Me.RecoveryGroup.Location = New System.Drawing.Point(8, 1004)
         Me.RecoveryGroup.Name = "RecoveryGroup"
-        Me.RecoveryGroup.Size = New System.Drawing.Size(200, 110)
+        Me.RecoveryGroup.Size = New System.Drawing.Size(300, 110)
         Me.RecoveryGroup.TabIndex = 37
         Me.RecoveryGroup.Text = "Recovery"
         Me.RecoveryGroup.Controls.Add(Me.RecoveryOption1)
@@ -594,7 +596,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.RecoveryOption1.Location = New System.Drawing.Point(8, 20)
         Me.RecoveryOption1.Name = "RecoveryOption1"
-        Me.RecoveryOption1.Size = New System.Drawing.Size(184, 24)
+        Me.RecoveryOption1.Size = New System.Drawing.Size(284, 24)
         Me.RecoveryOption1.TabIndex = 38
         Me.RecoveryOption1.Text = "RecoveryOption1"
         '
@@ -602,7 +604,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.RecoveryOption2.Location = New System.Drawing.Point(8, 48)
         Me.RecoveryOption2.Name = "RecoveryOption2"
-        Me.RecoveryOption2.Size = New System.Drawing.Size(184, 24)
+        Me.RecoveryOption2.Size = New System.Drawing.Size(284, 24)
         Me.RecoveryOption2.TabIndex = 39
         Me.RecoveryOption2.Text = "RecoveryOption2"
         '
@@ -610,15 +612,15 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.RecoveryOption3.Location = New System.Drawing.Point(8, 76)
         Me.RecoveryOption3.Name = "RecoveryOption3"
-        Me.RecoveryOption3.Size = New System.Drawing.Size(184, 24)
+        Me.RecoveryOption3.Size = New System.Drawing.Size(284, 24)
         Me.RecoveryOption3.TabIndex = 40
         Me.RecoveryOption3.Text = "RecoveryOption3"
         '
         'LogGroup
         '
-        Me.LogGroup.Location = New System.Drawing.Point(730, 274)
+        Me.LogGroup.Location = New System.Drawing.Point(8, 1120)
         Me.LogGroup.Name = "LogGroup"
-        Me.LogGroup.Size = New System.Drawing.Size(200, 110)
+        Me.LogGroup.Size = New System.Drawing.Size(300, 110)
         Me.LogGroup.TabIndex = 41
         Me.LogGroup.Text = "Log"
         Me.LogGroup.Controls.Add(Me.LogOption1)
@@ -629,7 +631,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.LogOption1.Location = New System.Drawing.Point(8, 20)
         Me.LogOption1.Name = "LogOption1"
-        Me.LogOption1.Size = New System.Drawing.Size(184, 24)
+        Me.LogOption1.Size = New System.Drawing.Size(284, 24)
         Me.LogOption1.TabIndex = 42
         Me.LogOption1.Text = "LogOption1"
         '
@@ -637,7 +639,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.LogOption2.Location = New System.Drawing.Point(8, 48)
         Me.LogOption2.Name = "LogOption2"
-        Me.LogOption2.Size = New System.Drawing.Size(184, 24)
+        Me.LogOption2.Size = New System.Drawing.Size(284, 24)
         Me.LogOption2.TabIndex = 43
         Me.LogOption2.Text = "LogOption2"
         '
@@ -645,13 +647,13 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.LogOption3.Location = New System.Drawing.Point(8, 76)
         Me.LogOption3.Name = "LogOption3"
-        Me.LogOption3.Size = New System.Drawing.Size(184, 24)
+        Me.LogOption3.Size = New System.Drawing.Size(284, 24)
         Me.LogOption3.TabIndex = 44
         Me.LogOption3.Text = "LogOption3"
         '
         'ConfigGroup
         '
-        Me.ConfigGroup.Location = New System.Drawing.Point(12, 254)
+        Me.ConfigGroup.Location = New System.Drawing.Point(8, 1236)
         Me.ConfigGroup.Name = "ConfigGroup"
         Me.ConfigGroup.Size = New System.Drawing.Size(300, 190)
         Me.ConfigGroup.TabIndex = 45
@@ -744,9 +746,9 @@ Partial Friend NotInheritable Class MainForm
         '
         'ComboGroup
         '
-        Me.ComboGroup.Location = New System.Drawing.Point(318, 378)
+        Me.ComboGroup.Location = New System.Drawing.Point(8, 1432)
         Me.ComboGroup.Name = "ComboGroup"
-        Me.ComboGroup.Size = New System.Drawing.Size(406, 220)
+        Me.ComboGroup.Size = New System.Drawing.Size(300, 220)
         Me.ComboGroup.TabIndex = 56
         Me.ComboGroup.Text = "Combo"
         Me.ComboGroup.Controls.Add(Me.InfoLabel1)
@@ -776,7 +778,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ComboSelector1.Location = New System.Drawing.Point(100, 20)
         Me.ComboSelector1.Name = "ComboSelector1"
-        Me.ComboSelector1.Size = New System.Drawing.Size(296, 20)
+        Me.ComboSelector1.Size = New System.Drawing.Size(190, 20)
         Me.ComboSelector1.TabIndex = 58
         '
         'InfoLabel2
@@ -791,7 +793,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ComboSelector2.Location = New System.Drawing.Point(100, 46)
         Me.ComboSelector2.Name = "ComboSelector2"
-        Me.ComboSelector2.Size = New System.Drawing.Size(296, 20)
+        Me.ComboSelector2.Size = New System.Drawing.Size(190, 20)
         Me.ComboSelector2.TabIndex = 60
         '
         'InfoLabel3
@@ -806,7 +808,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ComboSelector3.Location = New System.Drawing.Point(100, 72)
         Me.ComboSelector3.Name = "ComboSelector3"
-        Me.ComboSelector3.Size = New System.Drawing.Size(296, 20)
+        Me.ComboSelector3.Size = New System.Drawing.Size(190, 20)
         Me.ComboSelector3.TabIndex = 62
         '
         'InfoLabel4
@@ -821,7 +823,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ComboSelector4.Location = New System.Drawing.Point(100, 98)
         Me.ComboSelector4.Name = "ComboSelector4"
-        Me.ComboSelector4.Size = New System.Drawing.Size(296, 20)
+        Me.ComboSelector4.Size = New System.Drawing.Size(190, 20)
         Me.ComboSelector4.TabIndex = 64
         '
         'InfoLabel5
@@ -836,22 +838,22 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ComboSelector5.Location = New System.Drawing.Point(100, 124)
         Me.ComboSelector5.Name = "ComboSelector5"
-        Me.ComboSelector5.Size = New System.Drawing.Size(296, 20)
+        Me.ComboSelector5.Size = New System.Drawing.Size(190, 20)
         Me.ComboSelector5.TabIndex = 66
         '
         'ActionButton1
         '
         Me.ActionButton1.Location = New System.Drawing.Point(8, 150)
         Me.ActionButton1.Name = "ActionButton1"
-        Me.ActionButton1.Size = New System.Drawing.Size(191, 24)
+        Me.ActionButton1.Size = New System.Drawing.Size(138, 24)
         Me.ActionButton1.TabIndex = 67
         Me.ActionButton1.Text = "ActionButton1"
         '
         'ActionButton2
         '
-        Me.ActionButton2.Location = New System.Drawing.Point(207, 150)
+        Me.ActionButton2.Location = New System.Drawing.Point(154, 150)
         Me.ActionButton2.Name = "ActionButton2"
-        Me.ActionButton2.Size = New System.Drawing.Size(191, 24)
+        Me.ActionButton2.Size = New System.Drawing.Size(138, 24)
         Me.ActionButton2.TabIndex = 68
         Me.ActionButton2.Text = "ActionButton2"
         '
@@ -859,23 +861,23 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ActionButton3.Location = New System.Drawing.Point(8, 176)
         Me.ActionButton3.Name = "ActionButton3"
-        Me.ActionButton3.Size = New System.Drawing.Size(191, 24)
+        Me.ActionButton3.Size = New System.Drawing.Size(138, 24)
         Me.ActionButton3.TabIndex = 69
         Me.ActionButton3.Text = "ActionButton3"
         '
         'ActionButton4
         '
-        Me.ActionButton4.Location = New System.Drawing.Point(207, 176)
+        Me.ActionButton4.Location = New System.Drawing.Point(154, 176)
         Me.ActionButton4.Name = "ActionButton4"
-        Me.ActionButton4.Size = New System.Drawing.Size(191, 24)
+        Me.ActionButton4.Size = New System.Drawing.Size(138, 24)
         Me.ActionButton4.TabIndex = 70
         Me.ActionButton4.Text = "ActionButton4"
         '
         'ExtraGroup
         '
-        Me.ExtraGroup.Location = New System.Drawing.Point(730, 390)
+        Me.ExtraGroup.Location = New System.Drawing.Point(8, 1658)
         Me.ExtraGroup.Name = "ExtraGroup"
-        Me.ExtraGroup.Size = New System.Drawing.Size(200, 80)
+        Me.ExtraGroup.Size = New System.Drawing.Size(300, 80)
         Me.ExtraGroup.TabIndex = 71
         Me.ExtraGroup.Text = "Extra"
         Me.ExtraGroup.Controls.Add(Me.ExtraOption1)
@@ -885,7 +887,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ExtraOption1.Location = New System.Drawing.Point(8, 20)
         Me.ExtraOption1.Name = "ExtraOption1"
-        Me.ExtraOption1.Size = New System.Drawing.Size(184, 24)
+        Me.ExtraOption1.Size = New System.Drawing.Size(284, 24)
         Me.ExtraOption1.TabIndex = 72
         Me.ExtraOption1.Text = "ExtraOption1"
         '
@@ -893,15 +895,15 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ExtraOption2.Location = New System.Drawing.Point(8, 48)
         Me.ExtraOption2.Name = "ExtraOption2"
-        Me.ExtraOption2.Size = New System.Drawing.Size(184, 24)
+        Me.ExtraOption2.Size = New System.Drawing.Size(284, 24)
         Me.ExtraOption2.TabIndex = 73
         Me.ExtraOption2.Text = "ExtraOption2"
         '
         'ModeGroup
         '
-        Me.ModeGroup.Location = New System.Drawing.Point(730, 476)
+        Me.ModeGroup.Location = New System.Drawing.Point(8, 1744)
         Me.ModeGroup.Name = "ModeGroup"
-        Me.ModeGroup.Size = New System.Drawing.Size(200, 110)
+        Me.ModeGroup.Size = New System.Drawing.Size(300, 110)
         Me.ModeGroup.TabIndex = 74
         Me.ModeGroup.Text = "Mode"
         Me.ModeGroup.Controls.Add(Me.ModeRadio1)
@@ -912,7 +914,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ModeRadio1.Location = New System.Drawing.Point(8, 20)
         Me.ModeRadio1.Name = "ModeRadio1"
-        Me.ModeRadio1.Size = New System.Drawing.Size(184, 24)
+        Me.ModeRadio1.Size = New System.Drawing.Size(284, 24)
         Me.ModeRadio1.TabIndex = 75
         Me.ModeRadio1.Text = "ModeRadio1"
         '
@@ -920,7 +922,7 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ModeRadio2.Location = New System.Drawing.Point(8, 48)
         Me.ModeRadio2.Name = "ModeRadio2"
-        Me.ModeRadio2.Size = New System.Drawing.Size(184, 24)
+        Me.ModeRadio2.Size = New System.Drawing.Size(284, 24)
         Me.ModeRadio2.TabIndex = 76
         Me.ModeRadio2.Text = "ModeRadio2"
         '
@@ -928,44 +930,44 @@ Partial Friend NotInheritable Class MainForm
         '
         Me.ModeRadio3.Location = New System.Drawing.Point(8, 76)
         Me.ModeRadio3.Name = "ModeRadio3"
-        Me.ModeRadio3.Size = New System.Drawing.Size(184, 24)
+        Me.ModeRadio3.Size = New System.Drawing.Size(284, 24)
         Me.ModeRadio3.TabIndex = 77
         Me.ModeRadio3.Text = "ModeRadio3"
         '
         'PathLabel
         '
-        Me.PathLabel.Location = New System.Drawing.Point(12, 450)
+        Me.PathLabel.Location = New System.Drawing.Point(8, 1860)
         Me.PathLabel.Name = "PathLabel"
-        Me.PathLabel.Size = New System.Drawing.Size(60, 20)
+        Me.PathLabel.Size = New System.Drawing.Size(300, 20)
         Me.PathLabel.TabIndex = 78
         Me.PathLabel.Text = "PathLabel"
         '
         'PathTextBox
         '
-        Me.PathTextBox.Location = New System.Drawing.Point(76, 450)
+        Me.PathTextBox.Location = New System.Drawing.Point(8, 1886)
         Me.PathTextBox.Name = "PathTextBox"
-        Me.PathTextBox.Size = New System.Drawing.Size(160, 20)
+        Me.PathTextBox.Size = New System.Drawing.Size(300, 20)
         Me.PathTextBox.TabIndex = 79
         '
         'BrowseButton
         '
-        Me.BrowseButton.Location = New System.Drawing.Point(240, 448)
+        Me.BrowseButton.Location = New System.Drawing.Point(8, 1912)
         Me.BrowseButton.Name = "BrowseButton"
-        Me.BrowseButton.Size = New System.Drawing.Size(72, 24)
+        Me.BrowseButton.Size = New System.Drawing.Size(140, 24)
         Me.BrowseButton.TabIndex = 80
         Me.BrowseButton.Text = "BrowseButton"
         '
         'StartupCheck
         '
-        Me.StartupCheck.Location = New System.Drawing.Point(318, 250)
+        Me.StartupCheck.Location = New System.Drawing.Point(8, 1942)
         Me.StartupCheck.Name = "StartupCheck"
-        Me.StartupCheck.Size = New System.Drawing.Size(200, 24)
+        Me.StartupCheck.Size = New System.Drawing.Size(300, 24)
         Me.StartupCheck.TabIndex = 81
         Me.StartupCheck.Text = "StartupCheck"
         '
         'TimeoutLabel
         '
-        Me.TimeoutLabel.Location = New System.Drawing.Point(12, 476)
+        Me.TimeoutLabel.Location = New System.Drawing.Point(8, 1972)
         Me.TimeoutLabel.Name = "TimeoutLabel"
         Me.TimeoutLabel.Size = New System.Drawing.Size(300, 20)
         Me.TimeoutLabel.TabIndex = 82
@@ -973,7 +975,7 @@ Partial Friend NotInheritable Class MainForm
         '
         'StatusLabel
         '
-        Me.StatusLabel.Location = New System.Drawing.Point(12, 500)
+        Me.StatusLabel.Location = New System.Drawing.Point(8, 1998)
         Me.StatusLabel.Name = "StatusLabel"
         Me.StatusLabel.Size = New System.Drawing.Size(300, 20)
         Me.StatusLabel.TabIndex = 83
@@ -981,7 +983,7 @@ Partial Friend NotInheritable Class MainForm
         '
         'VersionLabel
         '
-        Me.VersionLabel.Location = New System.Drawing.Point(12, 524)
+        Me.VersionLabel.Location = New System.Drawing.Point(8, 2024)
         Me.VersionLabel.Name = "VersionLabel"
         Me.VersionLabel.Size = New System.Drawing.Size(300, 20)
         Me.VersionLabel.TabIndex = 84
@@ -989,22 +991,22 @@ Partial Friend NotInheritable Class MainForm
         '
         'InputTextBox
         '
-        Me.InputTextBox.Location = New System.Drawing.Point(12, 550)
+        Me.InputTextBox.Location = New System.Drawing.Point(8, 2050)
         Me.InputTextBox.Name = "InputTextBox"
         Me.InputTextBox.Size = New System.Drawing.Size(300, 20)
         Me.InputTextBox.TabIndex = 85
         '
         'RecordProgressBar
         '
-        Me.RecordProgressBar.Location = New System.Drawing.Point(12, 576)
+        Me.RecordProgressBar.Location = New System.Drawing.Point(8, 2076)
         Me.RecordProgressBar.Name = "RecordProgressBar"
         Me.RecordProgressBar.Size = New System.Drawing.Size(300, 20)
-        Me.RecordProgressBar.Maximum = Integer.MaxValue
         Me.RecordProgressBar.TabIndex = 86
+        Me.RecordProgressBar.Maximum = Integer.MaxValue
         '
         'TransactionButton
         '
-        Me.TransactionButton.Location = New System.Drawing.Point(12, 602)
+        Me.TransactionButton.Location = New System.Drawing.Point(8, 2102)
         Me.TransactionButton.Name = "TransactionButton"
         Me.TransactionButton.Size = New System.Drawing.Size(140, 28)
         Me.TransactionButton.TabIndex = 87
@@ -1012,73 +1014,112 @@ Partial Friend NotInheritable Class MainForm
         '
         'TextBox59
         '
-        Me.TextBox59.Location = New System.Drawing.Point(940, 12)
+        Me.TextBox59.Location = New System.Drawing.Point(8, 2136)
         Me.TextBox59.Name = "TextBox59"
-        Me.TextBox59.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox59.Size = New System.Drawing.Size(300, 20)
         Me.TextBox59.TabIndex = 88
         '
         'TextBox60
         '
-        Me.TextBox60.Location = New System.Drawing.Point(940, 38)
+        Me.TextBox60.Location = New System.Drawing.Point(8, 2162)
         Me.TextBox60.Name = "TextBox60"
-        Me.TextBox60.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox60.Size = New System.Drawing.Size(300, 20)
         Me.TextBox60.TabIndex = 89
         '
         'TextBox61
         '
-        Me.TextBox61.Location = New System.Drawing.Point(940, 64)
+        Me.TextBox61.Location = New System.Drawing.Point(8, 2188)
         Me.TextBox61.Name = "TextBox61"
-        Me.TextBox61.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox61.Size = New System.Drawing.Size(300, 20)
         Me.TextBox61.TabIndex = 90
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(940, 90)
+        Me.TextBox9.Location = New System.Drawing.Point(8, 2214)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox9.Size = New System.Drawing.Size(300, 20)
         Me.TextBox9.TabIndex = 91
         '
         'TextBox11
         '
-        Me.TextBox11.Location = New System.Drawing.Point(940, 116)
+        Me.TextBox11.Location = New System.Drawing.Point(8, 2240)
         Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox11.Size = New System.Drawing.Size(300, 20)
         Me.TextBox11.TabIndex = 92
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(940, 142)
+        Me.TextBox14.Location = New System.Drawing.Point(8, 2266)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox14.Size = New System.Drawing.Size(300, 20)
         Me.TextBox14.TabIndex = 93
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(940, 168)
+        Me.TextBox16.Location = New System.Drawing.Point(8, 2292)
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox16.Size = New System.Drawing.Size(300, 20)
         Me.TextBox16.TabIndex = 94
         '
         'TextBox18
         '
-        Me.TextBox18.Location = New System.Drawing.Point(940, 194)
+        Me.TextBox18.Location = New System.Drawing.Point(8, 2318)
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox18.Size = New System.Drawing.Size(300, 20)
         Me.TextBox18.TabIndex = 95
         '
         'TextBox20
         '
-        Me.TextBox20.Location = New System.Drawing.Point(940, 220)
+        Me.TextBox20.Location = New System.Drawing.Point(8, 2344)
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Size = New System.Drawing.Size(140, 20)
+        Me.TextBox20.Size = New System.Drawing.Size(300, 20)
         Me.TextBox20.TabIndex = 96
+        '
+        'SidePanel
+        '
+        Me.SidePanel.Location = New System.Drawing.Point(0, 0)
+        Me.SidePanel.Name = "SidePanel"
+        Me.SidePanel.Size = New System.Drawing.Size(340, 640)
+        Me.SidePanel.TabIndex = 97
+        Me.SidePanel.AutoScroll = True
+        Me.SidePanel.Dock = System.Windows.Forms.DockStyle.Left
+        Me.SidePanel.Controls.Add(Me.ConnectionGroup)
+        Me.SidePanel.Controls.Add(Me.CredentialsGroup)
+        Me.SidePanel.Controls.Add(Me.StartupGroup)
+        Me.SidePanel.Controls.Add(Me.ManualGroup)
+        Me.SidePanel.Controls.Add(Me.DelayGroup)
+        Me.SidePanel.Controls.Add(Me.RecoveryGroup)
+        Me.SidePanel.Controls.Add(Me.LogGroup)
+        Me.SidePanel.Controls.Add(Me.ConfigGroup)
+        Me.SidePanel.Controls.Add(Me.ComboGroup)
+        Me.SidePanel.Controls.Add(Me.ExtraGroup)
+        Me.SidePanel.Controls.Add(Me.ModeGroup)
+        Me.SidePanel.Controls.Add(Me.PathLabel)
+        Me.SidePanel.Controls.Add(Me.PathTextBox)
+        Me.SidePanel.Controls.Add(Me.BrowseButton)
+        Me.SidePanel.Controls.Add(Me.StartupCheck)
+        Me.SidePanel.Controls.Add(Me.TimeoutLabel)
+        Me.SidePanel.Controls.Add(Me.StatusLabel)
+        Me.SidePanel.Controls.Add(Me.VersionLabel)
+        Me.SidePanel.Controls.Add(Me.InputTextBox)
+        Me.SidePanel.Controls.Add(Me.RecordProgressBar)
+        Me.SidePanel.Controls.Add(Me.TransactionButton)
+        Me.SidePanel.Controls.Add(Me.TextBox59)
+        Me.SidePanel.Controls.Add(Me.TextBox60)
+        Me.SidePanel.Controls.Add(Me.TextBox61)
+        Me.SidePanel.Controls.Add(Me.TextBox9)
+        Me.SidePanel.Controls.Add(Me.TextBox11)
+        Me.SidePanel.Controls.Add(Me.TextBox14)
+        Me.SidePanel.Controls.Add(Me.TextBox16)
+        Me.SidePanel.Controls.Add(Me.TextBox18)
+        Me.SidePanel.Controls.Add(Me.TextBox20)
         '
         'ButtonPanel
         '
-        Me.ButtonPanel.Location = New System.Drawing.Point(0, 640)
+        Me.ButtonPanel.Location = New System.Drawing.Point(0, 716)
         Me.ButtonPanel.Name = "ButtonPanel"
-        Me.ButtonPanel.Size = New System.Drawing.Size(1100, 44)
-        Me.ButtonPanel.TabIndex = 97
+        Me.ButtonPanel.Size = New System.Drawing.Size(1280, 44)
+        Me.ButtonPanel.TabIndex = 98
         Me.ButtonPanel.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ButtonPanel.Controls.Add(Me.SaveButton)
         Me.ButtonPanel.Controls.Add(Me.TestButton)
@@ -1089,7 +1130,7 @@ Partial Friend NotInheritable Class MainForm
         Me.SaveButton.Location = New System.Drawing.Point(12, 8)
         Me.SaveButton.Name = "SaveButton"
         Me.SaveButton.Size = New System.Drawing.Size(110, 28)
-        Me.SaveButton.TabIndex = 98
+        Me.SaveButton.TabIndex = 99
         Me.SaveButton.Text = "SaveButton"
         '
         'TestButton
@@ -1097,7 +1138,7 @@ Partial Friend NotInheritable Class MainForm
         Me.TestButton.Location = New System.Drawing.Point(132, 8)
         Me.TestButton.Name = "TestButton"
         Me.TestButton.Size = New System.Drawing.Size(110, 28)
-        Me.TestButton.TabIndex = 99
+        Me.TestButton.TabIndex = 100
         Me.TestButton.Text = "TestButton"
         '
         'CloseButton
@@ -1105,44 +1146,15 @@ Partial Friend NotInheritable Class MainForm
         Me.CloseButton.Location = New System.Drawing.Point(252, 8)
         Me.CloseButton.Name = "CloseButton"
         Me.CloseButton.Size = New System.Drawing.Size(110, 28)
-        Me.CloseButton.TabIndex = 100
+        Me.CloseButton.TabIndex = 101
         Me.CloseButton.Text = "CloseButton"
         '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1100, 684)
-        Me.Controls.Add(Me.ConnectionGroup)
-        Me.Controls.Add(Me.CredentialsGroup)
-        Me.Controls.Add(Me.StartupGroup)
-        Me.Controls.Add(Me.ManualGroup)
-        Me.Controls.Add(Me.DelayGroup)
-        Me.Controls.Add(Me.RecoveryGroup)
-        Me.Controls.Add(Me.LogGroup)
-        Me.Controls.Add(Me.ConfigGroup)
-        Me.Controls.Add(Me.ComboGroup)
-        Me.Controls.Add(Me.ExtraGroup)
-        Me.Controls.Add(Me.ModeGroup)
-        Me.Controls.Add(Me.PathLabel)
-        Me.Controls.Add(Me.PathTextBox)
-        Me.Controls.Add(Me.BrowseButton)
-        Me.Controls.Add(Me.StartupCheck)
-        Me.Controls.Add(Me.TimeoutLabel)
-        Me.Controls.Add(Me.StatusLabel)
-        Me.Controls.Add(Me.VersionLabel)
-        Me.Controls.Add(Me.InputTextBox)
-        Me.Controls.Add(Me.RecordProgressBar)
-        Me.Controls.Add(Me.TransactionButton)
-        Me.Controls.Add(Me.TextBox59)
-        Me.Controls.Add(Me.TextBox60)
-        Me.Controls.Add(Me.TextBox61)
-        Me.Controls.Add(Me.TextBox9)
-        Me.Controls.Add(Me.TextBox11)
-        Me.Controls.Add(Me.TextBox14)
-        Me.Controls.Add(Me.TextBox16)
-        Me.Controls.Add(Me.TextBox18)
-        Me.Controls.Add(Me.TextBox20)
+        Me.ClientSize = New System.Drawing.Size(1280, 760)
+        Me.Controls.Add(Me.SidePanel)
         Me.Controls.Add(Me.ButtonPanel)
         Me.IsMdiContainer = True
         Me.Name = "MainForm"
@@ -1159,6 +1171,7 @@ Partial Friend NotInheritable Class MainForm
         Me.ExtraGroup.ResumeLayout(False)
         Me.ModeGroup.ResumeLayout(False)
         Me.ButtonPanel.ResumeLayout(False)
+        Me.SidePanel.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -1,5 +1,6 @@
 Partial Friend NotInheritable Class MainForm
 
+    Friend WithEvents SidePanel As System.Windows.Forms.Panel
     Friend WithEvents InputTextBox As System.Windows.Forms.TextBox
     Friend WithEvents RecordProgressBar As System.Windows.Forms.ProgressBar
     Friend WithEvents TransactionButton As System.Windows.Forms.Button
