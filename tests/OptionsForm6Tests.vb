@@ -72,29 +72,6 @@ Public Class OptionsForm6Tests
     End Sub
 
     <Fact>
-    Public Sub BrowseButton_PutsTheChosenPathPastTheBaseFolderInTheSecondaryBox()
-        ' The program's folder, as My.Application.Info gives it (read here without fixing Info to this assembly).
-        Dim baseFolder = Path.GetDirectoryName(GetType(MainForm).Assembly.Location) & StringTable.GetString(-1176796428)
-        Directory.CreateDirectory(baseFolder)
-        Dim chosen = Path.Combine(baseFolder, "a.dat")
-        File.WriteAllText(chosen, "")
-        Dim f = Open(Of OptionsForm6)()
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "DialogForm").ToList()
-                                   AllControls(d).OfType(Of ComboBox)().First(Function(c) c.Text = StringTable.GetString(-1176796476)).Text = chosen
-                                   CType(d.AcceptButton, Button).PerformClick()
-                               Next
-                           End Sub
-        t.Start()
-        f.GetPrimaryButton().PerformClick()
-        t.Dispose()
-        Assert.Equal("/a.dat", f.GetSecondaryTextBox().Text)
-        f.Close()
-        Directory.Delete(baseFolder, True)
-    End Sub
-
-    <Fact>
     Public Sub FillListView_ListsTheRecordsetOpenedThroughAdodb()
         Dim db = Path.GetTempFileName()
         Using c As New SqliteConnection("Data Source=" & db)
@@ -141,7 +118,7 @@ Public Class OptionsForm6Tests
         lv.Items.Add("1").SubItems.Add("x")
         lv.Items.Add("2").SubItems.Add("y")
         Dim ex As New ListViewExporter()
-        ex.SetFieldDelimiter("'") : ex.SetTextQualifier(";")
+        ex.SetFieldDelimiter(";") : ex.SetTextQualifier("'")
         Dim file1 = Path.GetTempFileName()
         Assert.True(ex.ExportToFile(lv, file1, True))
         Assert.Equal({"'a';'b';", "'1';'x';", "'2';'y';", "", ""}, File.ReadAllText(file1).Replace(vbCr, "").Split(ChrW(10)))

@@ -24,14 +24,17 @@ Public Class Step5Tests
         c.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Runs act; a timer reads each message box that comes up and closes it.</summary>
-    Private Shared Function Messages(ByVal act As Action) As String()
+    ''' <summary>Runs act; a timer reads each message box that comes up and closes it, and hands each file dialog to answer.</summary>
+    Private Shared Function Messages(ByVal act As Action, Optional ByVal answer As Action(Of Form) = Nothing) As String()
         Dim seen As New List(Of String)
         Dim t As New Timer With {.Interval = 30}
         AddHandler t.Tick, Sub()
                                For Each m In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
                                    seen.Add(CStr(m.GetType().GetField("msgbox_text", Flags).GetValue(m)))
                                    m.Close()
+                               Next
+                               For Each d In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.GetType().Name = "DialogForm" And x.Visible).ToList()
+                                   answer(d)
                                Next
                            End Sub
         t.Start()
@@ -155,5 +158,33 @@ Public Class Step5Tests
         Assert.Equal(dir & "|D", f.GetPathTag(CObj(dir)))
         f.Dispose()
         Directory.Delete(dir, True)
+    End Sub
+
+    <Theory>
+    <InlineData("OptionsForm4", "RunButton", "DataFileTextBox", "_connectionString", "*.dat", "\data\", "a.dat")>
+    <InlineData("MainForm4", "_browseButton", "_databaseBox", "_connectionString", "OID images", "\default\bad", "/a.dat")>
+    <InlineData("OptionsForm6", "ResetButton", "SecondaryTextBox", "_currentPath", "-1176796476", "-1176796428", "/a.dat")>
+    Public Sub Browse_ShowsTheFilePastTheBaseFolder_CancelKeepsIt_AFileOutsideIsReported(ByVal name As String, ByVal button As String, ByVal box As String, ByVal field As String,
+                                                                                          ByVal preset As String, ByVal folder As String, ByVal shown As String)
+        Dim baseFolder = (Path.GetDirectoryName(GetType(MainForm).Assembly.Location) & folder).Replace("\", "/")
+        Directory.CreateDirectory(baseFolder)
+        Dim chosen = Path.Combine(baseFolder, "a.dat")
+        File.WriteAllText(chosen, "")
+        Dim outside = Path.GetTempFileName()
+        Dim f = Show(name)
+        Dim pick = Function(file As String) Sub(d As Form)
+                                                AllControls(d).OfType(Of ComboBox)().First(Function(c) c.Text = preset).Text = file
+                                                CType(d.AcceptButton, Button).PerformClick()
+                                            End Sub
+        Dim told = Messages(Sub() Click(Ctl(f, button)), pick(chosen)).Length
+        Assert.Equal(shown, Ctl(f, box).Text)
+        Messages(Sub() Click(Ctl(f, button)), Sub(d) CType(d.CancelButton, Button).PerformClick())
+        Assert.Equal(chosen, f.GetType().GetField(field, Flags).GetValue(f))
+        ' A file outside the base folder has no path past it: one message more, and the box stays.
+        Assert.Equal(told + 1, Messages(Sub() Click(Ctl(f, button)), pick(outside)).Length)
+        Assert.Equal(shown, Ctl(f, box).Text)
+        f.Close()
+        Directory.Delete(baseFolder, True)
+        File.Delete(outside)
     End Sub
 End Class

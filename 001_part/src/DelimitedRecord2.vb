@@ -36,6 +36,8 @@ Friend NotInheritable Class DelimitedRecord2
             Dim part12 As String
             Dim part13 As String
             Try
+                ' Cleared first, so a COM failure's message below stays on the status label.
+                My.Forms.MainForm.StatusLabel.Text = ""
                 ' The database path comes from the application folder, so DevLog.mdb must sit
                 ' beside the executable.
                 queryProvider = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(
@@ -59,17 +61,14 @@ Friend NotInheritable Class DelimitedRecord2
                     ReDim Preserve fields(fieldCount)
                     fields(0) = sourceText
                     If delimiter <> vbNullString Then
-                        Dim x As Short
-                        Dim y As Short
+                        Dim x As Integer
+                        Dim y As Integer
                         Dim segment As String
 
                         x = 0
                         ' Adding one delimiter to the end makes the last field end on a found
                         ' delimiter. For "a,b" the search runs in "a,b," and finds 2, then 4. The
-                        ' next search starts at 5, which is past the end, so InStr returns 0. x, y
-                        ' and the positions are Short, so a line longer than 32767 characters
-                        ' overflows. That overflow is not a COMException, so the Catch block does
-                        ' not handle it.
+                        ' next search starts at 5, which is past the end, so InStr returns 0.
                         y = InStr(x + 1, sourceText + delimiter, delimiter)
                         If y > 0 Then
                             ' This takes the characters between the two delimiters. With x=2 and
@@ -91,9 +90,8 @@ Friend NotInheritable Class DelimitedRecord2
                             End If
                         End If
                         x = y
-                        ' y is 0 only after the last field has been read. Jumping to Fin skips
-                        ' Activate and every field write, so the record is written only when the
-                        ' line has at least thirteen fields.
+                        ' y is 0 only after the last field has been read. Jumping to Fin skips the
+                        ' remaining searches, and the fields read so far are written.
                         If (y = 0) Then
                             GoTo Fin
                         End If
@@ -306,6 +304,7 @@ Friend NotInheritable Class DelimitedRecord2
                         fieldCount = 1
                         ReDim Preserve fields(fieldCount)
                         fields(1) = sourceText
+                        part1 = sourceText
                     End If
                 Else
                     ' An empty line gives no fields, and fields(0) is "".
@@ -313,6 +312,7 @@ Friend NotInheritable Class DelimitedRecord2
                     ReDim Preserve fields(fieldCount)
                     fields(0) = ""
                 End If
+Fin:
                 displayControl.Activate()
                 displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H88)).Value = part1
                 displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H93)).Value = part2
@@ -330,15 +330,11 @@ Friend NotInheritable Class DelimitedRecord2
                 ' inline.
                 displayControl.Parent(StringTable.GetString(-1176785864)).Value = part13
                 displayControl.ActivateWithOptions(1, False)
-Fin:
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here. Any other exception goes to the caller after
                 ' the Finally block runs.
                 My.Forms.MainForm.StatusLabel.Text = ("COM+")
             Finally
-                ' This line runs on every path, including after the Catch block, so the status
-                ' label ends up empty.
-                My.Forms.MainForm.StatusLabel.Text = ""
                 ' Minimize and Release come before ReleaseComObject, because those calls still
                 ' need the live references.
                 If displayControl IsNot Nothing Then
@@ -353,6 +349,9 @@ Fin:
                 If queryProvider IsNot Nothing Then
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(queryProvider)
                 End If
+                ' The next call starts without the released wrappers.
+                displayControl = Nothing
+                queryProvider = Nothing
             End Try
         End Set
     End Property

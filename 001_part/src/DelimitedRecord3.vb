@@ -29,13 +29,13 @@ Friend NotInheritable Class DelimitedRecord3
             Dim field10 As String
             Dim field11 As String
             Dim field12 As String
-            ' Positions are Short, so text longer than 32,767 characters overflows when the result
-            ' of InStr is assigned.
-            Dim startPos As Short
-            Dim foundPos As Short
+            Dim startPos As Integer
+            Dim foundPos As Integer
             Dim part As String
 
             Try
+                ' Cleared first, so a COM failure's message below stays on the status label.
+                My.Forms.MainForm.StatusLabel.Text = String.Empty
                 _connection = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 _recordset = _connection.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 ' The assigned value is replaced by the form's aum text, so whatever the caller
@@ -76,9 +76,8 @@ Friend NotInheritable Class DelimitedRecord3
                         End If
                         startPos = foundPos
                         ' A zero here means the previous segment was the last one. The jump to
-                        ' Done skips the record write, so the record is saved only when at least
-                        ' eleven segments are found. The same check follows each of the first
-                        ' eleven searches.
+                        ' Done skips the remaining searches, and the segments found are written.
+                        ' The same check follows each of the first eleven searches.
                         If foundPos = 0 Then GoTo Done
                         foundPos = InStr(startPos + 1, _text & _delimiter, _delimiter)
                         If foundPos > 0 Then
@@ -247,11 +246,12 @@ Friend NotInheritable Class DelimitedRecord3
                         ' neither counted nor written.
                         startPos = foundPos
                     Else
-                        ' With no delimiter the whole text becomes the single field 1, but field1
-                        ' to field12 stay Nothing for the record write below.
+                        ' With no delimiter the whole text becomes the single field 1, and field1
+                        ' takes it for the record write below.
                         _fieldCount = 1
                         ReDim Preserve _fields(_fieldCount)
                         _fields(1) = _text
+                        field1 = _text
                     End If
                 Else
                     ' Empty text leaves zero fields. The record below is still written, with every
@@ -260,6 +260,7 @@ Friend NotInheritable Class DelimitedRecord3
                     ReDim Preserve _fields(_fieldCount)
                     _fields(0) = String.Empty
                 End If
+Done:
                 _recordset.Activate()
                 ' Writes segments 1 to 12 in order into the columns named by the string table. A
                 ' segment that was never reached is written as Nothing.
@@ -276,11 +277,9 @@ Friend NotInheritable Class DelimitedRecord3
                 _recordset.Parent(StringTable.GetString(-1176785869)).Value = field11
                 _recordset.Parent(StringTable.GetString(-1176785864)).Value = field12
                 _recordset.ActivateWithOptions(1, False)
-Done:
             Catch ex As System.Runtime.InteropServices.COMException
                 My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
             Finally
-                My.Forms.MainForm.StatusLabel.Text = String.Empty
                 ' The Nothing checks cover a failure in CreateObject or Open. The recordset is
                 ' handled before the connection that opened it, and both are released from their
                 ' COM wrappers last.
@@ -296,6 +295,9 @@ Done:
                 If _connection IsNot Nothing Then
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(_connection)
                 End If
+                ' The next call starts without the released wrappers.
+                _recordset = Nothing
+                _connection = Nothing
             End Try
         End Set
     End Property

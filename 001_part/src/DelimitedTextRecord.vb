@@ -24,11 +24,8 @@ Friend NotInheritable Class DelimitedTextRecord
             Return mvarText
         End Get
         Set(ByVal Value As String)
-            ' Positions are Short, so a delimiter found past position 32,767 overflows. That
-            ' OverflowException is not a COMException, so it leaves the setter once Finally has
-            ' run.
-            Dim lngStart As Short
-            Dim lngFind As Short
+            Dim lngStart As Integer
+            Dim lngFind As Integer
             Dim strName As String
             Dim field001 As String
             Dim field002 As String
@@ -45,6 +42,8 @@ Friend NotInheritable Class DelimitedTextRecord
             'variables to keep track of field values
 
             Try
+                ' Cleared first, so a COM failure's message below stays on the status label.
+                My.Forms.MainForm.StatusLabel.Text = String.Empty
                 'create an instance of CsvRead object
                 objStrmFile = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
 
@@ -94,9 +93,8 @@ Friend NotInheritable Class DelimitedTextRecord
 
                         lngStart = lngFind
 
-                        ' Any search that finds nothing jumps to Exit_Add_New, past the data
-                        ' source writes. The record is written only when the first eleven searches
-                        ' succeed, which needs a line of at least eleven fields.
+                        ' Any search that finds nothing jumps to Exit_Add_New, past the remaining
+                        ' searches, and the fields found so far are written.
                         If lngFind = 0 Then
                             GoTo Exit_Add_New
                         End If
@@ -331,6 +329,7 @@ Friend NotInheritable Class DelimitedTextRecord
                         mintFields = 1
                         ReDim Preserve mvarFields(mintFields)
                         mvarFields(1) = mvarText
+                        field001 = mvarText
                     End If
                 Else
 
@@ -340,9 +339,9 @@ Friend NotInheritable Class DelimitedTextRecord
                     mvarFields(0) = ""
                 End If
 
-                ' This point is reached with at least eleven fields, or when no split ran at all.
-                ' In the first case only field012 can be Nothing; in the second every field is
-                ' Nothing.
+                ' Fields past the last one found stay Nothing. With no delimiter field001 holds the
+                ' whole line, and an empty line leaves every field Nothing.
+Exit_Add_New:
                 objCsvRead.Activate()
 
                 objCsvRead.Parent(StringTable.GetString(-1176785752)).Value = field001
@@ -359,15 +358,11 @@ Friend NotInheritable Class DelimitedTextRecord
                 objCsvRead.Parent(StringTable.GetString(-1176785864)).Value = field012
                 objCsvRead.ActivateWithOptions(1, False)
 
-' Jumping here leaves the Try normally, so the Finally cleanup still runs.
-Exit_Add_New:
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here; other exceptions pass out after Finally.
                 My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
 
             Finally
-                My.Forms.MainForm.StatusLabel.Text = String.Empty
-
                 ' Finally runs on every exit, including a failure before either object was
                 ' created, so each object is checked for Nothing first.
                 If Not objCsvRead Is Nothing Then
@@ -386,6 +381,9 @@ Exit_Add_New:
                 If Not objStrmFile Is Nothing Then
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(objStrmFile)
                 End If
+                ' The next call starts without the released wrappers.
+                objCsvRead = Nothing
+                objStrmFile = Nothing
             End Try
 
         End Set

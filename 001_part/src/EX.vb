@@ -98,8 +98,8 @@ Partial Friend NotInheritable Class OptionsForm6
 
     End Sub
     ''' <summary>
-    ''' Errors, including a chosen path shorter than the base folder, are swallowed and leave the
-    ''' text box unchanged.
+    ''' Errors, including a chosen path shorter than the base folder, are shown and leave the text
+    ''' box unchanged. Cancel keeps the path.
     ''' </summary>
     Private Sub BrowseFile(ByVal f As Object, ByVal e As EventArgs) Handles ResetButton.Click
         Try
@@ -109,7 +109,7 @@ Partial Friend NotInheritable Class OptionsForm6
             With openFileDialog
 
 
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
 
                 If Len(.FileName) > 0 Then
                     _currentPath = .FileName
@@ -137,7 +137,7 @@ Partial Friend NotInheritable Class OptionsForm6
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
 
         End Try
@@ -152,7 +152,7 @@ End Class
 #Region "Procedures"
 Friend NotInheritable Class ListViewExporter
     Private _columnWidths As Integer(,)
-    Private _rowIndex As Int16
+    Private _rowIndex As Integer
     Private _colIndex As Int16
     Private _fieldIndex As Int16
     Private _progressTarget As Object
@@ -175,7 +175,7 @@ Friend NotInheritable Class ListViewExporter
         Dim item As ListViewItem
         RecordCount = 0
         ' Only this counting pass sets RecordCount, which the fill loop divides by for progress.
-        ' When aoa is not True it stays 0.
+        ' When aoa is not True it stays 0, and the fill shows no progress.
         If aoa = True Then
             ReDim _columnWidths(1, Val(CStr(oc.Fields.Count - 1)))
             For fieldIndex = 0 To UBound(_columnWidths, 2)
@@ -258,7 +258,7 @@ Friend NotInheritable Class ListViewExporter
                     ValidateRect(os.Handle.ToInt32, 0)
                     oc.MoveNext()
                     rowCount = rowCount + 1
-                    If _hasProgress = True Then _progressTarget.Value = (rowCount / RecordCount) * 100
+                    If _hasProgress = True And RecordCount > 0 Then _progressTarget.Value = (rowCount / RecordCount) * 100
                 Loop
             End With
             os.Refresh()
@@ -294,8 +294,6 @@ Friend NotInheritable Class ListViewExporter
                 PrintLine(1)
             End If
 
-            ' The row and column counters are Int16, so more than 32767 items overflow and end in
-            ' the Catch.
             For _rowIndex = 0 To os.Items.Count - 1
                 Print(1, _quoteChar & os.Items(_rowIndex).Text & _quoteChar & _delimiterChar)
                 For _colIndex = 1 To os.Columns.Count - 1
@@ -312,28 +310,30 @@ Friend NotInheritable Class ListViewExporter
             FileClose(1)
             If _hasProgress = True Then _progressTarget.Value = 0.001
         Catch ex As Exception
+            ' The file stays closed for the next export.
+            FileClose(1)
         End Try
     End Function
     Public Sub SetMaxTextLength(ByVal os As Int16)
         _maxTextLength = os
     End Sub
     ''' <summary>
-    ''' Only the first character is kept, and it is stored as _quoteChar, which ExportToFile writes
-    ''' on both sides of every cell.
-    ''' </summary>
-    Public Sub SetFieldDelimiter(ByVal os As String)
-        If IsNothing(os) Then
-            _quoteChar = String.Empty
-        Else
-            _quoteChar = Left(os, 1)
-        End If
-    End Sub
-    ''' <summary>
     ''' Only the first character is kept, and it is stored as _delimiterChar, which ExportToFile
     ''' writes after every cell.
     ''' </summary>
+    Public Sub SetFieldDelimiter(ByVal os As String)
+        If IsNothing(os) Then
+            _delimiterChar = String.Empty
+        Else
+            _delimiterChar = Left(os, 1)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Only the first character is kept, and it is stored as _quoteChar, which ExportToFile writes
+    ''' on both sides of every cell.
+    ''' </summary>
     Public Sub SetTextQualifier(ByVal os As String)
-        _delimiterChar = Left(os, 1)
+        _quoteChar = Left(os, 1)
     End Sub
     ''' <summary>
     ''' When os is not a progress bar, the previous target is kept but no longer updated.

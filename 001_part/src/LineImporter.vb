@@ -34,6 +34,8 @@ Public Property Text() As String
         Dim str10 As String
         Dim str11 As String
         Try
+            ' Cleared first, so a COM failure's message below stays on the status label.
+            My.Forms.MainForm.StatusLabel.Text = String.Empty
             gobjDic = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
             gobjDic2 = gobjDic.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
             Value = My.Forms.MainForm.InputText 'whole record
@@ -55,16 +57,13 @@ Public Property Text() As String
                 ReDim Preserve gvarParse(glngParseNumber)
                 gvarParse(0) = gstrParseText
                 If gstrParse <> String.Empty Then
-                    Dim lngStart As Short
-                    Dim lngLoc As Short
+                    Dim lngStart As Integer
+                    Dim lngLoc As Integer
                     Dim strTemp As String
                     lngStart = 0
                     ' Searching the text with one delimiter appended means the last field is found
                     ' even without a trailing delimiter. For "ab,cd" and ",", the search runs over
-                    ' "ab,cd,", finds 3 and then 6, and so yields "ab" and "cd". InStr returns an
-                    ' Integer that is stored in a Short, so a delimiter position past 32767 raises
-                    ' OverflowException. That exception is not caught here, so it leaves the
-                    ' setter after Finally runs.
+                    ' "ab,cd,", finds 3 and then 6, and so yields "ab" and "cd".
                     lngLoc = InStr(lngStart + 1, gstrParseText & gstrParse, gstrParse)
                     If lngLoc > 0 Then
                         ' A slice runs from lngStart + 1 for lngLoc - 1 - lngStart characters.
@@ -88,9 +87,8 @@ Public Property Text() As String
                         End If
                     End If
                     lngStart = lngLoc
-                    ' Once no delimiter is left, this jumps past the With block. The record is
-                    ' filled and saved only when all twelve slices are found; a shorter line skips
-                    ' the store, though Finally still runs.
+                    ' Once no delimiter is left, this jumps past the remaining searches to the
+                    ' With block, which saves the slices found.
                     If lngLoc = 0 Then GoTo ENDPARSE
                     lngLoc = InStr(lngStart + 1, gstrParseText & gstrParse, gstrParse)
                     If lngLoc > 0 Then
@@ -275,10 +273,12 @@ Public Property Text() As String
                     glngParseNumber = 1
                     ReDim Preserve gvarParse(glngParseNumber)
                     gvarParse(1) = gstrParseText
+                    str00 = gstrParseText
                 End If
             End If
 
             ' Columns are filled in field order, so field n goes to the nth named column.
+ENDPARSE:
             With gobjDic2
                 .Activate()
                 .Parent(StringTable.GetString(-1176785752)).Value = str00    '1
@@ -296,13 +296,11 @@ Public Property Text() As String
 
                 .ActivateWithOptions(1, False)
             End With
-ENDPARSE:
         Catch ex As Runtime.InteropServices.COMException
             My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
         Finally
-            ' Finally runs on every path, including the GoTo ENDPARSE exit, so the store objects
-            ' are minimized and released even when the record is not saved.
-            My.Forms.MainForm.StatusLabel.Text = String.Empty
+            ' Finally runs on every path, so the store objects are minimized and released even
+            ' when the record is not saved.
             If gobjDic2 IsNot Nothing Then
                 gobjDic2.Minimize()
             End If
@@ -311,10 +309,12 @@ ENDPARSE:
             If gobjDic IsNot Nothing Then
                 gobjDic.Release()
             End If
-            ' The fields still hold the released wrappers afterwards, and the next Text assignment
-            ' replaces them with new ones.
+            ' The fields are cleared afterwards, so the next Text assignment starts without the
+            ' released wrappers.
             If gobjDic2 IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(gobjDic2)
             If gobjDic IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(gobjDic)
+            gobjDic2 = Nothing
+            gobjDic = Nothing
         End Try
     End Set
 End Property

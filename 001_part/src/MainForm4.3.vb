@@ -47,8 +47,8 @@ Partial Friend NotInheritable Class MainForm4
 
     ''' <summary>
     ''' Shows the chosen file's path with the application's default\bad folder prefix cut off, by
-    ''' character count. Any exception, including a length too large for Short, ends the handler
-    ''' with no message.
+    ''' character count. Cancel keeps the path. Any exception, including a length too large for
+    ''' Short, ends the handler with its message.
     ''' </summary>
     Private Sub OnBrowseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _browseButton.Click
         Try
@@ -56,7 +56,7 @@ Partial Friend NotInheritable Class MainForm4
             dns.InitialDirectory = My.Application.Info.DirectoryPath & "\default\bad"
             dns.FileName = "OID images"
             With dns
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
                 ' Len of an empty or Nothing name is 0, so the previous _connectionString is kept.
                 If Len(.FileName) > 0 Then
                     _connectionString = .FileName
@@ -78,6 +78,7 @@ Partial Friend NotInheritable Class MainForm4
 
             End With
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

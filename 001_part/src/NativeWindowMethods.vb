@@ -11,7 +11,7 @@ Module NativeWindowMethods
     ''' Changes the window class, so every window of that class is affected.
     ''' </summary>
     Private Declare Function SetClassLong Lib "user32" Alias "SetClassLongA" (ByVal hwnd As Integer, ByVal nIndex As Integer, ByVal dwNewLong As Integer) As Integer
-    Public Declare Function InvalidateRect Lib "user32" (ByVal hWnd As Integer, ByRef lpRect As Integer, ByVal bErase As Integer) As Integer
+    Public Declare Function InvalidateRect Lib "user32" (ByVal hWnd As Integer, ByVal lpRect As Integer, ByVal bErase As Integer) As Integer
     ''' <summary>
     ''' crColor is a COLORREF in &amp;H00BBGGRR order, so pure red is &amp;HFF.
     ''' </summary>

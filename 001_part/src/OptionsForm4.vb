@@ -25,7 +25,7 @@ Partial Friend NotInheritable Class OptionsForm4
     Public Function GetPathTag(ByRef TStr As Object) As Object
         _cachedValue = CreateObject("Scripting.FileSystemObject", String.Empty)
         ' The result is the input with "|F" added when this test succeeds, otherwise "|D".
-        If _cachedValue.GetFile(TStr) Then
+        If _cachedValue.FileExists(TStr) Then
             _concatenatedValue = TStr & "|F"
         Else
             _concatenatedValue = TStr & "|D"
@@ -134,14 +134,14 @@ Partial Friend NotInheritable Class OptionsForm4
             FileOpenDialog.InitialDirectory = My.Application.Info.DirectoryPath & "\data\"
             FileOpenDialog.FileName = "*.dat"
             With FileOpenDialog
-                .ShowDialog() 'ShowOpen
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub 'ShowOpen
                 ' An empty FileName leaves _connectionString at its previous value, so the text
                 ' box shows that earlier path.
                 If Len(.FileName) > 0 Then _connectionString = .FileName
                 st18 = My.Application.Info.DirectoryPath & "\data\"
                 ut18 = Len(st18)
                 ' Len returns Integer but these are Short. A longer path raises an overflow, and
-                ' the empty Catch then leaves the text box unchanged.
+                ' the Catch then reports it and leaves the text box unchanged.
                 lt18 = Len(_connectionString)
                 rt18 = lt18 - ut18
                 ' Takes the last rt18 characters, which is the path relative to the data folder.
@@ -152,6 +152,7 @@ Partial Friend NotInheritable Class OptionsForm4
 
             End With
         Catch
+            my_errs()
         Finally
         End Try
     End Sub

@@ -21,7 +21,7 @@ Module PrinterNative
     ''' Callers usually pass cbBuf 0 first, read the required size from pcbNeeded, and then call
     ''' again with a buffer of that size.
     ''' </summary>
-    Public Declare Function EnumPrintersA Lib "winspool.drv" (ByVal dwFlags As Integer, ByRef lpszName As String, ByVal dwLevel As Integer, ByRef lpPrinters As Object, ByVal cbBuf As Integer, ByRef pcbNeeded As Integer, ByRef pcReturned As Integer) As Integer
+    Public Declare Function EnumPrintersA Lib "winspool.drv" (ByVal dwFlags As Integer, ByRef lpszName As String, ByVal dwLevel As Integer, ByVal lpPrinters As Byte(), ByVal cbBuf As Integer, ByRef pcbNeeded As Integer, ByRef pcReturned As Integer) As Integer
     Public Declare Function SendMessageA Lib "user32" (ByVal hWnd As Integer, ByVal Msg As Integer, ByVal wParam As Integer, ByRef lParam As Object) As Integer
     ''' <summary>
     ''' lpString2 is the source address passed as a number, and its text is copied into lpString1.

@@ -52,6 +52,8 @@ Friend NotInheritable Class TextRecord
             Dim fField13 As String
 
             Try
+                ' Cleared first, so a COM failure's message below stays on the status label.
+                My.Forms.MainForm.StatusLabel.Text = ""
 
                 ' The database file is looked up next to the executable, so the path follows
                 ' wherever the application is installed.
@@ -67,21 +69,19 @@ Friend NotInheritable Class TextRecord
                 fieldValues(0) = textValue
                 If textValue <> "" Then
 
-                    Dim fStartIndex As Short
-                    Dim fEndIndex As Short
+                    Dim fStartIndex As Integer
+                    Dim fEndIndex As Integer
                     Dim fString As String
 
                     fieldCount = 0
                     ReDim Preserve fieldValues(fieldCount)
                     fieldValues(0) = textValue
-                    ' With no separator the whole text counts as one field. None of fField1 to
-                    ' fField13 is set on this path, so every column receives Nothing.
+                    ' With no separator the whole text counts as one field, and fField1 takes it.
                     If separator <> "" Then
                         fStartIndex = 0
                         ' Appending the separator lets the last field end on a match. For text
                         ' "ab,c" and ",", the search runs over "ab,c," and returns 3, then 5. Once
-                        ' the start passes the string's length, InStr returns 0. Positions are
-                        ' held in Short, so text longer than 32,767 characters cannot be indexed.
+                        ' the start passes the string's length, InStr returns 0.
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
                             ' The length is the separator position minus the previous separator
@@ -101,8 +101,8 @@ Friend NotInheritable Class TextRecord
                         End If
                         ' The next search starts one character past this separator.
                         fStartIndex = fEndIndex
-                        ' Leaving here still runs Finally, which releases both COM objects.
-                        If fEndIndex = 0 Then Exit Property
+                        ' A zero means the last field has been read: the fields found are written.
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -116,7 +116,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -130,7 +130,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -144,7 +144,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -158,7 +158,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -172,7 +172,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -186,7 +186,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -200,7 +200,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -214,7 +214,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -228,7 +228,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -242,7 +242,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         fEndIndex = InStr(fStartIndex + 1, textValue & separator, separator)
                         If fEndIndex > 0 Then
@@ -256,7 +256,7 @@ Friend NotInheritable Class TextRecord
                             End If
                         End If
                         fStartIndex = fEndIndex
-                        If fEndIndex = 0 Then Exit Property
+                        If fEndIndex = 0 Then GoTo Done
 
                         ' This is the thirteenth and last field. Text after its separator is never
                         ' split and survives only in element 0.
@@ -276,6 +276,7 @@ Friend NotInheritable Class TextRecord
                         fieldCount = 1
                         ReDim Preserve fieldValues(fieldCount)
                         fieldValues(1) = textValue
+                        fField1 = textValue
                     End If
 
                 Else
@@ -288,6 +289,7 @@ Friend NotInheritable Class TextRecord
                 ' Columns are filled in field order, and a field that was never reached stays
                 ' Nothing. The column names and the options value passed to ActivateWithOptions
                 ' come from the string table and the caller's conventions.
+Done:
                 display.Activate()
                 display.Parent(StringTable.GetString(-1176785752)).Value = fField1
                 display.Parent(StringTable.GetString(-1176785731)).Value = fField2
@@ -309,14 +311,16 @@ Friend NotInheritable Class TextRecord
                 ' has run.
                 My.Forms.MainForm.StatusLabel.Text = "The oid table doesn't exist. Please simulate the configuration."
             Finally
-                ' Finally runs on every exit, including the Exit Property calls inside the split.
-                My.Forms.MainForm.StatusLabel.Text = ""
+                ' Finally runs on every exit, including a failure before either object exists.
                 ' Minimize and Release must be called before ReleaseComObject, because the runtime
                 ' wrapper cannot be used once it has been released.
                 If Not display Is Nothing Then display.Minimize()
                 If Not queryProvider Is Nothing Then queryProvider.Release()
                 If Not display Is Nothing Then ReleaseComObject(display)
                 If Not queryProvider Is Nothing Then ReleaseComObject(queryProvider)
+                ' The next call starts without the released wrappers.
+                display = Nothing
+                queryProvider = Nothing
             End Try
         End Set
     End Property
