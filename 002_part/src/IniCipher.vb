@@ -321,7 +321,6 @@ Public NotInheritable Class IniCipher
 
         'Make paths for winapi 
         EnsureIniValue(VB.LCase(My.Application.Info.AssemblyName), "winapipath", Application.StartupPath & "\" & Me.ExecDate & "\" & VB.LCase(My.Application.Info.AssemblyName) & ".log", String.Empty)
-        EnsureIniValue(VB.LCase(My.Application.Info.AssemblyName), "winapipath", Application.StartupPath & "\" & Me.ExecDate & "\" & VB.LCase(My.Application.Info.AssemblyName) & ".log", String.Empty)
 
     End Sub
 
