@@ -8,7 +8,7 @@ Partial Friend NotInheritable Class MainForm4
     ''' <summary>
     ''' The four branches cover every pairing of the SMTP setting and the box's state.
     ''' </summary>
-    Private Sub OnOptionOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailCheck.Click
+    Private Sub OnMailCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailCheck.Click
         Dim ChkState As CheckState = _mailCheck.CheckState
         If (My.Forms.MainForm.IsOntRunning = True And _mailCheck.Checked = False) Then
             MsgBox(My.Resources.NotifierEa & " E-mails", MsgBoxStyle.Information)
@@ -22,7 +22,7 @@ Partial Friend NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnStatusButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _smsCheck.Click
+    Private Sub OnSmsCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _smsCheck.Click
         If (My.Forms.MainForm.IsAlarmRunning = True) Then
             MessageBox.Show(My.Resources.NotifierEa & " par téléphone!")
         ElseIf (My.Forms.MainForm.IsAlarmRunning = False) Then
@@ -32,7 +32,7 @@ Partial Friend NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnOptionTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _popupCheck.Click
+    Private Sub OnPopupCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _popupCheck.Click
         Dim ChkState As CheckState = _popupCheck.CheckState
         If (My.Forms.MainForm.IsOltRunning = True And _popupCheck.Checked = False) Then
             MsgBox(My.Resources.PopupNotif, MsgBoxStyle.Information)
