@@ -9,7 +9,6 @@ Partial Friend NotInheritable Class MainForm4
     ''' The four branches cover every pairing of the SMTP setting and the box's state.
     ''' </summary>
     Private Sub OnMailCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailCheck.Click
-        Dim ChkState As CheckState = _mailCheck.CheckState
         If (My.Forms.MainForm.IsOntRunning = True And _mailCheck.Checked = False) Then
             MsgBox(My.Resources.NotifierEa & " E-mails", MsgBoxStyle.Information)
         ElseIf (My.Forms.MainForm.IsOntRunning = True And _mailCheck.Checked = True) Then
@@ -33,7 +32,6 @@ Partial Friend NotInheritable Class MainForm4
     End Sub
 
     Private Sub OnPopupCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _popupCheck.Click
-        Dim ChkState As CheckState = _popupCheck.CheckState
         If (My.Forms.MainForm.IsOltRunning = True And _popupCheck.Checked = False) Then
             MsgBox(My.Resources.PopupNotif, MsgBoxStyle.Information)
         ElseIf (My.Forms.MainForm.IsOltRunning = True And _popupCheck.Checked = True) Then
@@ -74,7 +72,7 @@ Partial Friend NotInheritable Class MainForm4
                 ' backslash. A file outside that folder just yields its last characters.
                 lngSlsh = lngFic - lngRep
                 strFile = Microsoft.VisualBasic.Right(_connectionString, lngSlsh)
-                _databaseBox.Text = strFile.ToString
+                _databaseBox.Text = strFile
 
             End With
         Catch ex As Exception
