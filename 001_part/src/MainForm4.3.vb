@@ -1,7 +1,7 @@
 Partial Friend NotInheritable Class MainForm4
     Inherits System.Windows.Forms.Form
 
-    Public dns As OpenFileDialog
+    Public BrowseDialog As OpenFileDialog
 
     ' Rajoutez cette variable au niveau de la classe:
 
@@ -51,9 +51,9 @@ Partial Friend NotInheritable Class MainForm4
     Private Sub OnBrowseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _browseButton.Click
         Try
             MsgBox(My.Application.Info.DirectoryPath & "\default\bad")
-            dns.InitialDirectory = My.Application.Info.DirectoryPath & "\default\bad"
-            dns.FileName = "OID images"
-            With dns
+            BrowseDialog.InitialDirectory = My.Application.Info.DirectoryPath & "\default\bad"
+            BrowseDialog.FileName = "OID images"
+            With BrowseDialog
                 If .ShowDialog() <> DialogResult.OK Then Exit Sub
                 ' Len of an empty or Nothing name is 0, so the previous _connectionString is kept.
                 If Len(.FileName) > 0 Then

@@ -6,7 +6,7 @@ Partial Friend NotInheritable Class MainForm4
         Me._components = New System.ComponentModel.Container
         Me.ToolTips = New System.Windows.Forms.ToolTip(Me._components)
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
-        Me.dns = New System.Windows.Forms.OpenFileDialog
+        Me.BrowseDialog = New System.Windows.Forms.OpenFileDialog
         Me._timeoutBox = New System.Windows.Forms.TextBox
         Me._timeoutLabel = New System.Windows.Forms.Label
         Me._userLabel = New System.Windows.Forms.Label
