@@ -105,12 +105,12 @@ Partial Friend NotInheritable Class MainForm2
     ''' do not survive. VBByRefStr passes the String by reference, letting native code write back
     ''' into it. A return value above 32 means success; 32 or less is an error code.
     ''' </summary>
-    Private Declare Ansi Function ShellExecuteA Lib "shell32.dll" Alias "ShellExecuteA"(ByVal p0 As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef p1 As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef p2 As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef p3 As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef p4 As String, ByVal p5 As Integer) As Integer
+    Private Declare Ansi Function ShellExecuteA Lib "shell32.dll" Alias "ShellExecuteA"(ByVal hwnd As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpOperation As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpFile As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpParameters As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     ''' <summary>
     ''' Returns nonzero on success and zero on failure, and takes a handle obtained from the service
     ''' control manager.
     ''' </summary>
-    Private Declare Ansi Function CloseServiceHandle Lib "advapi32.dll" Alias "CloseServiceHandle"(ByVal p0 As Integer) As Integer
+    Private Declare Ansi Function CloseServiceHandle Lib "advapi32.dll" Alias "CloseServiceHandle"(ByVal hSCObject As Integer) As Integer
 #End Region
 
 End Class
