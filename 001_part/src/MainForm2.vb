@@ -26,12 +26,10 @@ Partial Friend NotInheritable Class MainForm2
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        Dim isDisposing As Boolean = disposing
         ' When disposing is False the call comes from the finalizer. Components may already be
         ' finalized by then, so it is left alone.
-        If isDisposing Then
-            Dim hasComponents As Boolean = Components IsNot Nothing
-            If hasComponents Then Components.Dispose()
+        If disposing Then
+            If Components IsNot Nothing Then Components.Dispose()
         End If
         ' Always called, so the window handle and base resources are released even when Components
         ' is Nothing.
