@@ -534,7 +534,7 @@ Partial Class DesktopToolForm
         Me.btnFilter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnFilter.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnFilter.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.btnFilter.Image = CType(Resources2.GetBitmap72(), System.Drawing.Image)
+        Me.btnFilter.Image = Resources2.GetBitmap72()
         Me.btnFilter.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnFilter.Location = New System.Drawing.Point(166, 10)
         Me.btnFilter.Name = "btnFilter"
@@ -560,7 +560,7 @@ Partial Class DesktopToolForm
         Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button4.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.Button4.Image = CType(Resources2.GetBitmap39(), System.Drawing.Image)
+        Me.Button4.Image = Resources2.GetBitmap39()
         Me.Button4.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Button4.Location = New System.Drawing.Point(1047, 10)
         Me.Button4.Name = "Button4"
@@ -578,7 +578,7 @@ Partial Class DesktopToolForm
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.Button1.Image = CType(Resources2.GetBitmap43(), System.Drawing.Image)
+        Me.Button1.Image = Resources2.GetBitmap43()
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Button1.Location = New System.Drawing.Point(10, 10)
         Me.Button1.Name = "Button1"
