@@ -1,10 +1,8 @@
 Partial Friend NotInheritable Class MainForm8
     Inherits System.Windows.Forms.Form
 
-    ' The handlers that the setters wire. Where the twin control of OptionsForm6 has a handler (EX.vb), this
-    ' one does what it does with this form's controls: FirstButton closes (CancelClick), ThirdButton resets and
-    ' closes (ResetAndClose; this form holds no connection), the 28th to 30th boxes are the two check validators
-    ' and the alarm box. The rest stay empty, like HandleEmptyClick.
+    ' The handlers that the setters wire. FirstButton closes, ThirdButton resets and closes (this form holds no
+    ' connection), the 28th to 30th boxes are the two check validators and the alarm box. The rest stay empty.
 
     Private Sub FirstButton_Click(sender As Object, e As EventArgs)
         Me.Close()
