@@ -1,15 +1,14 @@
 Partial Friend NotInheritable Class MainForm4
     Inherits System.Windows.Forms.Form
 
-    Public dns As OpenFileDialog
+    Public BrowseDialog As OpenFileDialog
 
     ' Rajoutez cette variable au niveau de la classe:
 
     ''' <summary>
     ''' The four branches cover every pairing of the SMTP setting and the box's state.
     ''' </summary>
-    Private Sub OnOptionOneClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailCheck.Click
-        Dim ChkState As CheckState = _mailCheck.CheckState
+    Private Sub OnMailCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _mailCheck.Click
         If (My.Forms.MainForm.IsOntRunning = True And _mailCheck.Checked = False) Then
             MsgBox(My.Resources.NotifierEa & " E-mails", MsgBoxStyle.Information)
         ElseIf (My.Forms.MainForm.IsOntRunning = True And _mailCheck.Checked = True) Then
@@ -22,7 +21,7 @@ Partial Friend NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnStatusButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _smsCheck.Click
+    Private Sub OnSmsCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _smsCheck.Click
         If (My.Forms.MainForm.IsAlarmRunning = True) Then
             MessageBox.Show(My.Resources.NotifierEa & " par téléphone!")
         ElseIf (My.Forms.MainForm.IsAlarmRunning = False) Then
@@ -32,8 +31,7 @@ Partial Friend NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnOptionTwoClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _popupCheck.Click
-        Dim ChkState As CheckState = _popupCheck.CheckState
+    Private Sub OnPopupCheckClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _popupCheck.Click
         If (My.Forms.MainForm.IsOltRunning = True And _popupCheck.Checked = False) Then
             MsgBox(My.Resources.PopupNotif, MsgBoxStyle.Information)
         ElseIf (My.Forms.MainForm.IsOltRunning = True And _popupCheck.Checked = True) Then
@@ -53,9 +51,9 @@ Partial Friend NotInheritable Class MainForm4
     Private Sub OnBrowseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _browseButton.Click
         Try
             MsgBox(My.Application.Info.DirectoryPath & "\default\bad")
-            dns.InitialDirectory = My.Application.Info.DirectoryPath & "\default\bad"
-            dns.FileName = "OID images"
-            With dns
+            BrowseDialog.InitialDirectory = My.Application.Info.DirectoryPath & "\default\bad"
+            BrowseDialog.FileName = "OID images"
+            With BrowseDialog
                 If .ShowDialog() <> DialogResult.OK Then Exit Sub
                 ' Len of an empty or Nothing name is 0, so the previous _connectionString is kept.
                 If Len(.FileName) > 0 Then
@@ -74,7 +72,7 @@ Partial Friend NotInheritable Class MainForm4
                 ' backslash. A file outside that folder just yields its last characters.
                 lngSlsh = lngFic - lngRep
                 strFile = Microsoft.VisualBasic.Right(_connectionString, lngSlsh)
-                _databaseBox.Text = strFile.ToString
+                _databaseBox.Text = strFile
 
             End With
         Catch ex As Exception
