@@ -60,9 +60,9 @@ Partial Friend NotInheritable Class OptionsForm4
     Public WithEvents RunButton As Button
     Public WithEvents SaveButton As Button
 
-    ''' <summary>Where PictureBox39_Click shows the chosen data file.</summary>
+    ''' <summary>Where RunButton_Click shows the chosen data file.</summary>
     Public WithEvents DataFileTextBox As TextBox
-    ''' <summary>The combo box that Text16_TextChanged_1 copies into the timeout box.</summary>
+    ''' <summary>The combo box that ThemeComboBox_SelectedIndexChanged copies into the timeout box.</summary>
     Public WithEvents ThemeComboBox As ComboBox
 
     Public Sub New()

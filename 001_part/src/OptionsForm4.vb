@@ -33,39 +33,39 @@ Partial Friend NotInheritable Class OptionsForm4
         Return _concatenatedValue
     End Function
 #Region "Change Text Button Menu"
-    Private Sub Text2_TextChanged(ByVal sen As Object, ByVal be As System.EventArgs) Handles OrderComboBox.TextChanged
+    Private Sub OrderComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderComboBox.TextChanged
         ParameterTextBox3.Text = OrderComboBox.Text
     End Sub
 
-    Private Sub Text12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.TextChanged
+    Private Sub TableComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.TextChanged
         ParameterTextBox4.Text = TableComboBox.Text
     End Sub
-    Private Sub Text14_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.TextChanged
+    Private Sub ColumnComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.TextChanged
         ParameterTextBox1.Text = ColumnComboBox.Text
     End Sub
-    Private Sub Text16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DatabaseComboBox.TextChanged
+    Private Sub DatabaseComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DatabaseComboBox.TextChanged
         ParameterTextBox2.Text = DatabaseComboBox.Text
     End Sub
-    Private Sub Text2_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderComboBox.SelectedIndexChanged
+    Private Sub OrderComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderComboBox.SelectedIndexChanged
         ParameterTextBox3.Text = OrderComboBox.Text
     End Sub
-    Private Sub Text12_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.SelectedIndexChanged
+    Private Sub TableComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.SelectedIndexChanged
         ParameterTextBox4.Text = TableComboBox.Text
     End Sub
-    Private Sub Text14_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.SelectedIndexChanged
+    Private Sub ColumnComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.SelectedIndexChanged
         ParameterTextBox1.Text = ColumnComboBox.Text
     End Sub
     ''' <summary>
-    ''' Unlike Text16_TextChanged, this copies the theme combo into the timeout box.
+    ''' Unlike DatabaseComboBox_TextChanged, this copies the theme combo into the timeout box.
     ''' </summary>
-    Private Sub Text16_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThemeComboBox.SelectedIndexChanged
+    Private Sub ThemeComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThemeComboBox.SelectedIndexChanged
         ParameterTextBox5.Text = ThemeComboBox.Text
     End Sub
 #End Region
     Private Sub ApplyProfile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectButton.Click
         ApplyProfile()
     End Sub
-    Private Sub PictureBox18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         LoadProfil()
         ' ADO raises an error when closing a connection that is not open, so _connection must be
         ' open at this point.
@@ -82,10 +82,10 @@ Partial Friend NotInheritable Class OptionsForm4
         End If
         Me.Close()
     End Sub
-    Private Sub PictureBox14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SchemaOption1.Click
+    Private Sub SchemaOption1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SchemaOption1.Click
 
     End Sub
-    Private Sub Check9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption1.Click
+    Private Sub FormatOption1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption1.Click
         Dim ver39 As CheckState = CType(FormatOption1.CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bTextData True, both
         ' checked and unchecked give the same message.
@@ -99,7 +99,7 @@ Partial Friend NotInheritable Class OptionsForm4
             MsgBox("Silahkan pilih jenis character data", MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub Check5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption2.Click
+    Private Sub FormatOption2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption2.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show("Item ini selalu selalu terpilih.")
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
@@ -109,7 +109,7 @@ Partial Friend NotInheritable Class OptionsForm4
             My.Forms.MainForm.StartAlarms()
         End If
     End Sub
-    Private Sub Check8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption3.Click
+    Private Sub FormatOption3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption3.Click
         Dim ver37 As CheckState = CType(FormatOption3.CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bLanConnection True,
         ' both checked and unchecked give the same message.
@@ -123,7 +123,7 @@ Partial Friend NotInheritable Class OptionsForm4
             MsgBox("Pilih Jenis koneksi", MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub PictureBox39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunButton.Click
+    Private Sub RunButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunButton.Click
         Dim st18 As String
         Dim ut18 As Short
         Dim lt18 As Short
@@ -156,7 +156,7 @@ Partial Friend NotInheritable Class OptionsForm4
         Finally
         End Try
     End Sub
-    Private Sub PictureBox17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub BrowseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         Me.Close()
     End Sub
     ''' <summary>Opens the connection with _connectionString when it is set and the connection is closed.</summary>
