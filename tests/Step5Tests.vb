@@ -161,7 +161,7 @@ Public Class Step5Tests
     End Sub
 
     <Theory>
-    <InlineData("OptionsForm4", "RunButton", "DataFileTextBox", "_connectionString", "*.dat", "\data\", "a.dat")>
+    <InlineData("OptionsForm4", "BrowseDataButton", "DataFileTextBox", "_connectionString", "*.dat", "\data\", "a.dat")>
     <InlineData("MainForm4", "_browseButton", "_databaseBox", "_connectionString", "OID images", "\default\bad", "/a.dat")>
     <InlineData("OptionsForm6", "ResetButton", "SecondaryTextBox", "_currentPath", "-1176796476", "-1176796428", "/a.dat")>
     Public Sub Browse_ShowsTheFilePastTheBaseFolder_CancelKeepsIt_AFileOutsideIsReported(ByVal name As String, ByVal button As String, ByVal box As String, ByVal field As String,

@@ -2,7 +2,7 @@ Partial Friend NotInheritable Class OptionsForm4
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents ButtonPanel As Panel
-    Friend WithEvents BrowseButton As Button
+    Friend WithEvents DiscardButton As Button
     Public WithEvents ConnectButton As Button
     Public WithEvents CloseButton As Button
     Public WithEvents SchemaOption1 As CheckBox
@@ -57,7 +57,7 @@ Partial Friend NotInheritable Class OptionsForm4
     Public WithEvents TableComboBox As ComboBox
     Public WithEvents ColumnComboBox As ComboBox
     Public WithEvents OrderComboBox As ComboBox
-    Public WithEvents RunButton As Button
+    Public WithEvents BrowseDataButton As Button
     Public WithEvents SaveButton As Button
 
     ''' <summary>Where RunButton_Click shows the chosen data file.</summary>
@@ -73,7 +73,7 @@ Partial Friend NotInheritable Class OptionsForm4
     Private Sub InitializeComponent()
         Me.FileOpenDialog = New System.Windows.Forms.OpenFileDialog
         Me.ButtonPanel = New System.Windows.Forms.Panel
-        Me.BrowseButton = New System.Windows.Forms.Button
+        Me.DiscardButton = New System.Windows.Forms.Button
         Me.ConnectButton = New System.Windows.Forms.Button
         Me.CloseButton = New System.Windows.Forms.Button
         Me.SchemaOption1 = New System.Windows.Forms.CheckBox
@@ -128,7 +128,7 @@ Partial Friend NotInheritable Class OptionsForm4
         Me.TableComboBox = New System.Windows.Forms.ComboBox
         Me.ColumnComboBox = New System.Windows.Forms.ComboBox
         Me.OrderComboBox = New System.Windows.Forms.ComboBox
-        Me.RunButton = New System.Windows.Forms.Button
+        Me.BrowseDataButton = New System.Windows.Forms.Button
         Me.SaveButton = New System.Windows.Forms.Button
         Me.DataFileTextBox = New System.Windows.Forms.TextBox
         Me.ThemeComboBox = New System.Windows.Forms.ComboBox
@@ -145,7 +145,7 @@ Partial Friend NotInheritable Class OptionsForm4
         'ButtonPanel
         '
         Me.ButtonPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
-        Me.ButtonPanel.Controls.Add(Me.BrowseButton)
+        Me.ButtonPanel.Controls.Add(Me.DiscardButton)
         Me.ButtonPanel.Controls.Add(Me.ConnectButton)
         Me.ButtonPanel.Controls.Add(Me.CloseButton)
         Me.ButtonPanel.Controls.Add(Me.SchemaOption1)
@@ -155,14 +155,14 @@ Partial Friend NotInheritable Class OptionsForm4
         Me.ButtonPanel.Size = New System.Drawing.Size(1234, 69)
         Me.ButtonPanel.TabIndex = 92
         '
-        'BrowseButton
+        'DiscardButton
         '
-        Me.BrowseButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.BrowseButton.Location = New System.Drawing.Point(322, 10)
-        Me.BrowseButton.Name = "BrowseButton"
-        Me.BrowseButton.Size = New System.Drawing.Size(150, 46)
-        Me.BrowseButton.TabIndex = 123
-        Me.BrowseButton.Text = "BATAL"
+        Me.DiscardButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.DiscardButton.Location = New System.Drawing.Point(322, 10)
+        Me.DiscardButton.Name = "DiscardButton"
+        Me.DiscardButton.Size = New System.Drawing.Size(150, 46)
+        Me.DiscardButton.TabIndex = 123
+        Me.DiscardButton.Text = "BATAL"
         '
         'ConnectButton
         '
@@ -603,7 +603,7 @@ Partial Friend NotInheritable Class OptionsForm4
         Me.ProviderGroup.Controls.Add(Me.TableComboBox)
         Me.ProviderGroup.Controls.Add(Me.ColumnComboBox)
         Me.ProviderGroup.Controls.Add(Me.OrderComboBox)
-        Me.ProviderGroup.Controls.Add(Me.RunButton)
+        Me.ProviderGroup.Controls.Add(Me.BrowseDataButton)
         Me.ProviderGroup.Controls.Add(Me.SaveButton)
         Me.ProviderGroup.Location = New System.Drawing.Point(852, 40)
         Me.ProviderGroup.Name = "ProviderGroup"
@@ -647,13 +647,13 @@ Partial Friend NotInheritable Class OptionsForm4
         Me.OrderComboBox.TabIndex = 21
         Me.OrderComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         '
-        'RunButton
+        'BrowseDataButton
         '
-        Me.RunButton.Location = New System.Drawing.Point(243, 27)
-        Me.RunButton.Name = "RunButton"
-        Me.RunButton.Size = New System.Drawing.Size(80, 29)
-        Me.RunButton.TabIndex = 20
-        Me.RunButton.Text = "EDIT"
+        Me.BrowseDataButton.Location = New System.Drawing.Point(243, 27)
+        Me.BrowseDataButton.Name = "BrowseDataButton"
+        Me.BrowseDataButton.Size = New System.Drawing.Size(80, 29)
+        Me.BrowseDataButton.TabIndex = 20
+        Me.BrowseDataButton.Text = "EDIT"
         '
         'SaveButton
         '
