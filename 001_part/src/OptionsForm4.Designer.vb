@@ -60,7 +60,7 @@ Partial Friend NotInheritable Class OptionsForm4
     Public WithEvents BrowseDataButton As Button
     Public WithEvents SaveButton As Button
 
-    ''' <summary>Where RunButton_Click shows the chosen data file.</summary>
+    ''' <summary>Where BrowseDataButton_Click shows the chosen data file.</summary>
     Public WithEvents DataFileTextBox As TextBox
     ''' <summary>The combo box that ThemeComboBox_SelectedIndexChanged copies into the timeout box.</summary>
     Public WithEvents ThemeComboBox As ComboBox

@@ -123,7 +123,7 @@ Partial Friend NotInheritable Class OptionsForm4
             MsgBox("Pilih Jenis koneksi", MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub RunButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseDataButton.Click
+    Private Sub BrowseDataButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseDataButton.Click
         Dim st18 As String
         Dim ut18 As Short
         Dim lt18 As Short
@@ -156,7 +156,7 @@ Partial Friend NotInheritable Class OptionsForm4
         Finally
         End Try
     End Sub
-    Private Sub BrowseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscardButton.Click
+    Private Sub DiscardButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscardButton.Click
         Me.Close()
     End Sub
     ''' <summary>Opens the connection with _connectionString when it is set and the connection is closed.</summary>
