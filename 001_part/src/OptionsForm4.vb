@@ -124,12 +124,11 @@ Partial Friend NotInheritable Class OptionsForm4
         End If
     End Sub
     Private Sub BrowseDataButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseDataButton.Click
-        Dim st18 As String
-        Dim ut18 As Short
-        Dim lt18 As Short
-        Dim rt18 As Short
-        Dim wts As String
-        Dim xt18 As Short
+        Dim dataFolder As String
+        Dim folderLength As Short
+        Dim pathLength As Short
+        Dim relativeLength As Short
+        Dim relativePath As String
         Try
             FileOpenDialog.InitialDirectory = My.Application.Info.DirectoryPath & "\data\"
             FileOpenDialog.FileName = "*.dat"
@@ -138,17 +137,17 @@ Partial Friend NotInheritable Class OptionsForm4
                 ' An empty FileName leaves _connectionString at its previous value, so the text
                 ' box shows that earlier path.
                 If Len(.FileName) > 0 Then _connectionString = .FileName
-                st18 = My.Application.Info.DirectoryPath & "\data\"
-                ut18 = Len(st18)
+                dataFolder = My.Application.Info.DirectoryPath & "\data\"
+                folderLength = Len(dataFolder)
                 ' Len returns Integer but these are Short. A longer path raises an overflow, and
                 ' the Catch then reports it and leaves the text box unchanged.
-                lt18 = Len(_connectionString)
-                rt18 = lt18 - ut18
-                ' Takes the last rt18 characters, which is the path relative to the data folder.
-                ' xt18 is never assigned, so it adds 0. For example, "C:\App\data\" (12) and
-                ' "C:\App\data\a.dat" (17) give rt18 = 5 and the result "a.dat".
-                wts = Microsoft.VisualBasic.Right(_connectionString, xt18 + rt18)
-                DataFileTextBox.Text = wts.ToString
+                pathLength = Len(_connectionString)
+                relativeLength = pathLength - folderLength
+                ' Takes the last relativeLength characters, which is the path relative to the data
+                ' folder. For example, "C:\App\data\" (12) and "C:\App\data\a.dat" (17) give
+                ' relativeLength = 5 and the result "a.dat".
+                relativePath = Microsoft.VisualBasic.Right(_connectionString, relativeLength)
+                DataFileTextBox.Text = relativePath
 
             End With
         Catch
