@@ -8,7 +8,6 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     ''' every condition tested.
     ''' </summary>
     Private Sub ValidateFirstCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox28.Click
-        Dim currentState As CheckState = _checkBox28.CheckState
         If My.Forms.MainForm.IsOntRunning = True And _checkBox28.Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
         ElseIf My.Forms.MainForm.IsOntRunning = True And _checkBox28.Checked = True Then
@@ -31,7 +30,6 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
     ''' This mirrors ValidateFirstCheckBoxes, using bwc and the second checkbox.
     ''' </summary>
     Private Sub ValidateSecondCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox30.Click
-        Dim currentState As CheckState = _checkBox30.CheckState
         If My.Forms.MainForm.IsOltRunning = True And _checkBox30.Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
         ElseIf My.Forms.MainForm.IsOltRunning = True And _checkBox30.Checked = True Then

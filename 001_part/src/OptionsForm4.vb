@@ -86,7 +86,6 @@ Partial Friend NotInheritable Class OptionsForm4
 
     End Sub
     Private Sub FormatOption1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption1.Click
-        Dim ver39 As CheckState = CType(FormatOption1.CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bTextData True, both
         ' checked and unchecked give the same message.
         If My.Forms.MainForm.IsOntRunning = True And FormatOption1.Checked = False Then
@@ -110,7 +109,6 @@ Partial Friend NotInheritable Class OptionsForm4
         End If
     End Sub
     Private Sub FormatOption3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption3.Click
-        Dim ver37 As CheckState = CType(FormatOption3.CheckState, CheckState)
         ' Every combination only shows a message and changes no state. With bLanConnection True,
         ' both checked and unchecked give the same message.
         If My.Forms.MainForm.IsOltRunning = True And FormatOption3.Checked = False Then
