@@ -89,12 +89,10 @@ Partial Friend NotInheritable Class OptionsForm8
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Managed components are released only when disposing is True. On the finalizer path they
         ' may already be collected.
-        Dim isDisposing As Boolean = disposing
-        If isDisposing Then
+        If disposing Then
             ' _components stays Nothing when the designer added no component that needs a
             ' container, so it is checked before use.
-            Dim hasComponents As Boolean = _components IsNot Nothing
-            If hasComponents Then
+            If _components IsNot Nothing Then
                 _components.Dispose()
             End If
         End If
