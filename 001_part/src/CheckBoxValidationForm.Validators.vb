@@ -4,8 +4,8 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
 #Region "Tabpage_quet_mang"
     ''' <summary>
     ''' Each branch pairs the stored flag with the checkbox's Checked value, so at most one message
-    ''' appears. VB's And evaluates both operands, so jtz() and the checkbox accessor run again in
-    ''' every condition tested.
+    ''' appears. VB's And evaluates both operands, so My.Forms.MainForm and the checkbox are read
+    ''' again in every condition tested.
     ''' </summary>
     Private Sub ValidateFirstCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox28.Click
         If My.Forms.MainForm.IsOntRunning = True And _checkBox28.Checked = False Then
@@ -27,7 +27,7 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
         End If
     End Sub
     ''' <summary>
-    ''' This mirrors ValidateFirstCheckBoxes, using bwc and the second checkbox.
+    ''' This mirrors ValidateFirstCheckBoxes, using IsOltRunning and the second checkbox.
     ''' </summary>
     Private Sub ValidateSecondCheckBoxes(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox30.Click
         If My.Forms.MainForm.IsOltRunning = True And _checkBox30.Checked = False Then

@@ -73,8 +73,8 @@ Partial Friend NotInheritable Class OptionsForm4
         Mbacadata()
         CloseButton.Visible = False
         FormatOption3.Checked = False
-        ' The main screen's direction label follows bDtRcv: True gives "Receive >", False gives
-        ' "<Send".
+        ' The main screen's direction label follows transaksiTerbuka: True gives "Receive >",
+        ' False gives "<Send".
         If My.Forms.MainForm.transaksiTerbuka = True Then
             My.Forms.MainForm.GetTransactionButton().Text = "Receive >"
         Else
@@ -86,7 +86,7 @@ Partial Friend NotInheritable Class OptionsForm4
 
     End Sub
     Private Sub FormatOption1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption1.Click
-        ' Every combination only shows a message and changes no state. With bTextData True, both
+        ' Every combination only shows a message and changes no state. With IsOntRunning True, both
         ' checked and unchecked give the same message.
         If My.Forms.MainForm.IsOntRunning = True And FormatOption1.Checked = False Then
             MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
@@ -109,7 +109,7 @@ Partial Friend NotInheritable Class OptionsForm4
         End If
     End Sub
     Private Sub FormatOption3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption3.Click
-        ' Every combination only shows a message and changes no state. With bLanConnection True,
+        ' Every combination only shows a message and changes no state. With IsOltRunning True,
         ' both checked and unchecked give the same message.
         If My.Forms.MainForm.IsOltRunning = True And FormatOption3.Checked = False Then
             MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
