@@ -18,7 +18,7 @@ Partial Friend NotInheritable Class CheckBoxValidationForm
             MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub ApplyStoredSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox29.Click
+    Private Sub ValidateAlarmCheckBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles _checkBox29.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
