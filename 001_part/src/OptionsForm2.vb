@@ -73,34 +73,34 @@ Partial Friend NotInheritable Class OptionsForm2
     ''' <summary>
     ''' The A suffix selects the ANSI entry points, so String arguments are marshalled as ANSI text.
     ''' </summary>
-    Private Declare Function ShellExecuteA Lib "shell32.dll" Alias "ShellExecuteA" (ByVal p0 As Integer, ByVal p1 As String, ByVal p2 As String, ByVal p3 As String, ByVal p4 As String, ByVal p5 As Integer) As Integer
+    Private Declare Function ShellExecuteA Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal operation As String, ByVal file As String, ByVal parameters As String, ByVal directory As String, ByVal showCmd As Integer) As Integer
     ''' <summary>
     ''' Every handle returned by OpenSCManagerA or OpenServiceA must be passed here exactly once, or
     ''' the service manager keeps it open.
     ''' </summary>
-    Private Declare Function CloseServiceHandle Lib "advapi32.dll" Alias "CloseServiceHandle" (ByVal p0 As Integer) As Integer
-    Private Declare Function QueryServiceStatus Lib "advapi32.dll" Alias "QueryServiceStatus" (ByVal p0 As Integer, ByRef p1 As ServiceStatus) As Integer
+    Private Declare Function CloseServiceHandle Lib "advapi32.dll" Alias "CloseServiceHandle" (ByVal hSCObject As Integer) As Integer
+    Private Declare Function QueryServiceStatus Lib "advapi32.dll" Alias "QueryServiceStatus" (ByVal hService As Integer, ByRef serviceStatus As ServiceStatus) As Integer
     ''' <summary>
-    ''' p0 is a handle from OpenSCManagerA and p2 is the access wanted on the service. It returns 0
-    ''' if the service is not installed or access is denied.
+    ''' hSCManager is a handle from OpenSCManagerA and desiredAccess is the access wanted on the
+    ''' service. It returns 0 if the service is not installed or access is denied.
     ''' </summary>
-    Private Declare Function OpenServiceA Lib "advapi32.dll" Alias "OpenServiceA" (ByVal p0 As Integer, ByVal p1 As String, ByVal p2 As Integer) As Integer
+    Private Declare Function OpenServiceA Lib "advapi32.dll" Alias "OpenServiceA" (ByVal hSCManager As Integer, ByVal serviceName As String, ByVal desiredAccess As Integer) As Integer
     ''' <summary>
-    ''' p0 is the machine name and p1 the database name. Nothing for either means the local machine
-    ''' and the active database. p2 is the requested access mask, and 0 is returned on failure.
+    ''' Nothing for machineName or databaseName means the local machine and the active database.
+    ''' desiredAccess is the requested access mask, and 0 is returned on failure.
     ''' </summary>
-    Private Declare Function OpenSCManagerA Lib "advapi32.dll" Alias "OpenSCManagerA" (ByVal p0 As String, ByVal p1 As String, ByVal p2 As Integer) As Integer
+    Private Declare Function OpenSCManagerA Lib "advapi32.dll" Alias "OpenSCManagerA" (ByVal machineName As String, ByVal databaseName As String, ByVal desiredAccess As Integer) As Integer
     ''' <summary>
-    ''' p1 is passed ByRef as the first element of a byte array that must hold at least p2 bytes. If
-    ''' the buffer is too small, the call returns 0 and p3 receives the size needed, so callers
-    ''' usually query once for the size and then again with a buffer of that size.
+    ''' serviceConfig is passed ByRef as the first element of a byte array that must hold at least
+    ''' bufSize bytes. If the buffer is too small, the call returns 0 and bytesNeeded receives the
+    ''' size needed, so callers usually query once for the size and then again with that size.
     ''' </summary>
-    Private Declare Function QueryServiceConfigA Lib "advapi32.dll" Alias "QueryServiceConfigA" (ByVal p0 As Integer, ByRef p1 As Byte, ByVal p2 As Integer, ByRef p3 As Integer) As Integer
+    Private Declare Function QueryServiceConfigA Lib "advapi32.dll" Alias "QueryServiceConfigA" (ByVal hService As Integer, ByRef serviceConfig As Byte, ByVal bufSize As Integer, ByRef bytesNeeded As Integer) As Integer
     ''' <summary>
-    ''' This copies the null-terminated ANSI string found at address p1 into p0. p0 must already be
-    ''' long enough, because lstrcpyA does not check the destination size.
+    ''' This copies the null-terminated ANSI string found at address source into destination. The
+    ''' destination must already be long enough, because lstrcpyA does not check its size.
     ''' </summary>
-    Private Declare Function lstrcpyA Lib "kernel32" Alias "lstrcpyA" (ByVal p0 As String, ByVal p1 As Integer) As Integer
+    Private Declare Function lstrcpyA Lib "kernel32" Alias "lstrcpyA" (ByVal destination As String, ByVal source As Integer) As Integer
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Sub New()
