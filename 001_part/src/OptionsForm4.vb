@@ -7,7 +7,7 @@ Partial Friend NotInheritable Class OptionsForm4
 #Region "Declaration"
     Private Declare Function ShellExecuteA Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     Public FileOpenDialog As Windows.Forms.OpenFileDialog
-    Private _cachedValue, _concatenatedValue As Object
+    Private _fileSystem, _concatenatedValue As Object
     Private _connectionString As String
     Private _connection As ADODB.Connection
 #End Region
@@ -23,9 +23,9 @@ Partial Friend NotInheritable Class OptionsForm4
     End Sub
 
     Public Function GetPathTag(ByRef TStr As Object) As Object
-        _cachedValue = CreateObject("Scripting.FileSystemObject", String.Empty)
+        _fileSystem = CreateObject("Scripting.FileSystemObject", String.Empty)
         ' The result is the input with "|F" added when this test succeeds, otherwise "|D".
-        If _cachedValue.FileExists(TStr) Then
+        If _fileSystem.FileExists(TStr) Then
             _concatenatedValue = TStr & "|F"
         Else
             _concatenatedValue = TStr & "|D"
