@@ -108,7 +108,7 @@ Partial Friend NotInheritable Class OptionsForm2
         ' Setting MdiParent makes this form an MDI child, so it opens inside the main window.
         ' WinForms throws ArgumentException if that form's IsMdiContainer is not True.
         ' InitializeComponent has to run before this line.
-        Me.MdiParent = CType(My.Forms.MainForm, Form)
+        Me.MdiParent = My.Forms.MainForm
         ' The main form is shown after the parent is assigned. An MDI child only appears inside
         ' its parent's client area, so it cannot be seen while the parent is hidden.
         My.Forms.MainForm.Show()
