@@ -62,7 +62,7 @@ Partial Friend NotInheritable Class OptionsForm4
 
     ''' <summary>Where BrowseDataButton_Click shows the chosen data file.</summary>
     Public WithEvents DataFileTextBox As TextBox
-    ''' <summary>The combo box that ThemeComboBox_SelectedIndexChanged copies into the timeout box.</summary>
+    ''' <summary>The combo box that ThemeComboBox_SelectedIndexChanged copies into ParameterTextBox5.</summary>
     Public WithEvents ThemeComboBox As ComboBox
 
     Public Sub New()

@@ -56,7 +56,7 @@ Partial Friend NotInheritable Class OptionsForm4
         ParameterTextBox1.Text = ColumnComboBox.Text
     End Sub
     ''' <summary>
-    ''' Unlike DatabaseComboBox_TextChanged, this copies the theme combo into the timeout box.
+    ''' Unlike DatabaseComboBox_TextChanged, this copies ThemeComboBox into ParameterTextBox5.
     ''' </summary>
     Private Sub ThemeComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThemeComboBox.SelectedIndexChanged
         ParameterTextBox5.Text = ThemeComboBox.Text
@@ -103,7 +103,7 @@ Partial Friend NotInheritable Class OptionsForm4
             MessageBox.Show("Item ini selalu selalu terpilih.")
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
             MsgBox("Harus terpilih. Jika ingin monitoring dengan arahtanda Send< pilih Menu Setting->Arah Data", MsgBoxStyle.Information)
-            ' The receive option is forced on after the message, so it ends up selected either
+            ' The alarms are started after the message, so IsAlarmRunning ends up True either
             ' way.
             My.Forms.MainForm.StartAlarms()
         End If
