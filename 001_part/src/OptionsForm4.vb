@@ -7,7 +7,7 @@ Partial Friend NotInheritable Class OptionsForm4
 #Region "Declaration"
     Private Declare Function ShellExecuteA Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
     Public FileOpenDialog As Windows.Forms.OpenFileDialog
-    Private _cachedValue, _concatenatedValue As Object
+    Private _fileSystem, _concatenatedValue As Object
     Private _connectionString As String
     Private _connection As ADODB.Connection
 #End Region
@@ -23,9 +23,9 @@ Partial Friend NotInheritable Class OptionsForm4
     End Sub
 
     Public Function GetPathTag(ByRef TStr As Object) As Object
-        _cachedValue = CreateObject("Scripting.FileSystemObject", String.Empty)
+        _fileSystem = CreateObject("Scripting.FileSystemObject", String.Empty)
         ' The result is the input with "|F" added when this test succeeds, otherwise "|D".
-        If _cachedValue.FileExists(TStr) Then
+        If _fileSystem.FileExists(TStr) Then
             _concatenatedValue = TStr & "|F"
         Else
             _concatenatedValue = TStr & "|D"
@@ -33,39 +33,39 @@ Partial Friend NotInheritable Class OptionsForm4
         Return _concatenatedValue
     End Function
 #Region "Change Text Button Menu"
-    Private Sub Text2_TextChanged(ByVal sen As Object, ByVal be As System.EventArgs) Handles OrderComboBox.TextChanged
+    Private Sub OrderComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderComboBox.TextChanged
         ParameterTextBox3.Text = OrderComboBox.Text
     End Sub
 
-    Private Sub Text12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.TextChanged
+    Private Sub TableComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.TextChanged
         ParameterTextBox4.Text = TableComboBox.Text
     End Sub
-    Private Sub Text14_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.TextChanged
+    Private Sub ColumnComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.TextChanged
         ParameterTextBox1.Text = ColumnComboBox.Text
     End Sub
-    Private Sub Text16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DatabaseComboBox.TextChanged
+    Private Sub DatabaseComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DatabaseComboBox.TextChanged
         ParameterTextBox2.Text = DatabaseComboBox.Text
     End Sub
-    Private Sub Text2_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderComboBox.SelectedIndexChanged
+    Private Sub OrderComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrderComboBox.SelectedIndexChanged
         ParameterTextBox3.Text = OrderComboBox.Text
     End Sub
-    Private Sub Text12_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.SelectedIndexChanged
+    Private Sub TableComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableComboBox.SelectedIndexChanged
         ParameterTextBox4.Text = TableComboBox.Text
     End Sub
-    Private Sub Text14_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.SelectedIndexChanged
+    Private Sub ColumnComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColumnComboBox.SelectedIndexChanged
         ParameterTextBox1.Text = ColumnComboBox.Text
     End Sub
     ''' <summary>
-    ''' Unlike Text16_TextChanged, this copies the theme combo into the timeout box.
+    ''' Unlike DatabaseComboBox_TextChanged, this copies ThemeComboBox into ParameterTextBox5.
     ''' </summary>
-    Private Sub Text16_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThemeComboBox.SelectedIndexChanged
+    Private Sub ThemeComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThemeComboBox.SelectedIndexChanged
         ParameterTextBox5.Text = ThemeComboBox.Text
     End Sub
 #End Region
     Private Sub ApplyProfile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectButton.Click
         ApplyProfile()
     End Sub
-    Private Sub PictureBox18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         LoadProfil()
         ' ADO raises an error when closing a connection that is not open, so _connection must be
         ' open at this point.
@@ -73,8 +73,8 @@ Partial Friend NotInheritable Class OptionsForm4
         Mbacadata()
         CloseButton.Visible = False
         FormatOption3.Checked = False
-        ' The main screen's direction label follows bDtRcv: True gives "Receive >", False gives
-        ' "<Send".
+        ' The main screen's direction label follows transaksiTerbuka: True gives "Receive >",
+        ' False gives "<Send".
         If My.Forms.MainForm.transaksiTerbuka = True Then
             My.Forms.MainForm.GetTransactionButton().Text = "Receive >"
         Else
@@ -82,12 +82,11 @@ Partial Friend NotInheritable Class OptionsForm4
         End If
         Me.Close()
     End Sub
-    Private Sub PictureBox14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SchemaOption1.Click
+    Private Sub SchemaOption1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SchemaOption1.Click
 
     End Sub
-    Private Sub Check9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption1.Click
-        Dim ver39 As CheckState = CType(FormatOption1.CheckState, CheckState)
-        ' Every combination only shows a message and changes no state. With bTextData True, both
+    Private Sub FormatOption1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption1.Click
+        ' Every combination only shows a message and changes no state. With IsOntRunning True, both
         ' checked and unchecked give the same message.
         If My.Forms.MainForm.IsOntRunning = True And FormatOption1.Checked = False Then
             MsgBox("Pilih salah satu karakter data", MsgBoxStyle.Information)
@@ -99,19 +98,18 @@ Partial Friend NotInheritable Class OptionsForm4
             MsgBox("Silahkan pilih jenis character data", MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub Check5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption2.Click
+    Private Sub FormatOption2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption2.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show("Item ini selalu selalu terpilih.")
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
             MsgBox("Harus terpilih. Jika ingin monitoring dengan arahtanda Send< pilih Menu Setting->Arah Data", MsgBoxStyle.Information)
-            ' The receive option is forced on after the message, so it ends up selected either
+            ' The alarms are started after the message, so IsAlarmRunning ends up True either
             ' way.
             My.Forms.MainForm.StartAlarms()
         End If
     End Sub
-    Private Sub Check8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption3.Click
-        Dim ver37 As CheckState = CType(FormatOption3.CheckState, CheckState)
-        ' Every combination only shows a message and changes no state. With bLanConnection True,
+    Private Sub FormatOption3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FormatOption3.Click
+        ' Every combination only shows a message and changes no state. With IsOltRunning True,
         ' both checked and unchecked give the same message.
         If My.Forms.MainForm.IsOltRunning = True And FormatOption3.Checked = False Then
             MsgBox("pilih salah satu Koneksi", MsgBoxStyle.Information)
@@ -123,13 +121,12 @@ Partial Friend NotInheritable Class OptionsForm4
             MsgBox("Pilih Jenis koneksi", MsgBoxStyle.Information)
         End If
     End Sub
-    Private Sub PictureBox39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunButton.Click
-        Dim st18 As String
-        Dim ut18 As Short
-        Dim lt18 As Short
-        Dim rt18 As Short
-        Dim wts As String
-        Dim xt18 As Short
+    Private Sub BrowseDataButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseDataButton.Click
+        Dim dataFolder As String
+        Dim folderLength As Short
+        Dim pathLength As Short
+        Dim relativeLength As Short
+        Dim relativePath As String
         Try
             FileOpenDialog.InitialDirectory = My.Application.Info.DirectoryPath & "\data\"
             FileOpenDialog.FileName = "*.dat"
@@ -138,17 +135,17 @@ Partial Friend NotInheritable Class OptionsForm4
                 ' An empty FileName leaves _connectionString at its previous value, so the text
                 ' box shows that earlier path.
                 If Len(.FileName) > 0 Then _connectionString = .FileName
-                st18 = My.Application.Info.DirectoryPath & "\data\"
-                ut18 = Len(st18)
+                dataFolder = My.Application.Info.DirectoryPath & "\data\"
+                folderLength = Len(dataFolder)
                 ' Len returns Integer but these are Short. A longer path raises an overflow, and
                 ' the Catch then reports it and leaves the text box unchanged.
-                lt18 = Len(_connectionString)
-                rt18 = lt18 - ut18
-                ' Takes the last rt18 characters, which is the path relative to the data folder.
-                ' xt18 is never assigned, so it adds 0. For example, "C:\App\data\" (12) and
-                ' "C:\App\data\a.dat" (17) give rt18 = 5 and the result "a.dat".
-                wts = Microsoft.VisualBasic.Right(_connectionString, xt18 + rt18)
-                DataFileTextBox.Text = wts.ToString
+                pathLength = Len(_connectionString)
+                relativeLength = pathLength - folderLength
+                ' Takes the last relativeLength characters, which is the path relative to the data
+                ' folder. For example, "C:\App\data\" (12) and "C:\App\data\a.dat" (17) give
+                ' relativeLength = 5 and the result "a.dat".
+                relativePath = Microsoft.VisualBasic.Right(_connectionString, relativeLength)
+                DataFileTextBox.Text = relativePath
 
             End With
         Catch
@@ -156,7 +153,7 @@ Partial Friend NotInheritable Class OptionsForm4
         Finally
         End Try
     End Sub
-    Private Sub PictureBox17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub DiscardButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DiscardButton.Click
         Me.Close()
     End Sub
     ''' <summary>Opens the connection with _connectionString when it is set and the connection is closed.</summary>
