@@ -108,12 +108,12 @@ Partial Friend NotInheritable Class DatabaseQueryForm
             MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
         End If
     End Sub
-    ''' <summary>Opens the connection with its connection string (_stringValueOne) when it is closed, and the
-    ''' recordset with the query (_stringValueThree); the form then counts as loaded.</summary>
+    ''' <summary>Opens the connection with its connection string (_connectionString) when it is closed, and the
+    ''' recordset with the query (_queryText); the form then counts as loaded.</summary>
     Private Sub RefreshData()
-        If _stringValueOne <> "" And _connection.State = 0 Then _connection.Open(_stringValueOne)
-        If _stringValueThree <> "" Then _recordset.Open(_stringValueThree, _connection)
-        _isLoading = True
+        If _connectionString <> "" And _connection.State = 0 Then _connection.Open(_connectionString)
+        If _queryText <> "" Then _recordset.Open(_queryText, _connection)
+        _isLoaded = True
     End Sub
 
     Private Sub BeforeDisconnect()
@@ -122,7 +122,7 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub AfterDisconnect()
-        _isLoading = False
-        _stringValueFour = ""
+        _isLoaded = False
+        _statusText = ""
     End Sub
 End Class

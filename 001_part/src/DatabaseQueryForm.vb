@@ -107,11 +107,11 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     ''' <summary>
     ''' Dim at class level makes these fields Private. Both start as False until code sets them.
     ''' </summary>
-    Dim _isLoading, _isDirty As Boolean
+    Dim _isLoaded, _isDirty As Boolean
     ''' <summary>
     ''' These six strings start as Nothing, not as empty strings, until something assigns them.
     ''' </summary>
-    Private _stringValueOne, _stringValueTwo, _stringValueThree, _stringValueFour, _stringValueFive, _stringValueSix As String
+    Private _connectionString, _tableName, _queryText, _statusText, _filePath, _outputPath As String
 
     ''' <summary>
     ''' Declare Ansi converts string arguments to the system ANSI code page before the call.
