@@ -72,7 +72,6 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub ValidateFirstCheckState(sender As Object, e As EventArgs) Handles Section5Option1.Click
-        Dim selected As CheckState = Section5Option1.CheckState
         ' Each pairing of layanan with the box's Checked state has its own message.
         If My.Forms.MainForm.IsOntRunning = True And Section5Option1.Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
@@ -97,7 +96,6 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub ValidateSecondCheckState(sender As Object, e As EventArgs) Handles Section5Option3.Click
-        Dim selected As CheckState = Section5Option3.CheckState
         If My.Forms.MainForm.IsOltRunning = True And Section5Option3.Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
         ElseIf My.Forms.MainForm.IsOltRunning = True And Section5Option3.Checked = True Then
