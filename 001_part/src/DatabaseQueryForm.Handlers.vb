@@ -72,7 +72,7 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub ValidateFirstCheckState(sender As Object, e As EventArgs) Handles Section5Option1.Click
-        ' Each pairing of layanan with the box's Checked state has its own message.
+        ' Each pairing of IsOntRunning with the box's Checked state has its own message.
         If My.Forms.MainForm.IsOntRunning = True And Section5Option1.Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
         ElseIf My.Forms.MainForm.IsOntRunning = True And Section5Option1.Checked = True Then
@@ -85,8 +85,8 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub CheckPendingUpdates(sender As Object, e As EventArgs) Handles Section5Option2.Click
-        ' MsgBox is modal, so tambahalur runs only after the message is dismissed, and only when
-        ' alur is False.
+        ' MsgBox is modal, so StartAlarms runs only after the message is dismissed, and only when
+        ' IsAlarmRunning is False.
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then

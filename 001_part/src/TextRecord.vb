@@ -59,7 +59,7 @@ Friend NotInheritable Class TextRecord
                 ' wherever the application is installed.
                 queryProvider = CType(ComBootstrap.ApplicationFactory, IObjectFactory).CreateObject(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
                 display = queryProvider.Open(StringTable.GetString(-1176785727), Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
-                ' The stored text always comes from the main form's mPackData.
+                ' The stored text always comes from the main form's InputText.
                 Value = My.Forms.MainForm.InputText
                 textValue = Value
                 fieldCount = 0
