@@ -14,7 +14,7 @@ Friend NotInheritable Class ServiceChooserForm
         BottomPanel.Select()
     End Sub
 
-    Private Sub cl()
+    Private Sub CloseForm()
         Close()
     End Sub
 
