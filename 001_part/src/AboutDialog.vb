@@ -49,7 +49,7 @@ Public NotInheritable Class AboutDialog
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
         Me.Close()
     End Sub
 End Class

@@ -61,15 +61,15 @@ Friend NotInheritable Class ServiceChooserForm
         Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles OptionTwoButton.Click
+    Private Sub OptionTwoButton_Click(sender As Object, e As EventArgs) Handles OptionTwoButton.Click
         cmdOKPays()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles OptionThreeButton.Click
+    Private Sub OptionThreeButton_Click(sender As Object, e As EventArgs) Handles OptionThreeButton.Click
         cmdOKRue()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles OptionOneButton.Click
+    Private Sub OptionOneButton_Click(sender As Object, e As EventArgs) Handles OptionOneButton.Click
         cmdOKVille()
     End Sub
 
