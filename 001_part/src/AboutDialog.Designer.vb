@@ -214,7 +214,7 @@ Partial Class AboutDialog
         'LogoBox
         '
         Me.LogoBox.Cursor = System.Windows.Forms.Cursors.Default
-        Me.LogoBox.Image = CType(Resources2.GetBitmap74(), System.Drawing.Image)
+        Me.LogoBox.Image = Resources2.GetBitmap74()
         Me.LogoBox.Location = New System.Drawing.Point(16, 16)
         Me.LogoBox.Name = "PictureBox3"
         Me.LogoBox.Size = New System.Drawing.Size(48, 48)
@@ -239,7 +239,7 @@ Partial Class AboutDialog
         Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CloseButton.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CloseButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CloseButton.Image = CType(Resources2.GetBitmap39(), System.Drawing.Image)
+        Me.CloseButton.Image = Resources2.GetBitmap39()
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.CloseButton.Location = New System.Drawing.Point(10, 10)
         Me.CloseButton.Name = "btnExportToExcel"

@@ -302,7 +302,7 @@ Partial NotInheritable Class DetailsForm
         'LogoBox
         '
         Me.LogoBox.Cursor = System.Windows.Forms.Cursors.Default
-        Me.LogoBox.Image = CType(Resources2.GetBitmap74(), System.Drawing.Image)
+        Me.LogoBox.Image = Resources2.GetBitmap74()
         Me.LogoBox.Location = New System.Drawing.Point(24, 24)
         Me.LogoBox.Name = "PictureBox23"
         Me.LogoBox.Size = New System.Drawing.Size(48, 48)
@@ -364,7 +364,7 @@ Partial NotInheritable Class DetailsForm
         Me.CancelButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CancelButton.Font = New System.Drawing.Font("Arial Rounded MT Bold", 11.25!)
         Me.CancelButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CancelButton.Image = CType(Resources2.GetBitmap39(), System.Drawing.Image)
+        Me.CancelButton.Image = Resources2.GetBitmap39()
         Me.CancelButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.CancelButton.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.CancelButton.Location = New System.Drawing.Point(10, 10)
@@ -378,7 +378,7 @@ Partial NotInheritable Class DetailsForm
         'FooterLogoBox
         '
         Me.FooterLogoBox.Cursor = System.Windows.Forms.Cursors.Default
-        Me.FooterLogoBox.Image = CType(Resources2.GetBitmap26(), System.Drawing.Image)
+        Me.FooterLogoBox.Image = Resources2.GetBitmap26()
         Me.FooterLogoBox.Location = New System.Drawing.Point(40, 30)
         Me.FooterLogoBox.Name = "PictureBox17"
         Me.FooterLogoBox.Size = New System.Drawing.Size(48, 48)
