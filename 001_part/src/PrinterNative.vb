@@ -1,6 +1,6 @@
 Module PrinterNative
 
-    Public Structure PrinterInfoBlock
+    Public Structure VersionNumber
         Dim Major As Integer
         Dim Minor As Integer
         Dim Revision As Integer
