@@ -1,22 +1,25 @@
 ''' <summary>
-''' The COM application class that ComBootstrap activates; callers use it as an IObjectFactory.
+''' The DAO members the record classes call: DBEngine, which ComBootstrap activates, opens a
+''' Database, whose OpenRecordset gives the Recordset that takes one new record.
 ''' </summary>
-Friend Interface ComApplication
-    Inherits IObjectFactory
-End Interface
+Namespace DAO
+    Friend Interface DBEngine
+        Inherits _DBEngine
+    End Interface
 
-Friend Interface IObjectFactory
-    Function CreateObject(ByVal Name As Object, ByVal Options As Object, ByVal ReadOnlyMode As Object, ByVal Connect As Object) As IQueryProvider
-End Interface
+    Friend Interface _DBEngine
+        Function OpenDatabase(ByVal Name As Object, ByVal Options As Object, ByVal [ReadOnly] As Object, ByVal Connect As Object) As Database
+    End Interface
 
-Friend Interface IQueryProvider
-    Function Open(ByVal Name As Object, ByVal Type As Object, ByVal Options As Object, ByVal LockEdit As Object) As IDisplayControl
-    Sub Release()
-End Interface
+    Friend Interface Database
+        Function OpenRecordset(ByVal Name As Object, ByVal Type As Object, ByVal Options As Object, ByVal LockEdit As Object) As Recordset
+        Sub Close()
+    End Interface
 
-Friend Interface IDisplayControl
-    Sub Activate()
-    ReadOnly Property Parent(ByVal Name As Object) As Object
-    Sub ActivateWithOptions(ByVal Options As Integer, ByVal Force As Boolean)
-    Sub Minimize()
-End Interface
+    Friend Interface Recordset
+        Sub AddNew()
+        ReadOnly Property Fields(ByVal Name As Object) As Object
+        Sub Update(ByVal UpdateType As Integer, ByVal Force As Boolean)
+        Sub Close()
+    End Interface
+End Namespace

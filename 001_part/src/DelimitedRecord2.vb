@@ -14,8 +14,8 @@ Friend NotInheritable Class DelimitedRecord2
     ''' Both COM references are kept in fields, so the Finally block can release whatever was opened
     ''' before a failure.
     ''' </summary>
-    Dim queryProvider As IQueryProvider
-    Dim displayControl As IDisplayControl
+    Dim queryProvider As DAO.Database
+    Dim displayControl As DAO.Recordset
 
     Public Property Text() As String
         Get
@@ -40,11 +40,11 @@ Friend NotInheritable Class DelimitedRecord2
                 My.Forms.MainForm.StatusLabel.Text = ""
                 ' The database path comes from the application folder, so DevLog.mdb must sit
                 ' beside the executable.
-                queryProvider = ComBootstrap.ApplicationFactory.CreateObject(
+                queryProvider = ComBootstrap.ApplicationFactory.OpenDatabase(
                     My.Application.Info.DirectoryPath + "\DevLog.mdb", System.Reflection.Missing.Value,
                     System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
-                displayControl = queryProvider.Open("StringToFields",
+                displayControl = queryProvider.OpenRecordset("StringToFields",
                     System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
                 ' The text always comes from the main form's input box, and the assigned value is
@@ -313,35 +313,35 @@ Friend NotInheritable Class DelimitedRecord2
                     fields(0) = ""
                 End If
 Fin:
-                displayControl.Activate()
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H88)).Value = part1
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H93)).Value = part2
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H80)).Value = part3
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H89)).Value = part5
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H86)).Value = part6
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H87)).Value = part7
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H94)).Value = part4
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H83) + ChrW(&H85)).Value = part8
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H95)).Value = part9
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H90)).Value = part10
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H81)).Value = part11
-                displayControl.Parent(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H84)).Value = part12
+                displayControl.AddNew()
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H88)).Value = part1
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H93)).Value = part2
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H80)).Value = part3
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H89)).Value = part5
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H86)).Value = part6
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H87)).Value = part7
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H94)).Value = part4
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H83) + ChrW(&H85)).Value = part8
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H95)).Value = part9
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H90)).Value = part10
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H81)).Value = part11
+                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H84)).Value = part12
                 ' The thirteenth column name is looked up in the string table rather than built
                 ' inline.
-                displayControl.Parent(StringTable.GetString(-1176785864)).Value = part13
-                displayControl.ActivateWithOptions(1, False)
+                displayControl.Fields(StringTable.GetString(-1176785864)).Value = part13
+                displayControl.Update(1, False)
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here. Any other exception goes to the caller after
                 ' the Finally block runs.
                 My.Forms.MainForm.StatusLabel.Text = ("COM+")
             Finally
-                ' Minimize and Release come before ReleaseComObject, because those calls still
+                ' Both Close calls come before ReleaseComObject, because those calls still
                 ' need the live references.
                 If displayControl IsNot Nothing Then
-                    displayControl.Minimize()
+                    displayControl.Close()
                 End If
                 If queryProvider IsNot Nothing Then
-                    queryProvider.Release()
+                    queryProvider.Close()
                 End If
                 If displayControl IsNot Nothing Then
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(displayControl)

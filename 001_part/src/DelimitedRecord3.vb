@@ -9,8 +9,8 @@ Friend NotInheritable Class DelimitedRecord3
     Private _fields() As String
     Private _delimiter As String
     Private _text As String
-    Private _connection As IQueryProvider
-    Private _recordset As IDisplayControl
+    Private _connection As DAO.Database
+    Private _recordset As DAO.Recordset
 
     Public Property Text() As String
         Get
@@ -36,8 +36,8 @@ Friend NotInheritable Class DelimitedRecord3
             Try
                 ' Cleared first, so a COM failure's message below stays on the status label.
                 My.Forms.MainForm.StatusLabel.Text = String.Empty
-                _connection = ComBootstrap.ApplicationFactory.CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
-                _recordset = _connection.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+                _connection = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+                _recordset = _connection.OpenRecordset(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 ' The assigned value is replaced by the form's InputText, so whatever the caller
                 ' passes is not what gets parsed.
                 Value = My.Forms.MainForm.InputText
@@ -261,22 +261,22 @@ Friend NotInheritable Class DelimitedRecord3
                     _fields(0) = String.Empty
                 End If
 Done:
-                _recordset.Activate()
+                _recordset.AddNew()
                 ' Writes segments 1 to 12 in order into the columns named by the string table. A
                 ' segment that was never reached is written as Nothing.
-                _recordset.Parent(StringTable.GetString(-1176785752)).Value = field1
-                _recordset.Parent(StringTable.GetString(-1176785731)).Value = field2
-                _recordset.Parent(StringTable.GetString(-1176785790)).Value = field3
-                _recordset.Parent(StringTable.GetString(-1176785773)).Value = field4
-                _recordset.Parent(StringTable.GetString(-1176785819)).Value = field5
-                _recordset.Parent(StringTable.GetString(-1176785802)).Value = field6
-                _recordset.Parent(StringTable.GetString(-1176785850)).Value = field7
-                _recordset.Parent(StringTable.GetString(-1176785845)).Value = field8
-                _recordset.Parent(StringTable.GetString(-1176785826)).Value = field9
-                _recordset.Parent(StringTable.GetString(-1176789309)).Value = field10
-                _recordset.Parent(StringTable.GetString(-1176785869)).Value = field11
-                _recordset.Parent(StringTable.GetString(-1176785864)).Value = field12
-                _recordset.ActivateWithOptions(1, False)
+                _recordset.Fields(StringTable.GetString(-1176785752)).Value = field1
+                _recordset.Fields(StringTable.GetString(-1176785731)).Value = field2
+                _recordset.Fields(StringTable.GetString(-1176785790)).Value = field3
+                _recordset.Fields(StringTable.GetString(-1176785773)).Value = field4
+                _recordset.Fields(StringTable.GetString(-1176785819)).Value = field5
+                _recordset.Fields(StringTable.GetString(-1176785802)).Value = field6
+                _recordset.Fields(StringTable.GetString(-1176785850)).Value = field7
+                _recordset.Fields(StringTable.GetString(-1176785845)).Value = field8
+                _recordset.Fields(StringTable.GetString(-1176785826)).Value = field9
+                _recordset.Fields(StringTable.GetString(-1176789309)).Value = field10
+                _recordset.Fields(StringTable.GetString(-1176785869)).Value = field11
+                _recordset.Fields(StringTable.GetString(-1176785864)).Value = field12
+                _recordset.Update(1, False)
             Catch ex As System.Runtime.InteropServices.COMException
                 My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
             Finally
@@ -284,10 +284,10 @@ Done:
                 ' handled before the connection that opened it, and both are released from their
                 ' COM wrappers last.
                 If _recordset IsNot Nothing Then
-                    _recordset.Minimize()
+                    _recordset.Close()
                 End If
                 If _connection IsNot Nothing Then
-                    _connection.Release()
+                    _connection.Close()
                 End If
                 If _recordset IsNot Nothing Then
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(_recordset)

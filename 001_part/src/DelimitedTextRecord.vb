@@ -15,8 +15,8 @@ Friend NotInheritable Class DelimitedTextRecord
   Private mvarFields() As String
   Private mvarDelimiter As String
   Private mvarText As String
-  Private objStrmFile As IQueryProvider
-  Private objCsvRead As IDisplayControl
+  Private objStrmFile As DAO.Database
+  Private objCsvRead As DAO.Recordset
 
 
     Public Property Text() As String
@@ -45,10 +45,10 @@ Friend NotInheritable Class DelimitedTextRecord
                 ' Cleared first, so a COM failure's message below stays on the status label.
                 My.Forms.MainForm.StatusLabel.Text = String.Empty
                 'create an instance of CsvRead object
-                objStrmFile = ComBootstrap.ApplicationFactory.CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
+                objStrmFile = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
 
                 'create an instance of CsvRead  object
-                objCsvRead = objStrmFile.Open(StringTable.GetString(-1176785727), Missing.Value, Missing.Value, Missing.Value)
+                objCsvRead = objStrmFile.OpenRecordset(StringTable.GetString(-1176785727), Missing.Value, Missing.Value, Missing.Value)
                 ' Text is taken from the current form's selected line, which replaces whatever
                 ' value was assigned.
                 Value = My.Forms.MainForm.InputText
@@ -342,21 +342,21 @@ Friend NotInheritable Class DelimitedTextRecord
                 ' Fields past the last one found stay Nothing. With no delimiter field001 holds the
                 ' whole line, and an empty line leaves every field Nothing.
 Exit_Add_New:
-                objCsvRead.Activate()
+                objCsvRead.AddNew()
 
-                objCsvRead.Parent(StringTable.GetString(-1176785752)).Value = field001
-                objCsvRead.Parent(StringTable.GetString(-1176785731)).Value = field002
-                objCsvRead.Parent(StringTable.GetString(-1176785790)).Value = field003
-                objCsvRead.Parent(StringTable.GetString(-1176785773)).Value = field005
-                objCsvRead.Parent(StringTable.GetString(-1176785819)).Value = field006
-                objCsvRead.Parent(StringTable.GetString(-1176785802)).Value = field007
-                objCsvRead.Parent(StringTable.GetString(-1176785850)).Value = field004
-                objCsvRead.Parent(StringTable.GetString(-1176785845)).Value = field008
-                objCsvRead.Parent(StringTable.GetString(-1176785826)).Value = field009
-                objCsvRead.Parent(StringTable.GetString(-1176785887)).Value = field010
-                objCsvRead.Parent(StringTable.GetString(-1176785869)).Value = field011
-                objCsvRead.Parent(StringTable.GetString(-1176785864)).Value = field012
-                objCsvRead.ActivateWithOptions(1, False)
+                objCsvRead.Fields(StringTable.GetString(-1176785752)).Value = field001
+                objCsvRead.Fields(StringTable.GetString(-1176785731)).Value = field002
+                objCsvRead.Fields(StringTable.GetString(-1176785790)).Value = field003
+                objCsvRead.Fields(StringTable.GetString(-1176785773)).Value = field005
+                objCsvRead.Fields(StringTable.GetString(-1176785819)).Value = field006
+                objCsvRead.Fields(StringTable.GetString(-1176785802)).Value = field007
+                objCsvRead.Fields(StringTable.GetString(-1176785850)).Value = field004
+                objCsvRead.Fields(StringTable.GetString(-1176785845)).Value = field008
+                objCsvRead.Fields(StringTable.GetString(-1176785826)).Value = field009
+                objCsvRead.Fields(StringTable.GetString(-1176785887)).Value = field010
+                objCsvRead.Fields(StringTable.GetString(-1176785869)).Value = field011
+                objCsvRead.Fields(StringTable.GetString(-1176785864)).Value = field012
+                objCsvRead.Update(1, False)
 
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here; other exceptions pass out after Finally.
@@ -366,14 +366,14 @@ Exit_Add_New:
                 ' Finally runs on every exit, including a failure before either object was
                 ' created, so each object is checked for Nothing first.
                 If Not objCsvRead Is Nothing Then
-                    objCsvRead.Minimize()
+                    objCsvRead.Close()
                 End If
 
                 If Not objStrmFile Is Nothing Then
-                    objStrmFile.Release()
+                    objStrmFile.Close()
                 End If
 
-                ' ReleaseComObject comes after Minimize and Release because calling a member on a
+                ' ReleaseComObject comes after both Close calls because calling a member on a
                 ' fully released wrapper raises InvalidComObjectException.
                 If Not objCsvRead Is Nothing Then
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(objCsvRead)

@@ -8,8 +8,8 @@ Private gvarParse() As String
 Private gstrParse As String
 Dim gstrParseText As String
 
-Private gobjDic As IQueryProvider
-Private gobjDic2 As IDisplayControl
+Private gobjDic As DAO.Database
+Private gobjDic2 As DAO.Recordset
 
 #Region "Methods"
 ''' <summary>
@@ -36,8 +36,8 @@ Public Property Text() As String
         Try
             ' Cleared first, so a COM failure's message below stays on the status label.
             My.Forms.MainForm.StatusLabel.Text = String.Empty
-            gobjDic = ComBootstrap.ApplicationFactory.CreateObject(My.Application.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
-            gobjDic2 = gobjDic.Open(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+            gobjDic = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+            gobjDic2 = gobjDic.OpenRecordset(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
             Value = My.Forms.MainForm.InputText 'whole record
             gstrParseText = Value
             glngParseNumber = 0
@@ -280,21 +280,21 @@ Public Property Text() As String
             ' Columns are filled in field order, so field n goes to the nth named column.
 ENDPARSE:
             With gobjDic2
-                .Activate()
-                .Parent(StringTable.GetString(-1176785752)).Value = str00    '1
-                .Parent(StringTable.GetString(-1176785731)).Value = str01    '2
-                .Parent(StringTable.GetString(-1176785790)).Value = str02    '3
-                .Parent(StringTable.GetString(-1176785773)).Value = str03    '4
-                .Parent(StringTable.GetString(-1176785819)).Value = str04    '5
-                .Parent(StringTable.GetString(-1176785802)).Value = str05    '6
-                .Parent(StringTable.GetString(-1176785850)).Value = str06    '7
-                .Parent(StringTable.GetString(-1176785845)).Value = str07    '8
-                .Parent(StringTable.GetString(-1176785826)).Value = str08    '9
-                .Parent(StringTable.GetString(-1176789309)).Value = str09    '10
-                .Parent(StringTable.GetString(-1176785869)).Value = str10    '11
-                .Parent(StringTable.GetString(-1176785864)).Value = str11    '12
+                .AddNew()
+                .Fields(StringTable.GetString(-1176785752)).Value = str00    '1
+                .Fields(StringTable.GetString(-1176785731)).Value = str01    '2
+                .Fields(StringTable.GetString(-1176785790)).Value = str02    '3
+                .Fields(StringTable.GetString(-1176785773)).Value = str03    '4
+                .Fields(StringTable.GetString(-1176785819)).Value = str04    '5
+                .Fields(StringTable.GetString(-1176785802)).Value = str05    '6
+                .Fields(StringTable.GetString(-1176785850)).Value = str06    '7
+                .Fields(StringTable.GetString(-1176785845)).Value = str07    '8
+                .Fields(StringTable.GetString(-1176785826)).Value = str08    '9
+                .Fields(StringTable.GetString(-1176789309)).Value = str09    '10
+                .Fields(StringTable.GetString(-1176785869)).Value = str10    '11
+                .Fields(StringTable.GetString(-1176785864)).Value = str11    '12
 
-                .ActivateWithOptions(1, False)
+                .Update(1, False)
             End With
         Catch ex As Runtime.InteropServices.COMException
             My.Forms.MainForm.StatusLabel.Text = StringTable.GetString(-1176785908)
@@ -302,12 +302,12 @@ ENDPARSE:
             ' Finally runs on every path, so the store objects are minimized and released even
             ' when the record is not saved.
             If gobjDic2 IsNot Nothing Then
-                gobjDic2.Minimize()
+                gobjDic2.Close()
             End If
-            ' Release is called on the store object while its wrapper is still live.
+            ' Close is called on the store object while its wrapper is still live.
             ' ReleaseComObject comes last because the wrapper cannot be used after it.
             If gobjDic IsNot Nothing Then
-                gobjDic.Release()
+                gobjDic.Close()
             End If
             ' The fields are cleared afterwards, so the next Text assignment starts without the
             ' released wrappers.

@@ -29,8 +29,8 @@ Friend NotInheritable Class TextRecord
     ''' These two objects are created again on every Text assignment and released in Finally, so
     ''' they are only valid inside the setter.
     ''' </summary>
-    Private queryProvider As IQueryProvider
-    Private display As IDisplayControl
+    Private queryProvider As DAO.Database
+    Private display As DAO.Recordset
 
     Public Property Text() As String
         Get
@@ -57,8 +57,8 @@ Friend NotInheritable Class TextRecord
 
                 ' The database file is looked up next to the executable, so the path follows
                 ' wherever the application is installed.
-                queryProvider = ComBootstrap.ApplicationFactory.CreateObject(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
-                display = queryProvider.Open(StringTable.GetString(-1176785727), Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
+                queryProvider = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
+                display = queryProvider.OpenRecordset(StringTable.GetString(-1176785727), Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
                 ' The stored text always comes from the main form's InputText.
                 Value = My.Forms.MainForm.InputText
                 textValue = Value
@@ -287,24 +287,24 @@ Friend NotInheritable Class TextRecord
                 End If
 
                 ' Columns are filled in field order, and a field that was never reached stays
-                ' Nothing. The column names and the options value passed to ActivateWithOptions
+                ' Nothing. The column names and the options value passed to Update
                 ' come from the string table and the caller's conventions.
 Done:
-                display.Activate()
-                display.Parent(StringTable.GetString(-1176785752)).Value = fField1
-                display.Parent(StringTable.GetString(-1176785731)).Value = fField2
-                display.Parent(StringTable.GetString(-1176785790)).Value = fField3
-                display.Parent(StringTable.GetString(-1176785773)).Value = fField4
-                display.Parent(StringTable.GetString(-1176785819)).Value = fField5
-                display.Parent(StringTable.GetString(-1176785802)).Value = fField6
-                display.Parent(StringTable.GetString(-1176785850)).Value = fField7
-                display.Parent(StringTable.GetString(-1176785845)).Value = fField8
-                display.Parent(StringTable.GetString(-1176785826)).Value = fField9
-                display.Parent(StringTable.GetString(-1176791555)).Value = fField10
-                display.Parent(StringTable.GetString(-1176789335)).Value = fField11
-                display.Parent(StringTable.GetString(-1176785869)).Value = fField12
-                display.Parent(StringTable.GetString(-1176785864)).Value = fField13
-                display.ActivateWithOptions(1, False)
+                display.AddNew()
+                display.Fields(StringTable.GetString(-1176785752)).Value = fField1
+                display.Fields(StringTable.GetString(-1176785731)).Value = fField2
+                display.Fields(StringTable.GetString(-1176785790)).Value = fField3
+                display.Fields(StringTable.GetString(-1176785773)).Value = fField4
+                display.Fields(StringTable.GetString(-1176785819)).Value = fField5
+                display.Fields(StringTable.GetString(-1176785802)).Value = fField6
+                display.Fields(StringTable.GetString(-1176785850)).Value = fField7
+                display.Fields(StringTable.GetString(-1176785845)).Value = fField8
+                display.Fields(StringTable.GetString(-1176785826)).Value = fField9
+                display.Fields(StringTable.GetString(-1176791555)).Value = fField10
+                display.Fields(StringTable.GetString(-1176789335)).Value = fField11
+                display.Fields(StringTable.GetString(-1176785869)).Value = fField12
+                display.Fields(StringTable.GetString(-1176785864)).Value = fField13
+                display.Update(1, False)
 
             Catch Excep As COMException
                 ' Only COM failures are handled here. Any other exception propagates after Finally
@@ -312,10 +312,10 @@ Done:
                 My.Forms.MainForm.StatusLabel.Text = "The oid table doesn't exist. Please simulate the configuration."
             Finally
                 ' Finally runs on every exit, including a failure before either object exists.
-                ' Minimize and Release must be called before ReleaseComObject, because the runtime
+                ' Both Close calls must come before ReleaseComObject, because the runtime
                 ' wrapper cannot be used once it has been released.
-                If Not display Is Nothing Then display.Minimize()
-                If Not queryProvider Is Nothing Then queryProvider.Release()
+                If Not display Is Nothing Then display.Close()
+                If Not queryProvider Is Nothing Then queryProvider.Close()
                 If Not display Is Nothing Then ReleaseComObject(display)
                 If Not queryProvider Is Nothing Then ReleaseComObject(queryProvider)
                 ' The next call starts without the released wrappers.
