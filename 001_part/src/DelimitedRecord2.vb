@@ -14,8 +14,8 @@ Friend NotInheritable Class DelimitedRecord2
     ''' Both COM references are kept in fields, so the Finally block can release whatever was opened
     ''' before a failure.
     ''' </summary>
-    Dim queryProvider As DAO.Database
-    Dim displayControl As DAO.Recordset
+    Dim database As DAO.Database
+    Dim recordset As DAO.Recordset
 
     Public Property Text() As String
         Get
@@ -40,11 +40,11 @@ Friend NotInheritable Class DelimitedRecord2
                 My.Forms.MainForm.StatusLabel.Text = ""
                 ' The database path comes from the application folder, so DevLog.mdb must sit
                 ' beside the executable.
-                queryProvider = ComBootstrap.ApplicationFactory.OpenDatabase(
+                database = ComBootstrap.ApplicationFactory.OpenDatabase(
                     My.Application.Info.DirectoryPath + "\DevLog.mdb", System.Reflection.Missing.Value,
                     System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
-                displayControl = queryProvider.OpenRecordset("StringToFields",
+                recordset = database.OpenRecordset("StringToFields",
                     System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
                 ' The text always comes from the main form's input box, and the assigned value is
@@ -313,23 +313,23 @@ Friend NotInheritable Class DelimitedRecord2
                     fields(0) = ""
                 End If
 Fin:
-                displayControl.AddNew()
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H88)).Value = part1
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H93)).Value = part2
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H80)).Value = part3
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H89)).Value = part5
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H86)).Value = part6
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H87)).Value = part7
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H94)).Value = part4
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H83) + ChrW(&H85)).Value = part8
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H95)).Value = part9
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H90)).Value = part10
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H81)).Value = part11
-                displayControl.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H84)).Value = part12
+                recordset.AddNew()
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H88)).Value = part1
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H93)).Value = part2
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H80)).Value = part3
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H89)).Value = part5
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H86)).Value = part6
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H87)).Value = part7
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H94)).Value = part4
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H83) + ChrW(&H85)).Value = part8
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H95)).Value = part9
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H90)).Value = part10
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H81)).Value = part11
+                recordset.Fields(ChrW(&H81) + ChrW(&H91) + ChrW(&H82) + ChrW(&H84)).Value = part12
                 ' The thirteenth column name is looked up in the string table rather than built
                 ' inline.
-                displayControl.Fields(StringTable.GetString(-1176785864)).Value = part13
-                displayControl.Update(1, False)
+                recordset.Fields(StringTable.GetString(-1176785864)).Value = part13
+                recordset.Update(1, False)
             Catch ex As System.Runtime.InteropServices.COMException
                 ' Only COM failures are caught here. Any other exception goes to the caller after
                 ' the Finally block runs.
@@ -337,21 +337,21 @@ Fin:
             Finally
                 ' Both Close calls come before ReleaseComObject, because those calls still
                 ' need the live references.
-                If displayControl IsNot Nothing Then
-                    displayControl.Close()
+                If recordset IsNot Nothing Then
+                    recordset.Close()
                 End If
-                If queryProvider IsNot Nothing Then
-                    queryProvider.Close()
+                If database IsNot Nothing Then
+                    database.Close()
                 End If
-                If displayControl IsNot Nothing Then
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(displayControl)
+                If recordset IsNot Nothing Then
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(recordset)
                 End If
-                If queryProvider IsNot Nothing Then
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(queryProvider)
+                If database IsNot Nothing Then
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(database)
                 End If
                 ' The next call starts without the released wrappers.
-                displayControl = Nothing
-                queryProvider = Nothing
+                recordset = Nothing
+                database = Nothing
             End Try
         End Set
     End Property

@@ -29,8 +29,8 @@ Friend NotInheritable Class TextRecord
     ''' These two objects are created again on every Text assignment and released in Finally, so
     ''' they are only valid inside the setter.
     ''' </summary>
-    Private queryProvider As DAO.Database
-    Private display As DAO.Recordset
+    Private database As DAO.Database
+    Private recordset As DAO.Recordset
 
     Public Property Text() As String
         Get
@@ -57,8 +57,8 @@ Friend NotInheritable Class TextRecord
 
                 ' The database file is looked up next to the executable, so the path follows
                 ' wherever the application is installed.
-                queryProvider = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
-                display = queryProvider.OpenRecordset(StringTable.GetString(-1176785727), Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
+                database = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
+                recordset = database.OpenRecordset(StringTable.GetString(-1176785727), Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
                 ' The stored text always comes from the main form's InputText.
                 Value = My.Forms.MainForm.InputText
                 textValue = Value
@@ -290,21 +290,21 @@ Friend NotInheritable Class TextRecord
                 ' Nothing. The column names and the options value passed to Update
                 ' come from the string table and the caller's conventions.
 Done:
-                display.AddNew()
-                display.Fields(StringTable.GetString(-1176785752)).Value = fField1
-                display.Fields(StringTable.GetString(-1176785731)).Value = fField2
-                display.Fields(StringTable.GetString(-1176785790)).Value = fField3
-                display.Fields(StringTable.GetString(-1176785773)).Value = fField4
-                display.Fields(StringTable.GetString(-1176785819)).Value = fField5
-                display.Fields(StringTable.GetString(-1176785802)).Value = fField6
-                display.Fields(StringTable.GetString(-1176785850)).Value = fField7
-                display.Fields(StringTable.GetString(-1176785845)).Value = fField8
-                display.Fields(StringTable.GetString(-1176785826)).Value = fField9
-                display.Fields(StringTable.GetString(-1176791555)).Value = fField10
-                display.Fields(StringTable.GetString(-1176789335)).Value = fField11
-                display.Fields(StringTable.GetString(-1176785869)).Value = fField12
-                display.Fields(StringTable.GetString(-1176785864)).Value = fField13
-                display.Update(1, False)
+                recordset.AddNew()
+                recordset.Fields(StringTable.GetString(-1176785752)).Value = fField1
+                recordset.Fields(StringTable.GetString(-1176785731)).Value = fField2
+                recordset.Fields(StringTable.GetString(-1176785790)).Value = fField3
+                recordset.Fields(StringTable.GetString(-1176785773)).Value = fField4
+                recordset.Fields(StringTable.GetString(-1176785819)).Value = fField5
+                recordset.Fields(StringTable.GetString(-1176785802)).Value = fField6
+                recordset.Fields(StringTable.GetString(-1176785850)).Value = fField7
+                recordset.Fields(StringTable.GetString(-1176785845)).Value = fField8
+                recordset.Fields(StringTable.GetString(-1176785826)).Value = fField9
+                recordset.Fields(StringTable.GetString(-1176791555)).Value = fField10
+                recordset.Fields(StringTable.GetString(-1176789335)).Value = fField11
+                recordset.Fields(StringTable.GetString(-1176785869)).Value = fField12
+                recordset.Fields(StringTable.GetString(-1176785864)).Value = fField13
+                recordset.Update(1, False)
 
             Catch Excep As COMException
                 ' Only COM failures are handled here. Any other exception propagates after Finally
@@ -314,13 +314,13 @@ Done:
                 ' Finally runs on every exit, including a failure before either object exists.
                 ' Both Close calls must come before ReleaseComObject, because the runtime
                 ' wrapper cannot be used once it has been released.
-                If Not display Is Nothing Then display.Close()
-                If Not queryProvider Is Nothing Then queryProvider.Close()
-                If Not display Is Nothing Then ReleaseComObject(display)
-                If Not queryProvider Is Nothing Then ReleaseComObject(queryProvider)
+                If Not recordset Is Nothing Then recordset.Close()
+                If Not database Is Nothing Then database.Close()
+                If Not recordset Is Nothing Then ReleaseComObject(recordset)
+                If Not database Is Nothing Then ReleaseComObject(database)
                 ' The next call starts without the released wrappers.
-                display = Nothing
-                queryProvider = Nothing
+                recordset = Nothing
+                database = Nothing
             End Try
         End Set
     End Property
