@@ -40,7 +40,7 @@ Friend NotInheritable Class DelimitedRecord2
                 My.Forms.MainForm.StatusLabel.Text = ""
                 ' The database path comes from the application folder, so DevLog.mdb must sit
                 ' beside the executable.
-                database = ComBootstrap.ApplicationFactory.OpenDatabase(
+                database = ComBootstrap.DBEngine.OpenDatabase(
                     My.Application.Info.DirectoryPath + "\DevLog.mdb", System.Reflection.Missing.Value,
                     System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 

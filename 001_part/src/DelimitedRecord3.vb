@@ -36,7 +36,7 @@ Friend NotInheritable Class DelimitedRecord3
             Try
                 ' Cleared first, so a COM failure's message below stays on the status label.
                 My.Forms.MainForm.StatusLabel.Text = String.Empty
-                _connection = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+                _connection = ComBootstrap.DBEngine.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176814620), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 _recordset = _connection.OpenRecordset(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
                 ' The assigned value is replaced by the form's InputText, so whatever the caller
                 ' passes is not what gets parsed.

@@ -45,7 +45,7 @@ Friend NotInheritable Class DelimitedTextRecord
                 ' Cleared first, so a COM failure's message below stays on the status label.
                 My.Forms.MainForm.StatusLabel.Text = String.Empty
                 'create an instance of CsvRead object
-                objStrmFile = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
+                objStrmFile = ComBootstrap.DBEngine.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176785693), Missing.Value, Missing.Value, Missing.Value)
 
                 'create an instance of CsvRead  object
                 objCsvRead = objStrmFile.OpenRecordset(StringTable.GetString(-1176785727), Missing.Value, Missing.Value, Missing.Value)

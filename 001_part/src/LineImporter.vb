@@ -36,7 +36,7 @@ Public Property Text() As String
         Try
             ' Cleared first, so a COM failure's message below stays on the status label.
             My.Forms.MainForm.StatusLabel.Text = String.Empty
-            gobjDic = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+            gobjDic = ComBootstrap.DBEngine.OpenDatabase(My.Application.Info.DirectoryPath & StringTable.GetString(-1176781545), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
             gobjDic2 = gobjDic.OpenRecordset(StringTable.GetString(-1176785727), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
             Value = My.Forms.MainForm.InputText 'whole record
             gstrParseText = Value

@@ -57,7 +57,7 @@ Friend NotInheritable Class TextRecord
 
                 ' The database file is looked up next to the executable, so the path follows
                 ' wherever the application is installed.
-                database = ComBootstrap.ApplicationFactory.OpenDatabase(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
+                database = ComBootstrap.DBEngine.OpenDatabase(My.Application.Info.DirectoryPath & "\oid.mdb", Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
                 recordset = database.OpenRecordset(StringTable.GetString(-1176785727), Reflection.Missing.Value, Reflection.Missing.Value, Reflection.Missing.Value)
                 ' The stored text always comes from the main form's InputText.
                 Value = My.Forms.MainForm.InputText
