@@ -72,8 +72,7 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub ValidateFirstCheckState(sender As Object, e As EventArgs) Handles Section5Option1.Click
-        Dim selected As CheckState = Section5Option1.CheckState
-        ' Each pairing of layanan with the box's Checked state has its own message.
+        ' Each pairing of IsOntRunning with the box's Checked state has its own message.
         If My.Forms.MainForm.IsOntRunning = True And Section5Option1.Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
         ElseIf My.Forms.MainForm.IsOntRunning = True And Section5Option1.Checked = True Then
@@ -86,8 +85,8 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub CheckPendingUpdates(sender As Object, e As EventArgs) Handles Section5Option2.Click
-        ' MsgBox is modal, so tambahalur runs only after the message is dismissed, and only when
-        ' alur is False.
+        ' MsgBox is modal, so StartAlarms runs only after the message is dismissed, and only when
+        ' IsAlarmRunning is False.
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         ElseIf My.Forms.MainForm.IsAlarmRunning = False Then
@@ -97,7 +96,6 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub ValidateSecondCheckState(sender As Object, e As EventArgs) Handles Section5Option3.Click
-        Dim selected As CheckState = Section5Option3.CheckState
         If My.Forms.MainForm.IsOltRunning = True And Section5Option3.Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
         ElseIf My.Forms.MainForm.IsOltRunning = True And Section5Option3.Checked = True Then
@@ -108,12 +106,12 @@ Partial Friend NotInheritable Class DatabaseQueryForm
             MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
         End If
     End Sub
-    ''' <summary>Opens the connection with its connection string (_stringValueOne) when it is closed, and the
-    ''' recordset with the query (_stringValueThree); the form then counts as loaded.</summary>
+    ''' <summary>Opens the connection with its connection string (_connectionString) when it is closed, and the
+    ''' recordset with the query (_queryText); the form then counts as loaded.</summary>
     Private Sub RefreshData()
-        If _stringValueOne <> "" And _connection.State = 0 Then _connection.Open(_stringValueOne)
-        If _stringValueThree <> "" Then _recordset.Open(_stringValueThree, _connection)
-        _isLoading = True
+        If _connectionString <> "" And _connection.State = 0 Then _connection.Open(_connectionString)
+        If _queryText <> "" Then _recordset.Open(_queryText, _connection)
+        _isLoaded = True
     End Sub
 
     Private Sub BeforeDisconnect()
@@ -122,7 +120,7 @@ Partial Friend NotInheritable Class DatabaseQueryForm
     End Sub
 
     Private Sub AfterDisconnect()
-        _isLoading = False
-        _stringValueFour = ""
+        _isLoaded = False
+        _statusText = ""
     End Sub
 End Class
