@@ -25,13 +25,13 @@ Partial Friend NotInheritable Class OptionsForm6
 #End Region
 #Region "User Defined Events"
     Private Sub RefreshOnLoad(ByVal f As Object, ByVal e As EventArgs) Handles MyBase.Load
-        jrv()
+        RefreshData()
     End Sub
     Private Sub ResetAndClose(ByVal f As Object, ByVal e As EventArgs) Handles CancelButton.Click
-        grt()
+        BeforeDisconnect()
         ' The connection is closed before the controls are reset and the form closes.
         _dbConnection.Close()
-        gru()
+        AfterDisconnect()
         GetButton4().Visible = False
         GetCheckBox46().Checked = False
         If My.Forms.MainForm.transaksiTerbuka = True Then

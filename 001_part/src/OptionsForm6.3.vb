@@ -711,11 +711,10 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     ''' <summary>
-    ''' Twin of DatabaseQueryForm.RefreshData and OptionsForm4.ApplyProfile: opens the form's
-    ''' connection with its connection string when that is set and the connection is closed, and the
-    ''' form's query over it when that is set; then the form counts as loaded.
+    ''' Opens the form's connection with its connection string when that is set and the connection is
+    ''' closed, and the form's query over it when that is set; then the form counts as loaded.
     ''' </summary>
-    Private Sub jrv()
+    Private Sub RefreshData()
         If _connectionString <> "" And _dbConnection.State = 0 Then
             _dbConnection.Open(_connectionString)
             If _queryText <> "" Then _dbRecordset.Open(_queryText, _dbConnection)
@@ -724,17 +723,17 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     ''' <summary>
-    ''' Twin of BeforeDisconnect and LoadProfil: runs while the connection is still open.
+    ''' Runs while the connection is still open.
     ''' </summary>
-    Private Sub grt()
+    Private Sub BeforeDisconnect()
         _dbRecordset.Close()
         _isBusy = False
     End Sub
 
     ''' <summary>
-    ''' Twin of AfterDisconnect and Mbacadata: runs after the connection has closed.
+    ''' Runs after the connection has closed.
     ''' </summary>
-    Private Sub gru()
+    Private Sub AfterDisconnect()
         _isLoaded = False
         _statusText = String.Empty
     End Sub
