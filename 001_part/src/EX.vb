@@ -24,10 +24,10 @@ Partial Friend NotInheritable Class OptionsForm6
     End Function
 #End Region
 #Region "User Defined Events"
-    Private Sub RefreshOnLoad(ByVal f As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub RefreshOnLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         RefreshData()
     End Sub
-    Private Sub ResetAndClose(ByVal f As Object, ByVal e As EventArgs) Handles CancelButton.Click
+    Private Sub ResetAndClose(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
         BeforeDisconnect()
         ' The connection is closed before the controls are reset and the form closes.
         _dbConnection.Close()
@@ -41,14 +41,14 @@ Partial Friend NotInheritable Class OptionsForm6
         End If
         Me.Close()
     End Sub
-    Private Sub HandleEmptyClick(ByVal f As Object, ByVal e As EventArgs) Handles ConnectButton.Click
+    Private Sub HandleEmptyClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConnectButton.Click
     End Sub
     ''' <summary>
     ''' Each of the four combinations of bwd and the box state shows its own message.
     ''' </summary>
-    Private Sub ValidateFirstCheckBox(ByVal f As Object, ByVal e As EventArgs) Handles LayoutCheckBoxOne.Click
-        Dim j As CheckState
-        j = GetCheckBox44().CheckState
+    Private Sub ValidateFirstCheckBox(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxOne.Click
+        Dim checkState As CheckState
+        checkState = GetCheckBox44().CheckState
         If My.Forms.MainForm.IsOntRunning = True And GetCheckBox44().Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), vbInformation)
         Else
@@ -65,7 +65,7 @@ Partial Friend NotInheritable Class OptionsForm6
             End If
         End If
     End Sub
-    Private Sub ProcessPendingItems(ByVal f As Object, ByVal e As EventArgs) Handles LayoutCheckBoxTwo.Click
+    Private Sub ProcessPendingItems(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxTwo.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         Else
@@ -76,9 +76,9 @@ Partial Friend NotInheritable Class OptionsForm6
         End If
     End Sub
 
-    Private Sub ValidateSecondCheckBox(ByVal f As Object, ByVal e As EventArgs) Handles LayoutCheckBoxThree.Click
-        Dim j As CheckState
-        j = GetCheckBox46().CheckState
+    Private Sub ValidateSecondCheckBox(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxThree.Click
+        Dim checkState As CheckState
+        checkState = GetCheckBox46().CheckState
         If My.Forms.MainForm.IsOltRunning = True And GetCheckBox46().Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), vbInformation)
         Else
@@ -101,7 +101,7 @@ Partial Friend NotInheritable Class OptionsForm6
     ''' Errors, including a chosen path shorter than the base folder, are shown and leave the text
     ''' box unchanged. Cancel keeps the path.
     ''' </summary>
-    Private Sub BrowseFile(ByVal f As Object, ByVal e As EventArgs) Handles ResetButton.Click
+    Private Sub BrowseFile(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
         Try
 
             openFileDialog.InitialDirectory = My.Application.Info.DirectoryPath & StringTable.GetString(-1176796428)
@@ -142,7 +142,7 @@ Partial Friend NotInheritable Class OptionsForm6
 
         End Try
     End Sub
-    Private Sub CancelClick(ByVal f As Object, ByVal e As EventArgs) Handles BrowseButton.Click
+    Private Sub CancelClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
         Me.Close()
 
     End Sub
