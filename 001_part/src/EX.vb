@@ -115,25 +115,25 @@ Partial Friend NotInheritable Class OptionsForm6
                     _currentPath = .FileName
                 End If
 
-                Dim i As String
-                Dim j As Int16
+                Dim baseFolder As String
+                Dim baseLength As Int16
 
-                i = My.Application.Info.DirectoryPath & StringTable.GetString(-1176796428)
-                j = Len(i)
+                baseFolder = My.Application.Info.DirectoryPath & StringTable.GetString(-1176796428)
+                baseLength = Len(baseFolder)
 
 
-                Dim jj As Int16
-                Dim v As Int16
-                Dim h As Int16
-                Dim tm As String
+                Dim relativeLength As Int16
+                Dim pathLength As Int16
+                Dim extraLength As Int16
+                Dim relativePath As String
 
-                v = Len(_currentPath)
+                pathLength = Len(_currentPath)
                 ' Trims by length only. With a 12-character base folder and a 17-character file
-                ' path, the last 5 characters are kept. h is never set, so it adds 0.
-                jj = v - j
-                tm = Microsoft.VisualBasic.Right(_currentPath, h + jj)
+                ' path, the last 5 characters are kept. extraLength is never set, so it adds 0.
+                relativeLength = pathLength - baseLength
+                relativePath = Microsoft.VisualBasic.Right(_currentPath, extraLength + relativeLength)
 
-                GetSecondaryTextBox().Text = tm.ToString()
+                GetSecondaryTextBox().Text = relativePath
             End With
 
         Catch ex As Exception
