@@ -142,7 +142,7 @@ Partial Friend NotInheritable Class OptionsForm6
 
         End Try
     End Sub
-    Private Sub CancelClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
+    Private Sub CancelClick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click
         Me.Close()
 
     End Sub

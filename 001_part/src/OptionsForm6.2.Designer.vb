@@ -2,7 +2,7 @@ Partial Friend NotInheritable Class OptionsForm6
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents ButtonPanel As Panel
-    Friend WithEvents BrowseButton As Button
+    Friend WithEvents CloseButton As Button
     Public WithEvents ConnectButton As Button
     Public Shadows WithEvents CancelButton As Button
     Public WithEvents EnableCheckBox As CheckBox

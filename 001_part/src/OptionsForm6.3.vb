@@ -119,11 +119,11 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     Friend Function GetButton2() As Button
-        Return BrowseButton
+        Return CloseButton
     End Function
 
     Friend Sub SetButton2(value As Button)
-        BrowseButton = value
+        CloseButton = value
     End Sub
 
     Friend Function GetButton3() As Button
