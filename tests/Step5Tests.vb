@@ -163,7 +163,7 @@ Public Class Step5Tests
     <Theory>
     <InlineData("OptionsForm4", "RunButton", "DataFileTextBox", "_connectionString", "*.dat", "\data\", "a.dat")>
     <InlineData("MainForm4", "_browseButton", "_databaseBox", "_connectionString", "OID images", "\default\bad", "/a.dat")>
-    <InlineData("OptionsForm6", "ResetButton", "SecondaryTextBox", "_currentPath", "-1176796476", "-1176796428", "/a.dat")>
+    <InlineData("OptionsForm6", "BrowseButton", "SecondaryTextBox", "_currentPath", "-1176796476", "-1176796428", "/a.dat")>
     Public Sub Browse_ShowsTheFilePastTheBaseFolder_CancelKeepsIt_AFileOutsideIsReported(ByVal name As String, ByVal button As String, ByVal box As String, ByVal field As String,
                                                                                           ByVal preset As String, ByVal folder As String, ByVal shown As String)
         Dim baseFolder = (Path.GetDirectoryName(GetType(MainForm).Assembly.Location) & folder).Replace("\", "/")

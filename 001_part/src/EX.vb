@@ -101,7 +101,7 @@ Partial Friend NotInheritable Class OptionsForm6
     ''' Errors, including a chosen path shorter than the base folder, are shown and leave the text
     ''' box unchanged. Cancel keeps the path.
     ''' </summary>
-    Private Sub BrowseFile(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
+    Private Sub BrowseFile(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
         Try
 
             openFileDialog.InitialDirectory = My.Application.Info.DirectoryPath & StringTable.GetString(-1176796428)

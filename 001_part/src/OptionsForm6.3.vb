@@ -15,11 +15,11 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     Friend Function GetPrimaryButton() As Button
-        Return ResetButton
+        Return BrowseButton
     End Function
 
     Friend Sub SetPrimaryButton(value As Button)
-        ResetButton = value
+        BrowseButton = value
     End Sub
 
     Friend Function GetPrimaryTextBox() As TextBox

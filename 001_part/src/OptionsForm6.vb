@@ -46,7 +46,7 @@ Partial Friend NotInheritable Class OptionsForm6
     Friend WithEvents SummaryGroup As System.Windows.Forms.GroupBox
     Friend WithEvents SummaryCheckBoxOne As System.Windows.Forms.CheckBox
     Friend WithEvents SummaryCheckBoxTwo As System.Windows.Forms.CheckBox
-    Friend WithEvents ResetButton As System.Windows.Forms.Button
+    Friend WithEvents BrowseButton As System.Windows.Forms.Button
 
     ''' <summary>
     ''' These three ADODB objects are created by field initializers, which run before
