@@ -27,7 +27,7 @@ Partial Friend NotInheritable Class OptionsForm6
     Private Sub RefreshOnLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         RefreshData()
     End Sub
-    Private Sub ResetAndClose(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
+    Private Sub ResetAndClose(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
         BeforeDisconnect()
         ' The connection is closed before the controls are reset and the form closes.
         _dbConnection.Close()

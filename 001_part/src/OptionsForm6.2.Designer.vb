@@ -4,7 +4,7 @@ Partial Friend NotInheritable Class OptionsForm6
     Friend WithEvents ButtonPanel As Panel
     Friend WithEvents CloseButton As Button
     Public WithEvents ConnectButton As Button
-    Public Shadows WithEvents CancelButton As Button
+    Public WithEvents ResetButton As Button
     Public WithEvents EnableCheckBox As CheckBox
     Public WithEvents OptionsGroup As GroupBox
     Public WithEvents OptionTextBoxOne As TextBox

@@ -135,11 +135,11 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     Friend Function GetButton4() As Button
-        Return CancelButton
+        Return ResetButton
     End Function
 
     Friend Sub SetButton4(value As Button)
-        CancelButton = value
+        ResetButton = value
     End Sub
 
     Friend Function GetCheckBox5() As CheckBox
