@@ -13,12 +13,12 @@ Partial Friend NotInheritable Class OptionsForm6
     ''' <summary>
     ''' The result is also kept in _cachedValue.
     ''' </summary>
-    Public Function AppendSuffix(ByRef os As Object) As Object
+    Public Function AppendSuffix(ByRef path As Object) As Object
         _pendingValue = CreateObject(StringTable.GetString(-1176796472), String.Empty)
-        If CallByName(_pendingValue, StringTable.GetString(-1176790941), CallType.Get, os) Then
-            _cachedValue = os & StringTable.GetString(-1176789457)
+        If CallByName(_pendingValue, StringTable.GetString(-1176790941), CallType.Get, path) Then
+            _cachedValue = path & StringTable.GetString(-1176789457)
         Else
-            _cachedValue = os & StringTable.GetString(-1176789456)
+            _cachedValue = path & StringTable.GetString(-1176789456)
         End If
         AppendSuffix = _cachedValue
     End Function
