@@ -44,7 +44,7 @@ Partial Friend NotInheritable Class OptionsForm6
     Private Sub HandleEmptyClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConnectButton.Click
     End Sub
     ''' <summary>
-    ''' Each of the four combinations of bwd and the box state shows its own message.
+    ''' Each of the four combinations of IsOntRunning and the box state shows its own message.
     ''' </summary>
     Private Sub ValidateFirstCheckBox(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxOne.Click
         Dim checkState As CheckState
@@ -65,7 +65,7 @@ Partial Friend NotInheritable Class OptionsForm6
             End If
         End If
     End Sub
-    Private Sub ProcessPendingItems(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxTwo.Click
+    Private Sub StartAlarmsIfStopped(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxTwo.Click
         If My.Forms.MainForm.IsAlarmRunning = True Then
             MessageBox.Show(StringTable.GetString(-1176797036))
         Else
