@@ -164,8 +164,8 @@ Friend NotInheritable Class ListViewExporter
 
     Public RecordCount As Integer
     Public OutputPath As String
-    Private Declare Sub InvalidateRect Lib "user32" Alias "InvalidateRect" (ByVal p0 As Integer, ByVal p1 As Integer, ByVal p2 As Integer)
-    Private Declare Sub ValidateRect Lib "user32" Alias "ValidateRect" (ByVal p0 As Integer, ByVal p1 As Integer)
+    Private Declare Sub InvalidateRect Lib "user32" Alias "InvalidateRect" (ByVal hwnd As Integer, ByVal rect As Integer, ByVal eraseBackground As Integer)
+    Private Declare Sub ValidateRect Lib "user32" Alias "ValidateRect" (ByVal hwnd As Integer, ByVal rect As Integer)
     Public Sub New()
         _tracker = New ProgressTracker(1)
     End Sub
