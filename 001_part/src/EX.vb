@@ -169,32 +169,32 @@ Friend NotInheritable Class ListViewExporter
     Public Sub New()
         _tracker = New ProgressTracker(1)
     End Sub
-    Public Function FillListView(ByVal os As ListView, ByVal oc As ADODB.Recordset, ByRef oa As Object, ByRef aoa As Object) As Boolean
+    Public Function FillListView(ByVal listView As ListView, ByVal recordset As ADODB.Recordset, ByRef oa As Object, ByRef countRecords As Object) As Boolean
         Dim rowCount As Integer
         Dim fieldIndex As Int16
         Dim item As ListViewItem
         RecordCount = 0
         ' Only this counting pass sets RecordCount, which the fill loop divides by for progress.
-        ' When aoa is not True it stays 0, and the fill shows no progress.
-        If aoa = True Then
-            ReDim _columnWidths(1, Val(CStr(oc.Fields.Count - 1)))
+        ' When countRecords is not True it stays 0, and the fill shows no progress.
+        If countRecords = True Then
+            ReDim _columnWidths(1, Val(CStr(recordset.Fields.Count - 1)))
             For fieldIndex = 0 To UBound(_columnWidths, 2)
-                _columnWidths(1, fieldIndex) = Len(oc.Fields(fieldIndex).Name)
+                _columnWidths(1, fieldIndex) = Len(recordset.Fields(fieldIndex).Name)
                 ' The two field lists are filled only while auw is 0.
                 If My.Forms.MainForm.auw = 0 Then
 
-                    My.Forms.MainForm.ComboSelector1.Items.Add(oc.Fields(fieldIndex).Name)
-                    My.Forms.MainForm.ComboSelector2.Items.Add(oc.Fields(fieldIndex).Name)
+                    My.Forms.MainForm.ComboSelector1.Items.Add(recordset.Fields(fieldIndex).Name)
+                    My.Forms.MainForm.ComboSelector2.Items.Add(recordset.Fields(fieldIndex).Name)
 
                 End If
 
             Next
-            If oc.EOF = False Then
-                Do While oc.EOF = False
+            If recordset.EOF = False Then
+                Do While recordset.EOF = False
                     For fieldIndex = 0 To UBound(_columnWidths, 2)
-                        IsDBNull(oc.Fields(fieldIndex).Value)
+                        IsDBNull(recordset.Fields(fieldIndex).Value)
                     Next
-                    oc.MoveNext()
+                    recordset.MoveNext()
 
                     RecordCount = RecordCount + 1
 
@@ -203,11 +203,11 @@ Friend NotInheritable Class ListViewExporter
                     My.Forms.MainForm.RecordProgressBar.Refresh()
                 Loop
                 ' Rewinds after counting so the fill loop starts at the first record.
-                oc.MoveFirst()
+                recordset.MoveFirst()
             End If
         End If
 
-        With os
+        With listView
             .Items.Clear()
             .Columns.Clear()
 
@@ -217,26 +217,26 @@ Friend NotInheritable Class ListViewExporter
 
             .Font = VB6.FontChangeName(.Font, StringTable.GetString(-1176769320))
 
-            For fieldIndex = 1 To oc.Fields.Count
-                .Columns.Add(oc.Fields(fieldIndex - 1).Name)
+            For fieldIndex = 1 To recordset.Fields.Count
+                .Columns.Add(recordset.Fields(fieldIndex - 1).Name)
             Next
 
         End With
 
         ' An empty recordset returns False, but the columns are already rebuilt.
-        If oc.EOF Then
+        If recordset.EOF Then
             Exit Function
         Else
 
-            With os.Items
+            With listView.Items
                 .Clear()
-                oc.MoveFirst()
-                Do While oc.EOF = False
+                recordset.MoveFirst()
+                Do While recordset.EOF = False
                     ' Field 0 becomes the item text. SubItems(0) is the item itself, so field n
                     ' lands in SubItems(n) and lines up with column n.
-                    item = os.Items.Add(oc.Fields(0).Value)
-                    For fieldIndex = 1 To oc.Fields.Count - 1
-                        If IsDBNull(oc.Fields(fieldIndex).Value) Then
+                    item = listView.Items.Add(recordset.Fields(0).Value)
+                    For fieldIndex = 1 To recordset.Fields.Count - 1
+                        If IsDBNull(recordset.Fields(fieldIndex).Value) Then
                             If item.SubItems.Count > fieldIndex Then
                                 item.SubItems(fieldIndex).Text = StringTable.GetString(-1176773158)
                             Else
@@ -247,24 +247,24 @@ Friend NotInheritable Class ListViewExporter
                                 ' Text is cut to _maxTextLength characters. At its default of 0,
                                 ' every non-null cell after the first column is empty until
                                 ' SetMaxTextLength is called.
-                                item.SubItems(fieldIndex).Text = Left(oc.Fields(fieldIndex).Value, _maxTextLength)
+                                item.SubItems(fieldIndex).Text = Left(recordset.Fields(fieldIndex).Value, _maxTextLength)
                             Else
-                                item.SubItems.Insert(fieldIndex, New ListViewItem.ListViewSubItem(Nothing, Left(oc.Fields(fieldIndex).Value, _maxTextLength)))
+                                item.SubItems.Insert(fieldIndex, New ListViewItem.ListViewSubItem(Nothing, Left(recordset.Fields(fieldIndex).Value, _maxTextLength)))
                             End If
                         End If
                     Next
                     ' Marks the whole client area valid so adding rows queues no repaint. The
                     ' Refresh after the loop draws the list once.
-                    ValidateRect(os.Handle.ToInt32, 0)
-                    oc.MoveNext()
+                    ValidateRect(listView.Handle.ToInt32, 0)
+                    recordset.MoveNext()
                     rowCount = rowCount + 1
                     If _hasProgress = True And RecordCount > 0 Then _progressTarget.Value = (rowCount / RecordCount) * 100
                 Loop
             End With
-            os.Refresh()
+            listView.Refresh()
             FillListView = True
-            ' oc is passed ByVal, so only the local reference is cleared.
-            oc = Nothing
+            ' recordset is passed ByVal, so only the local reference is cleared.
+            recordset = Nothing
             If _hasProgress = True Then _progressTarget.Value = 0.001
             My.Forms.MainForm.ActionButton1.Enabled = True
         End If
@@ -275,34 +275,34 @@ Friend NotInheritable Class ListViewExporter
     ''' Returns False without creating the file when the list is empty. Any exception is swallowed
     ''' and also gives False.
     ''' </summary>
-    Public Function ExportToFile(ByRef os As ListView, ByRef we As String, ByRef oe As Object) As Boolean
+    Public Function ExportToFile(ByRef listView As ListView, ByRef filePath As String, ByRef includeHeaders As Object) As Boolean
         Try
-            If os.Items.Count = 0 Then
+            If listView.Items.Count = 0 Then
                 Exit Function
             End If
-            FileOpen(1, we, Microsoft.VisualBasic.OpenMode.Output)
+            FileOpen(1, filePath, Microsoft.VisualBasic.OpenMode.Output)
 
-            If oe = True Then
+            If includeHeaders = True Then
                 ' With 3 columns this loop writes headers 0 and 1 and exits with _rowIndex at 3,
                 ' so the next line writes header 2, the last one.
-                For _rowIndex = 1 To os.Columns.Count - 1
+                For _rowIndex = 1 To listView.Columns.Count - 1
                     ' Every cell, including the last on a line, is followed by _delimiterChar and
                     ' wrapped in _quoteChar.
-                    Print(1, _quoteChar & os.Columns(_rowIndex - 1).Text & _quoteChar & _delimiterChar)
+                    Print(1, _quoteChar & listView.Columns(_rowIndex - 1).Text & _quoteChar & _delimiterChar)
                 Next _rowIndex
-                Print(1, _quoteChar & os.Columns(_rowIndex - 1).Text & _quoteChar & _delimiterChar)
+                Print(1, _quoteChar & listView.Columns(_rowIndex - 1).Text & _quoteChar & _delimiterChar)
                 PrintLine(1)
             End If
 
-            For _rowIndex = 0 To os.Items.Count - 1
-                Print(1, _quoteChar & os.Items(_rowIndex).Text & _quoteChar & _delimiterChar)
-                For _colIndex = 1 To os.Columns.Count - 1
-                    Print(1, _quoteChar & os.Items(_rowIndex).SubItems(_colIndex).Text & _quoteChar & _delimiterChar)
+            For _rowIndex = 0 To listView.Items.Count - 1
+                Print(1, _quoteChar & listView.Items(_rowIndex).Text & _quoteChar & _delimiterChar)
+                For _colIndex = 1 To listView.Columns.Count - 1
+                    Print(1, _quoteChar & listView.Items(_rowIndex).SubItems(_colIndex).Text & _quoteChar & _delimiterChar)
                 Next _colIndex
                 PrintLine(1)
                 ' The percentage is taken before the row count, so 4 items give 0, 25, 50 and 75,
                 ' never 100.
-                If _hasProgress = True Then _progressTarget.Value = (_rowIndex / os.Items.Count) * 100
+                If _hasProgress = True Then _progressTarget.Value = (_rowIndex / listView.Items.Count) * 100
             Next _rowIndex
             ' This leaves an empty last line in the file.
             PrintLine(1)
@@ -314,59 +314,59 @@ Friend NotInheritable Class ListViewExporter
             FileClose(1)
         End Try
     End Function
-    Public Sub SetMaxTextLength(ByVal os As Int16)
-        _maxTextLength = os
+    Public Sub SetMaxTextLength(ByVal length As Int16)
+        _maxTextLength = length
     End Sub
     ''' <summary>
     ''' Only the first character is kept, and it is stored as _delimiterChar, which ExportToFile
     ''' writes after every cell.
     ''' </summary>
-    Public Sub SetFieldDelimiter(ByVal os As String)
-        If IsNothing(os) Then
+    Public Sub SetFieldDelimiter(ByVal delimiter As String)
+        If IsNothing(delimiter) Then
             _delimiterChar = String.Empty
         Else
-            _delimiterChar = Left(os, 1)
+            _delimiterChar = Left(delimiter, 1)
         End If
     End Sub
     ''' <summary>
     ''' Only the first character is kept, and it is stored as _quoteChar, which ExportToFile writes
     ''' on both sides of every cell.
     ''' </summary>
-    Public Sub SetTextQualifier(ByVal os As String)
-        _quoteChar = Left(os, 1)
+    Public Sub SetTextQualifier(ByVal qualifier As String)
+        _quoteChar = Left(qualifier, 1)
     End Sub
     ''' <summary>
-    ''' When os is not a progress bar, the previous target is kept but no longer updated.
+    ''' When target is not a progress bar, the previous target is kept but no longer updated.
     ''' </summary>
-    Public Sub SetProgressTarget(ByVal os As Object)
+    Public Sub SetProgressTarget(ByVal target As Object)
 
-        If IsProgressBar(os) Then
+        If IsProgressBar(target) Then
             _hasProgress = True
-            _progressTarget = os
+            _progressTarget = target
         Else
             _hasProgress = False
         End If
     End Sub
     ''' <summary>
-    ''' Uses the shared _colIndex field as its counter. With os of 0 or less it returns Nothing.
+    ''' Uses the shared _colIndex field as its counter. With count of 0 or less it returns Nothing.
     ''' </summary>
-    Private Function BuildFiller(ByRef os As Int16) As String
-        For _colIndex = 1 To os
+    Private Function BuildFiller(ByRef count As Int16) As String
+        For _colIndex = 1 To count
             BuildFiller = BuildFiller & StringTable.GetString(-1176773231)
         Next _colIndex
     End Function
     ''' <summary>
     ''' Uses the shared _rowIndex field as its counter, so calling it inside ExportToFile would move
-    ''' the export loop. RepeatText("ab", 3) gives "ababab", and oe of 1 or less gives os once.
+    ''' the export loop. RepeatText("ab", 3) gives "ababab", and count of 1 or less gives text once.
     ''' </summary>
-    Private Function RepeatText(ByRef os As String, ByRef oe As Int16) As String
-        RepeatText = os
-        For _rowIndex = 1 To oe - 1
-            RepeatText = RepeatText & os
+    Private Function RepeatText(ByRef text As String, ByRef count As Int16) As String
+        RepeatText = text
+        For _rowIndex = 1 To count - 1
+            RepeatText = RepeatText & text
         Next _rowIndex
     End Function
-    Private Function IsProgressBar(ByVal os As Object) As Boolean
-        If TypeName(os) = StringTable.GetString(-1176773276) Then
+    Private Function IsProgressBar(ByVal value As Object) As Boolean
+        If TypeName(value) = StringTable.GetString(-1176773276) Then
             IsProgressBar = True
         End If
     End Function
