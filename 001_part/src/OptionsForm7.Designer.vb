@@ -2,7 +2,7 @@ Partial Friend NotInheritable Class OptionsForm7
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents OntCheckBox As System.Windows.Forms.CheckBox
-    ''' <summary>The check box whose click runs GetWarlaler.</summary>
+    ''' <summary>The check box whose click runs AlarmCheckBox_Click.</summary>
     Friend WithEvents AlarmCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents OltCheckBox As System.Windows.Forms.CheckBox
 

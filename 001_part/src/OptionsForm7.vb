@@ -5,7 +5,7 @@ Partial Friend NotInheritable Class OptionsForm7
     ''' The four checks cover every combination of the running flag and the checkbox, and each match
     ''' returns. So one notice appears per call, and nothing is started or stopped here.
     ''' </summary>
-    Private Sub GetOnt(sender As Object, e As EventArgs) Handles OntCheckBox.Click
+    Private Sub OntCheckBox_Click(sender As Object, e As EventArgs) Handles OntCheckBox.Click
         Dim checkState = OntCheckBox.CheckState
 
         Dim jkp1 As Boolean = My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class OptionsForm7
     ''' The two branches test opposite states of the alarm flag, so one of them always runs. Only
     ''' the stopped branch changes anything.
     ''' </summary>
-    Private Sub GetWarlaler(sender As Object, e As EventArgs) Handles AlarmCheckBox.Click
+    Private Sub AlarmCheckBox_Click(sender As Object, e As EventArgs) Handles AlarmCheckBox.Click
         Dim jkp1 As Boolean = My.Forms.MainForm.IsAlarmRunning
         If jkp1 Then
             MessageBox.Show(StringTable.GetString(-1176797036))
@@ -57,7 +57,7 @@ Partial Friend NotInheritable Class OptionsForm7
     ''' <summary>
     ''' Each matching check shows one notice and returns, so at most one notice appears per call.
     ''' </summary>
-    Private Sub OLT(sender As Object, e As EventArgs) Handles OltCheckBox.Click
+    Private Sub OltCheckBox_Click(sender As Object, e As EventArgs) Handles OltCheckBox.Click
         Dim checkState = OltCheckBox.CheckState
 
         Dim jkp1 As Boolean = My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
