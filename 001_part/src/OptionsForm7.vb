@@ -8,26 +8,26 @@ Partial Friend NotInheritable Class OptionsForm7
     Private Sub OntCheckBox_Click(sender As Object, e As EventArgs) Handles OntCheckBox.Click
         Dim checkState = OntCheckBox.CheckState
 
-        Dim jkp1 As Boolean = My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
-        If jkp1 Then
+        Dim runningUnchecked As Boolean = My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
+        If runningUnchecked Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp2 As Boolean = My.Forms.MainForm.IsOntRunning And OntCheckBox.Checked
-        If jkp2 Then
+        Dim runningChecked As Boolean = My.Forms.MainForm.IsOntRunning And OntCheckBox.Checked
+        If runningChecked Then
             MsgBox(StringTable.GetString(-1176795313), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp3 As Boolean = Not My.Forms.MainForm.IsOntRunning And OntCheckBox.Checked
-        If jkp3 Then
+        Dim stoppedChecked As Boolean = Not My.Forms.MainForm.IsOntRunning And OntCheckBox.Checked
+        If stoppedChecked Then
             MsgBox(StringTable.GetString(-1176795339), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp4 As Boolean = Not My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
-        If jkp4 Then
+        Dim stoppedUnchecked As Boolean = Not My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
+        If stoppedUnchecked Then
             MsgBox(StringTable.GetString(-1176796988), MsgBoxStyle.Information)
             Return
         End If
@@ -38,14 +38,14 @@ Partial Friend NotInheritable Class OptionsForm7
     ''' the stopped branch changes anything.
     ''' </summary>
     Private Sub AlarmCheckBox_Click(sender As Object, e As EventArgs) Handles AlarmCheckBox.Click
-        Dim jkp1 As Boolean = My.Forms.MainForm.IsAlarmRunning
-        If jkp1 Then
+        Dim running As Boolean = My.Forms.MainForm.IsAlarmRunning
+        If running Then
             MessageBox.Show(StringTable.GetString(-1176797036))
             Return
         End If
 
-        Dim jkp2 As Boolean = Not My.Forms.MainForm.IsAlarmRunning
-        If jkp2 Then
+        Dim stopped As Boolean = Not My.Forms.MainForm.IsAlarmRunning
+        If stopped Then
             MsgBox(StringTable.GetString(-1176797058), MsgBoxStyle.Information)
             ' MsgBox is modal, so alarm collection starts only after the operator dismisses the
             ' notice.
@@ -60,26 +60,26 @@ Partial Friend NotInheritable Class OptionsForm7
     Private Sub OltCheckBox_Click(sender As Object, e As EventArgs) Handles OltCheckBox.Click
         Dim checkState = OltCheckBox.CheckState
 
-        Dim jkp1 As Boolean = My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
-        If jkp1 Then
+        Dim runningUnchecked As Boolean = My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
+        If runningUnchecked Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp2 As Boolean = My.Forms.MainForm.IsOltRunning And OltCheckBox.Checked
-        If jkp2 Then
+        Dim runningChecked As Boolean = My.Forms.MainForm.IsOltRunning And OltCheckBox.Checked
+        If runningChecked Then
             MsgBox(StringTable.GetString(-1176797174), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp3 As Boolean = Not My.Forms.MainForm.IsOltRunning And OltCheckBox.ThreeState
-        If jkp3 Then
+        Dim stoppedThreeState As Boolean = Not My.Forms.MainForm.IsOltRunning And OltCheckBox.ThreeState
+        If stoppedThreeState Then
             MsgBox(StringTable.GetString(-1176796685), MsgBoxStyle.Information)
             Return
         End If
 
-        Dim jkp4 As Boolean = Not My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
-        If jkp4 Then
+        Dim stoppedUnchecked As Boolean = Not My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
+        If stoppedUnchecked Then
             MsgBox(StringTable.GetString(-1176796739), MsgBoxStyle.Information)
             Return
         End If
