@@ -1,8 +1,8 @@
 ''' <summary>
-''' The accessors that OptionsForm6.Designer.vb calls, each over the field that stands at its place in
-''' OptionsForm6.vb and OptionsForm6.2.Designer.vb (same order, same control type), and the connection
-''' helpers that EX.vb calls. The fields are WithEvents, so a setter's assignment also moves the
-''' handlers that EX.vb ties to them with Handles clauses from the old control to the new one.
+''' The accessors that OptionsForm6.Designer.vb calls, each over a field declared in OptionsForm6.vb
+''' or OptionsForm6.Controls.vb, and the connection helpers that OptionsForm6.Handlers.vb calls. The
+''' fields are WithEvents, so a setter's assignment also moves the handlers that
+''' OptionsForm6.Handlers.vb ties to them with Handles clauses from the old control to the new one.
 ''' </summary>
 Partial Friend NotInheritable Class OptionsForm6
 
