@@ -28,7 +28,7 @@ Friend NotInheritable Class ListViewExporter
         ' Only this counting pass sets RecordCount, which the fill loop divides by for progress.
         ' When countRecords is not True it stays 0, and the fill shows no progress.
         If countRecords = True Then
-            ReDim _columnWidths(1, Val(CStr(recordset.Fields.Count - 1)))
+            ReDim _columnWidths(1, recordset.Fields.Count - 1)
             For fieldIndex = 0 To UBound(_columnWidths, 2)
                 _columnWidths(1, fieldIndex) = Len(recordset.Fields(fieldIndex).Name)
                 ' The two field lists are filled only while auw is 0.
