@@ -1,8 +1,8 @@
 ''' <summary>
-''' The accessors that OptionsForm6.Designer.vb calls, each over the field that stands at its place in
-''' OptionsForm6.vb and OptionsForm6.2.Designer.vb (same order, same control type), and the connection
-''' helpers that EX.vb calls. The fields are WithEvents, so a setter's assignment also moves the
-''' handlers that EX.vb ties to them with Handles clauses from the old control to the new one.
+''' The accessors that OptionsForm6.Designer.vb calls, each over a field declared in OptionsForm6.vb
+''' or OptionsForm6.Controls.vb, and the connection helpers that OptionsForm6.Handlers.vb calls. The
+''' fields are WithEvents, so a setter's assignment also moves the handlers that
+''' OptionsForm6.Handlers.vb ties to them with Handles clauses from the old control to the new one.
 ''' </summary>
 Partial Friend NotInheritable Class OptionsForm6
 
@@ -15,11 +15,11 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     Friend Function GetPrimaryButton() As Button
-        Return ResetButton
+        Return BrowseButton
     End Function
 
     Friend Sub SetPrimaryButton(value As Button)
-        ResetButton = value
+        BrowseButton = value
     End Sub
 
     Friend Function GetPrimaryTextBox() As TextBox
@@ -119,11 +119,11 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     Friend Function GetButton2() As Button
-        Return BrowseButton
+        Return CloseButton
     End Function
 
     Friend Sub SetButton2(value As Button)
-        BrowseButton = value
+        CloseButton = value
     End Sub
 
     Friend Function GetButton3() As Button
@@ -135,11 +135,11 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     Friend Function GetButton4() As Button
-        Return CancelButton
+        Return ResetButton
     End Function
 
     Friend Sub SetButton4(value As Button)
-        CancelButton = value
+        ResetButton = value
     End Sub
 
     Friend Function GetCheckBox5() As CheckBox
@@ -711,11 +711,10 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     ''' <summary>
-    ''' Twin of DatabaseQueryForm.RefreshData and OptionsForm4.ApplyProfile: opens the form's
-    ''' connection with its connection string when that is set and the connection is closed, and the
-    ''' form's query over it when that is set; then the form counts as loaded.
+    ''' Opens the form's connection with its connection string when that is set and the connection is
+    ''' closed, and the form's query over it when that is set; then the form counts as loaded.
     ''' </summary>
-    Private Sub jrv()
+    Private Sub RefreshData()
         If _connectionString <> "" And _dbConnection.State = 0 Then
             _dbConnection.Open(_connectionString)
             If _queryText <> "" Then _dbRecordset.Open(_queryText, _dbConnection)
@@ -724,17 +723,17 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     ''' <summary>
-    ''' Twin of BeforeDisconnect and LoadProfil: runs while the connection is still open.
+    ''' Runs while the connection is still open.
     ''' </summary>
-    Private Sub grt()
+    Private Sub BeforeDisconnect()
         _dbRecordset.Close()
         _isBusy = False
     End Sub
 
     ''' <summary>
-    ''' Twin of AfterDisconnect and Mbacadata: runs after the connection has closed.
+    ''' Runs after the connection has closed.
     ''' </summary>
-    Private Sub gru()
+    Private Sub AfterDisconnect()
         _isLoaded = False
         _statusText = String.Empty
     End Sub
