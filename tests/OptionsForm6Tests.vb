@@ -86,7 +86,7 @@ Public Class OptionsForm6Tests
         Dim rs As New ADODB.Recordset
         rs.Open("SELECT id, name, city FROM t ORDER BY id", cn)
         Dim m = My.Forms.MainForm
-        m.auw = 0
+        m.FieldListsFilled = 0
         m.ComboSelector1.Items.Clear() : m.ComboSelector2.Items.Clear()
         Dim host As New Form, lv As New ListView
         host.Controls.Add(lv) : host.Show()
@@ -100,7 +100,7 @@ Public Class OptionsForm6Tests
         Assert.Equal(names, m.ComboSelector1.Items.Cast(Of String)())
         Assert.Equal(names, m.ComboSelector2.Items.Cast(Of String)())
 
-        m.auw = 1
+        m.FieldListsFilled = 1
         rs.Open("SELECT id, name FROM t WHERE id > 2", cn)
         Assert.False(ex.FillListView(lv, rs, Nothing, True))
         Assert.Equal({"id", "name"}, lv.Columns.Cast(Of ColumnHeader)().Select(Function(h) h.Text))

@@ -31,8 +31,8 @@ Friend NotInheritable Class ListViewExporter
             ReDim _columnWidths(1, recordset.Fields.Count - 1)
             For fieldIndex = 0 To UBound(_columnWidths, 2)
                 _columnWidths(1, fieldIndex) = Len(recordset.Fields(fieldIndex).Name)
-                ' The two field lists are filled only while auw is 0.
-                If My.Forms.MainForm.auw = 0 Then
+                ' The two field lists are filled only while FieldListsFilled is 0.
+                If My.Forms.MainForm.FieldListsFilled = 0 Then
 
                     My.Forms.MainForm.ComboSelector1.Items.Add(recordset.Fields(fieldIndex).Name)
                     My.Forms.MainForm.ComboSelector2.Items.Add(recordset.Fields(fieldIndex).Name)

@@ -23,7 +23,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>Picks the text of the transaction button.</summary>
     Public transaksiTerbuka As Boolean
     ''' <summary>While 0, ListViewExporter lists the field names in ComboSelector1 and ComboSelector2.</summary>
-    Public auw As Integer
+    Public FieldListsFilled As Integer
 
     ''' <summary>The line that the record classes split.</summary>
     Public Property InputText As String
