@@ -3,22 +3,22 @@ Partial Friend NotInheritable Class OptionsForm6
 #Region "variable declaration"
     Public openFileDialog As System.Windows.Forms.OpenFileDialog
 
-    Private _pendingValue As Object
-    Private _cachedValue As Object
+    Private _fileSystem As Object
+    Private _concatenatedValue As Object
     Private _currentPath As String
 #End Region
 #Region "User Defined functions"
     ''' <summary>
-    ''' The result is also kept in _cachedValue.
+    ''' The result is also kept in _concatenatedValue.
     ''' </summary>
-    Public Function AppendSuffix(ByRef path As Object) As Object
-        _pendingValue = CreateObject(StringTable.GetString(-1176796472), String.Empty)
-        If CallByName(_pendingValue, StringTable.GetString(-1176790941), CallType.Get, path) Then
-            _cachedValue = path & StringTable.GetString(-1176789457)
+    Public Function GetPathTag(ByRef path As Object) As Object
+        _fileSystem = CreateObject(StringTable.GetString(-1176796472), String.Empty)
+        If CallByName(_fileSystem, StringTable.GetString(-1176790941), CallType.Get, path) Then
+            _concatenatedValue = path & StringTable.GetString(-1176789457)
         Else
-            _cachedValue = path & StringTable.GetString(-1176789456)
+            _concatenatedValue = path & StringTable.GetString(-1176789456)
         End If
-        AppendSuffix = _cachedValue
+        GetPathTag = _concatenatedValue
     End Function
 #End Region
 #Region "User Defined Events"
@@ -45,8 +45,6 @@ Partial Friend NotInheritable Class OptionsForm6
     ''' Each of the four combinations of IsOntRunning and the box state shows its own message.
     ''' </summary>
     Private Sub ValidateFirstCheckBox(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxOne.Click
-        Dim checkState As CheckState
-        checkState = GetCheckBox44().CheckState
         If My.Forms.MainForm.IsOntRunning = True And GetCheckBox44().Checked = False Then
             MsgBox(StringTable.GetString(-1176795234), vbInformation)
         Else
@@ -75,8 +73,6 @@ Partial Friend NotInheritable Class OptionsForm6
     End Sub
 
     Private Sub ValidateSecondCheckBox(ByVal sender As Object, ByVal e As EventArgs) Handles LayoutCheckBoxThree.Click
-        Dim checkState As CheckState
-        checkState = GetCheckBox46().CheckState
         If My.Forms.MainForm.IsOltRunning = True And GetCheckBox46().Checked = False Then
             MsgBox(StringTable.GetString(-1176797146), vbInformation)
         Else

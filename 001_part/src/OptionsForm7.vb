@@ -6,8 +6,6 @@ Partial Friend NotInheritable Class OptionsForm7
     ''' returns. So one notice appears per call, and nothing is started or stopped here.
     ''' </summary>
     Private Sub OntCheckBox_Click(sender As Object, e As EventArgs) Handles OntCheckBox.Click
-        Dim checkState = OntCheckBox.CheckState
-
         Dim runningUnchecked As Boolean = My.Forms.MainForm.IsOntRunning And (Not OntCheckBox.Checked)
         If runningUnchecked Then
             MsgBox(StringTable.GetString(-1176795234), MsgBoxStyle.Information)
@@ -58,8 +56,6 @@ Partial Friend NotInheritable Class OptionsForm7
     ''' Each matching check shows one notice and returns, so at most one notice appears per call.
     ''' </summary>
     Private Sub OltCheckBox_Click(sender As Object, e As EventArgs) Handles OltCheckBox.Click
-        Dim checkState = OltCheckBox.CheckState
-
         Dim runningUnchecked As Boolean = My.Forms.MainForm.IsOltRunning And (Not OltCheckBox.Checked)
         If runningUnchecked Then
             MsgBox(StringTable.GetString(-1176797146), MsgBoxStyle.Information)
