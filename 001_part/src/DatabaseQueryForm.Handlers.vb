@@ -67,7 +67,7 @@ Partial Friend NotInheritable Class DatabaseQueryForm
         Me.Close()
     End Sub
 
-    Private Sub OnPlaceholderClicked(sender As Object, e As EventArgs) Handles FirstCheckBox.Click
+    Private Sub HandleEmptyClick(sender As Object, e As EventArgs) Handles FirstCheckBox.Click
 
     End Sub
 
@@ -84,7 +84,7 @@ Partial Friend NotInheritable Class DatabaseQueryForm
         End If
     End Sub
 
-    Private Sub CheckPendingUpdates(sender As Object, e As EventArgs) Handles Section5Option2.Click
+    Private Sub StartAlarmsIfStopped(sender As Object, e As EventArgs) Handles Section5Option2.Click
         ' MsgBox is modal, so StartAlarms runs only after the message is dismissed, and only when
         ' IsAlarmRunning is False.
         If My.Forms.MainForm.IsAlarmRunning = True Then
