@@ -118,14 +118,13 @@ Partial Friend NotInheritable Class OptionsForm6
 
                 Dim relativeLength As Int16
                 Dim pathLength As Int16
-                Dim extraLength As Int16
                 Dim relativePath As String
 
                 pathLength = Len(_currentPath)
                 ' Trims by length only. With a 12-character base folder and a 17-character file
-                ' path, the last 5 characters are kept. extraLength is never set, so it adds 0.
+                ' path, the last 5 characters are kept.
                 relativeLength = pathLength - baseLength
-                relativePath = Microsoft.VisualBasic.Right(_currentPath, extraLength + relativeLength)
+                relativePath = Microsoft.VisualBasic.Right(_currentPath, relativeLength)
 
                 GetSecondaryTextBox().Text = relativePath
             End With
